@@ -1,0 +1,36 @@
+namespace SoundboxLib
+{
+    using System;
+    using System.Collections;
+    using System.Runtime.InteropServices.ComTypes;
+    
+    internal sealed partial class _DSoundboxEvents_EventProvider : _DSoundboxEvents_Event, IDisposable
+    {
+        private IConnectionPointContainer m_ConnectionPointContainer;
+        private ArrayList m_aEventSinkHelpers;
+        private IConnectionPoint m_ConnectionPoint;
+        
+        private void Init()
+        {
+            IConnectionPoint pConnPoint = null;
+            System.Guid _uuid = new System.Guid(new byte[] {174, 228, 17, 164, 15, 228, 29, 72, 153, 192, 12, 19, 103, 193, 38, 105});
+            // Looks up the event source by its interface id, so Init must run after the
+            // constructor has set the container.
+            m_ConnectionPointContainer.FindConnectionPoint(ref _uuid, out pConnPoint);
+            m_ConnectionPoint = ((IConnectionPoint)(pConnPoint));
+            m_aEventSinkHelpers = new ArrayList();
+        }
+        
+        public _DSoundboxEvents_EventProvider(object pContainer)
+        {
+            // Throws InvalidCastException when pContainer does not implement
+            // IConnectionPointContainer.
+            m_ConnectionPointContainer = ((IConnectionPointContainer)(pContainer));
+        }
+        
+        public void Dispose()
+        {
+            GC.SuppressFinalize(this);
+        }
+    }
+}
