@@ -25,6 +25,16 @@ namespace ComCtl2
         void OLEDrag();
     }
 
+    [ComImport, Guid("FF3626A0-1B7B-11CF-9D53-00AA003C9CB6"), CoClass(typeof(UpDownClass))]
+    public interface UpDown : IUpDown
+    {
+    }
+
+    [TypeLibType((short) 0x10), ComVisible(false)]
+    public interface DUpDownEvents_Event
+    {
+    }
+
     [Guid("D8898463-742F-11CF-8AEA-00AA00C00905")]
     public enum OLEDropEffectConstants
     {

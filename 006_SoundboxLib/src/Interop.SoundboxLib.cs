@@ -272,6 +272,28 @@ namespace SoundboxLib
         void AboutBox();
     }
     
+    [ComImport()]
+    [Guid("655456F2-F7C4-4D9A-AA54-5664A008F7B1")]
+    [CoClass(typeof(SoundboxClass))]
+    public interface Soundbox : _DSoundbox
+    {
+    }
+    
+    [ComImport()]
+    [Guid("A411E4AE-E40F-481D-99C0-0C1367C12669")]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
+    public interface _DSoundboxEvents
+    {
+    }
+    
+    [ComEventInterface(typeof(_DSoundboxEvents), typeof(_DSoundboxEvents_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface _DSoundboxEvents_Event
+    {
+    }
+    
     /// <summary>
     /// Field order and Pack=4 mirror the native SAFEARRAY header byte for byte, so reordering,
     /// retyping or repacking fields shifts pvData and rgsabound and the native side reads garbage.
