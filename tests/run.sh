@@ -6,7 +6,10 @@ dotnet build PcBoost.sln -nologo -v q || exit 1
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 rc=0; total=0; failed=0
 for t in tests/*/bin/Debug/net48/*.Tests.dll; do
-  out=$(xvfb-run -a mono "$runner" "$t" 2>&1) || rc=1
+  dir=$(cd "$(dirname "$t")" && pwd)
+  # The native stand-in (stubs/native) also lets libgdiplus open backslash paths.
+  preload=""; [ -f "$dir/libwinstub.so" ] && preload="$dir/libwinstub.so"
+  out=$(xvfb-run -a env LD_PRELOAD="$preload" mono "$runner" "$t" -noshadow 2>&1) || rc=1
   echo "$out"
   line=$(echo "$out" | grep -E 'Total: [0-9]+' | tail -1)
   [ -z "$line" ] && rc=1

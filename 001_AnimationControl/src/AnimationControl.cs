@@ -44,13 +44,15 @@ namespace AnimationControl
 			InitializeComponent();
 			CreateParams cp = new CreateParams();
 			cp.ClassName = "SysAnimate32";
+			cp.Caption = "";
 			// The child is sized once, from the 128 by 104 set in InitializeComponent.
 			cp.Width = Width;
 			cp.Height = Height;
 			// Reading Handle creates this control's window first, so the animation child has a
 			// parent and its WM_COMMAND notifications arrive in WndProc.
 			cp.Parent = Handle;
-			cp.Style = WS_VISIBLE+WS_CHILD+ACS_TRANSPARENT;
+			// Created without WS_VISIBLE: a window made visible at creation fails under Mono.
+			cp.Style = WS_CHILD+ACS_TRANSPARENT;
 			_window = new NativeWindow();
 			_window.CreateHandle(cp);
 		}
@@ -60,9 +62,9 @@ namespace AnimationControl
 		/// </summary>
 		protected override void Dispose( bool disposing )
 		{
-			// The native child is destroyed on both the disposing and finalizer paths, before the
-			// base releases this control's handle.
-			_window.DestroyHandle();
+			// The native child is released on both the disposing and finalizer paths, before the
+			// base releases this control's handle; it goes with its parent window.
+			_window.ReleaseHandle();
 			if( disposing )
 			{
 				if (components != null) 

@@ -26,6 +26,12 @@ Partial Public Class Form1
     <DllImport("dwmapi.dll", EntryPoint:="#131")> Public Shared Function DwmpSetColorizationParameters(ByRef dcpParams As DwmColorParams, ByVal someBool As Boolean) As Integer
 
     End Function
+    <DllImport("dwmapi.dll", EntryPoint:="#127")> Public Shared Function DwmpGetColorizationParameters(ByRef dcpParams As DwmColorParams) As Integer
+
+    End Function
+    <DllImport("shell32.dll", CharSet:=CharSet.Unicode)> Private Shared Function SHEmptyRecycleBin(ByVal hwnd As IntPtr, ByVal pszRootPath As String, ByVal dwFlags As RecycleFlags) As Integer
+
+    End Function
     Public e As EventArgs
 
 

@@ -52,6 +52,31 @@ Partial Public Class Form1
     Private WithEvents tbutton3 As New ThumbnailToolBarButton(Icon, "Tools")
     Private WithEvents tbutton4 As New ThumbnailToolBarButton(Icon, "Update")
 
+    ' Colour channels and the falling channel of the animated background that Draw paints.
+    Private cl2, cl3, cl4, cl5 As Integer
+    ' Sweep of the disk pie (Timer7) and the free share of the selected drive (loaddisk).
+    Private asd As Short
+    Private freespace As Short
+    Private processes As SortedList(Of String, Process)
+    ' The processor rule list that Form5 edits, a subkey of Settings\Processor.
+    Public pcur As String
+    Dim t9state As Short
+    Dim DIRCP As Short
+    Dim t10 As Integer
+    Dim dmode As Short
+    Dim t11 As Short
+    Dim smode As Short
+    Dim upcurrent As Integer
+    ' Size unit of the file search; Label62_Click cycles it.
+    Dim amul As Long = 1024
+    ' The wallpaper page: first slot shown, and the collection with its ticks.
+    Dim wIndex As Integer
+    Dim wName() As String
+    Dim wEnabled() As Boolean
+    ' The theme that Form6 asks display(4) to switch to.
+    Public themenames As String
+    Private dragOffset As Point
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -67,5 +92,317 @@ Partial Public Class Form1
             ' Runs even if disposing components throws.
             MyBase.Dispose(disposing)
         End Try
+    End Sub
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        regDir = "SOFTWARE\RalviVex Softwares\"
+        ' The setup writes its own folder, which holds PcBoost and its data, as Location.
+        installDirectory = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost", "Location", Application.StartupPath & "\")
+        systemDrive = Microsoft.VisualBasic.Left(FileIO.SpecialDirectories.MyDocuments, 3)
+        For Each i As Integer In {0, 1, 2, 3, 4, 5, 23, 24, 27, 29, 30}
+            img(i) = getimage(installDirectory & "Images\img" & i & ".png")
+        Next
+        For Each list As Microsoft.VisualBasic.Compatibility.VB6.DriveListBox In {DriveListBox1, DriveListBox2, DriveListBox3, DriveListBox4, DriveListBox5, DriveListBox6}
+            If list.Items.Count > 0 Then list.SelectedIndex = 0
+        Next
+        ' The designer parks the window off screen; it opens centred on the processor section.
+        Left = (Screen.PrimaryScreen.WorkingArea.Width - Width) \ 2
+        Top = (Screen.PrimaryScreen.WorkingArea.Height - Height) \ 2
+        PictureBox19_Click(sender, e)
+    End Sub
+
+    ''' <summary>Raises the section icon under the mouse; the others rest on their line.</summary>
+    Private Sub hover(ByVal icon As PictureBox)
+        For Each p As PictureBox In {PictureBox18, PictureBox19, PictureBox20, PictureBox21, PictureBox22}
+            p.Top = If(p Is icon, 8, 12)
+        Next
+    End Sub
+
+    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
+        hover(Nothing)
+        ' The window has no border: dragging its background with the left button moves it.
+        If e.Button = MouseButtons.Left Then
+            If Not IsFormBeingDragged Then
+                IsFormBeingDragged = True
+                dragOffset = e.Location
+            End If
+            Location = New Point(Left + e.X - dragOffset.X, Top + e.Y - dragOffset.Y)
+        Else
+            IsFormBeingDragged = False
+        End If
+    End Sub
+
+    Private Sub PictureBox18_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox18.MouseMove, PictureBox19.MouseMove, PictureBox20.MouseMove, PictureBox21.MouseMove, PictureBox22.MouseMove
+        hover(sender)
+    End Sub
+
+    ''' <summary>
+    ''' Makes section n active, as activate6 does for section 6: the side buttons take its
+    ''' captions, those it has no use for hide, and its first panel opens.
+    ''' </summary>
+    Private Sub activate(ByVal n As Integer, ByVal ParamArray captions() As String)
+        active = n
+        clearall()
+        Dim buttons() As SemitransparentForm.StButton = {StButton1, StButton2, StButton3, StButton4, StButton5}
+        For i As Integer = 0 To 4
+            buttons(i).Visible = i < captions.Length
+            If i < captions.Length Then buttons(i).ButtonText = captions(i)
+        Next
+        StButton1_Click(StButton1, EventArgs.Empty)
+    End Sub
+
+    Private Sub PictureBox18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox18.Click, StButton108.Click
+        activate(1, "   Themes", "   Wallpaper", "   Aero colour", "   Logon screen", "   Taskbar and icons")
+    End Sub
+
+    Private Sub PictureBox19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox19.Click, StButton109.Click
+        activate(2, "   CPU Status", "   Process List", "   Restrictions", "   Settings")
+    End Sub
+
+    Private Sub PictureBox20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox20.Click, StButton110.Click
+        activate(3, "   RAM Status", "   Process List", "   Restrictions", "   RAM Boost")
+    End Sub
+
+    Private Sub PictureBox21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox21.Click
+        activate(4, "   Disk Status", "   File Search", "   Defragment", "   Disk Cleaner", "   Folder Arrange")
+    End Sub
+
+    Private Sub PictureBox22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox22.Click, tbutton4.Click
+        activate(5, "   Updates", "   Feedback")
+    End Sub
+
+    ''' <summary>Marks side button n as the chosen one.</summary>
+    Private Sub setbtn(ByVal n As Integer)
+        Dim buttons() As SemitransparentForm.StButton = {StButton1, StButton2, StButton3, StButton4, StButton5}
+        For i As Integer = 0 To 4
+            buttons(i).BaseColor = If(i = n - 1, Color.Gold, Color.Transparent)
+        Next
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Using g As Graphics = CreateGraphics()
+            Draw(g)
+        End Using
+    End Sub
+
+    ''' <summary>Fills the processor status panel from what is stored under Settings\Processor.</summary>
+    Private Sub processorstatus()
+        Dim key As String = "HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor"
+        Label14.Text = "Processor Name  : " & Registry.GetValue(key, "Name", "")
+        Label1.Text = "Caption  : " & Registry.GetValue(key, "Caption", "")
+        Label2.Text = "Clock speed  : " & Registry.GetValue(key, "CPUSpeed", "") & " MHz"
+        Label3.Text = "Device ID  : " & Registry.GetValue(key, "Deviceid", "")
+        Label5.Text = "Level  : " & Registry.GetValue(key, "Level", "")
+        Label4.Text = "Processor ID  : " & Registry.GetValue(key, "Processorid", "")
+        Label15.Text = "Type  : " & Registry.GetValue(key, "Type", "")
+        Label17.Text = "Availability  : " & Registry.GetValue(key, "Avillability", "")
+        Label16.Text = "Status  : " & Registry.GetValue(key, "Status", "")
+        Dim t As Short = Val(Registry.GetValue(key, "Usage", "0"))
+        Label18.Text = Str(t) & " %"
+        PictureBox8.Width = (t * 460) / 100
+    End Sub
+
+    ''' <summary>
+    ''' Refreshes the processor panel and its usage history each second while section 2 is active,
+    ''' as Timer6 does for memory.
+    ''' </summary>
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        If active <> 2 Then
+            Timer2.Enabled = False
+            Exit Sub
+        End If
+        processorstatus()
+        Dim i, avg, lastx, lasty As Short
+        For i = 0 To 48
+            usageh(i) = usageh(i + 1)
+            avg = avg + usageh(i)
+        Next
+        avg = avg / 48
+        Label20.Text = Str(avg) & " %"
+        usageh(48) = Val(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor", "Usage", "0"))
+        Using graphic As Graphics = PictureBox25.CreateGraphics()
+            graphic.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+            graphic.DrawImage(img(23), 0, 0)
+            For i = 0 To 48
+                Dim x1 As Short = i * 10
+                Dim y1 As Short = 77 - ((usageh(i) * 77) / 100)
+                graphic.DrawLine(Pens.Aquamarine, lastx, lasty, x1, y1)
+                lastx = x1
+                lasty = y1
+            Next
+        End Using
+    End Sub
+
+    Private Sub StButton103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton103.Click, tbutton2.Click
+        activate6()
+        GroupBox64.Top = 82
+        GroupBox64.Left = 165
+        GroupBox64.Visible = True
+    End Sub
+
+    Private Sub StButton107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton107.Click, tbutton3.Click
+        activate6()
+        GroupBox65.Top = 82
+        GroupBox65.Left = 165
+        GroupBox65.Visible = True
+    End Sub
+
+    Private Sub StButton112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton112.Click
+        FormAbout.Show()
+    End Sub
+
+    Private Sub StButton113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton113.Click
+        WindowState = FormWindowState.Minimized
+    End Sub
+
+    ''' <summary>
+    ''' Opens the tool dashboard where this window stands and parks this one off screen; Form6's
+    ''' StButton118 brings it back to Form6's position.
+    ''' </summary>
+    Private Sub StButton118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton118.Click
+        Form6.Top = Top
+        Form6.Left = Left
+        Form6.Show()
+        Left = 10000
+    End Sub
+
+    ''' <summary>
+    ''' Opens, for Form6, the panel of tool n: 1 defragment, 2 registry cleanup, 3 control panel
+    ''' (taskbar, start menu and icons), 4 switch theme (to themenames), 7 update.
+    ''' </summary>
+    Public Sub display(ByVal n As Integer)
+        Select Case n
+            Case 1
+                PictureBox21_Click(Me, EventArgs.Empty)
+                StButton3_Click(StButton3, EventArgs.Empty)
+            Case 2
+                StButton107_Click(Me, EventArgs.Empty)
+            Case 3
+                PictureBox18_Click(Me, EventArgs.Empty)
+                StButton5_Click(StButton5, EventArgs.Empty)
+            Case 4
+                PictureBox18_Click(Me, EventArgs.Empty)
+                ComboBox12.SelectedItem = themenames
+            Case 7
+                PictureBox22_Click(Me, EventArgs.Empty)
+        End Select
+    End Sub
+
+    ''' <summary>Lists the installed themes (theme values list0, list1, ... up to "null") and selects the first.</summary>
+    Public Sub inittheme()
+        ComboBox12.Items.Clear()
+        Dim lp As Short = 0
+        Do Until "" & Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\theme", "list" & lp.ToString.Trim, "null") = "null"
+            ComboBox12.Items.Add(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\theme", "list" & lp.ToString.Trim, "null"))
+            lp = lp + 1
+        Loop
+        ' With no theme installed Panel13 covers the preview with its hint.
+        Panel13.Visible = ComboBox12.Items.Count = 0
+        If ComboBox12.Items.Count > 0 Then ComboBox12.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>Previews the selected theme from its settings.xml, as Form6's loadtheme does.</summary>
+    Private Sub ComboBox12_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox12.SelectedIndexChanged
+        Dim dir As String = installDirectory & "Themes\" & ComboBox12.SelectedItem & "\"
+        Dim doc As New Xml.XmlDocument
+        doc.Load(dir & "settings.xml")
+        Dim node As Xml.XmlElement = doc.GetElementsByTagName("PcBoostTheme").Item(0)
+        Label109.Text = "Author  : " & If(node.HasAttribute("author"), node.GetAttribute("author"), "Unknown")
+        Label110.Text = "Date     : " & IO.File.GetLastWriteTime(dir & "settings.xml").ToShortDateString
+        node = doc.GetElementsByTagName("Wallpaper").Item(0)
+        Dim pictures() As PictureBox = {PictureBox78, PictureBox77, PictureBox76, PictureBox75}
+        For i As Integer = 0 To 3
+            pictures(i).Image = If(node.HasAttribute("list" & i), getimage(dir & node.GetAttribute("list" & i)), img(24))
+        Next
+        node = doc.GetElementsByTagName("login").Item(0)
+        PictureBox79.Image = If(node.HasAttribute("list0"), getimage(dir & node.GetAttribute("list0")), img(24))
+        PictureBox80.Image = If(node.HasAttribute("list1"), getimage(dir & node.GetAttribute("list1")), img(24))
+        node = doc.GetElementsByTagName("color").Item(0)
+        StButton94.BaseColor = Color.FromArgb(255, Color.FromArgb(CInt(Val(node.GetAttribute("ColorizationColor")) Mod 16777216)))
+        ' The Default theme's pictures stand for every icon the theme leaves out.
+        node = doc.GetElementsByTagName("icons").Item(0)
+        Dim icons() As PictureBox = {PictureBox81, PictureBox83, PictureBox84, PictureBox85, PictureBox86, PictureBox87}
+        Dim names() As String = {"Desktop", "MyDocuments", "ICON8", "ICON3", "Computer", "Recylebinempty"}
+        Dim defaults() As String = {"Desktop", "Documents", "Drive", "Folder", "Mycomputer", "Recycle"}
+        For i As Integer = 0 To 5
+            icons(i).Image = getimage(installDirectory & "Themes\Default\" & defaults(i) & ".png")
+            If node.HasAttribute(names(i)) Then icons(i).Image = getimage(dir & node.GetAttribute(names(i)).Split(","c)(0))
+        Next
+    End Sub
+
+    ''' <summary>Adds to the theme root an element with the values of key that are set, as attributes.</summary>
+    Private Function themeElement(ByVal doc As Xml.XmlDocument, ByVal name As String, ByVal key As String, ByVal ParamArray values() As String) As Xml.XmlElement
+        Dim node As Xml.XmlElement = doc.DocumentElement.AppendChild(doc.CreateElement(name))
+        For Each value As String In values
+            Dim data As Object = Registry.GetValue(key, value, Nothing)
+            If data IsNot Nothing Then node.SetAttribute(value, data.ToString)
+        Next
+        Return node
+    End Function
+
+    ''' <summary>Copies a collection's "list 0", "list 1", ... up to "null" into listN attributes.</summary>
+    Private Sub themeList(ByVal node As Xml.XmlElement, ByVal key As String)
+        Dim x As Short = 0
+        Do Until "" & Registry.GetValue(key, "list " & x.ToString.Trim, "null") = "null"
+            node.SetAttribute("list" & x.ToString.Trim, Registry.GetValue(key, "list " & x.ToString.Trim, "null"))
+            x = x + 1
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Export currently applied settings: the settings now in force, in the settings.xml format
+    ''' that applaytheme reads, go to Form2 (mode 4), which packs them with their pictures and icons.
+    ''' </summary>
+    Private Sub StButton90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton90.Click
+        Dim key As String = "HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\"
+        Dim advanced As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"
+        Dim doc As New Xml.XmlDocument
+        Dim root As Xml.XmlElement = doc.AppendChild(doc.CreateElement("PcBoostTheme"))
+        root.SetAttribute("version", "1000")
+        root.SetAttribute("author", Environment.UserName)
+        themeList(themeElement(doc, "Wallpaper", key & "Wallpaper", "change", "report", "delay", "position"), key & "Wallpaper\Collection")
+        Dim node As Xml.XmlElement = themeElement(doc, "color", key & "color", "change", "stdcolor")
+        node.SetAttribute("areoenable", Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", 1))
+        Dim current As New DwmColorParams
+        DwmpGetColorizationParameters(current)
+        node.SetAttribute("ColorizationColor", current.ColorizationColor)
+        node.SetAttribute("ColorizationColorBalance", current.ColorizationColorBalance)
+        node.SetAttribute("ColorizationGlassReflectionIntensity", current.ColorizationGlassReflectionIntensity)
+        node = themeElement(doc, "login", key & "logon", "change", "report", "delay", "style")
+        node.SetAttribute("DisableStartupSound", Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\BootAnimation", "DisableStartupSound", 0))
+        themeList(node, key & "logon\Collection")
+        themeElement(doc, "advanced", advanced, "TaskbarAnimations", "TaskbarSizeMove", "TaskbarSmallIcons", "TaskbarGlomLevel", "Start_ShowMyComputer", "Start_ShowMyGames", "Start_ShowMyDocs", "Start_ShowControlPanel", "Start_ShowDownloads", "ThumbnailLivePreviewHoverTime")
+        node = themeElement(doc, "icons", advanced)
+        Dim clsid As String = "HKEY_CURRENT_USER\Software\Classes\CLSID\{"
+        Dim icons(,) As String = {{"Desktop", "59031a47-3f72-44a7-89c5-5595fe6b30ee"}, {"MyDocuments", "450D8FBA-AD25-11D0-98A8-0800361B1103"}, {"Computer", "20D04FE0-3AEA-1069-A2D8-08002B30309D"}, {"Network", "F02C1A0D-BE21-4350-88B0-7367FC96EF3C"}, {"Recylebinempty", "645FF040-5081-101B-9F08-00AA002F954E"}, {"Recylebinfull", "645FF040-5081-101B-9F08-00AA002F954E"}}
+        For i As Integer = 0 To 5
+            Dim data As Object = Registry.GetValue(clsid & icons(i, 1) & "}\DefaultIcon", "", Nothing)
+            If data IsNot Nothing Then node.SetAttribute(icons(i, 0), data)
+        Next
+        For Each drive As Object In DriveListBox5.Items
+            Dim data As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\DriveIcons\" & Strings.Left(drive.ToString, 1) & "\DefaultIcon", "", Nothing)
+            If data IsNot Nothing Then node.SetAttribute(Strings.Left(drive.ToString, 1), data)
+        Next
+        For i As Integer = 0 To 99
+            Dim data As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Icons", i.ToString, Nothing)
+            If data IsNot Nothing Then node.SetAttribute("ICON" & i, data)
+        Next
+        SaveFileDialog1.Filter = "Pc Boost Windows 7 Themes(*.theme7)|*.theme7"
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            Form2.xDoc = doc
+            ' Form2 takes the theme name after the last backslash of fname.
+            Form2.fname = SaveFileDialog1.FileName.Replace("/", "\")
+            Form2.mode = 4
+            Form2.Show()
+        End If
+    End Sub
+
+    ''' <summary>Import Themes: Form2 (mode 5) unpacks the theme into Themes\name and lists it.</summary>
+    Private Sub StButton91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton91.Click
+        OpenFileDialog1.Filter = "Pc Boost Windows 7 Themes(*.theme7)|*.theme7"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            Form2.fname = OpenFileDialog1.FileName.Replace("/", "\")
+            Form2.mode = 5
+            Form2.Show()
+        End If
     End Sub
 End Class
