@@ -2,7 +2,7 @@
 # Builds every part, then runs each test assembly with xunit's console runner under Mono and Xvfb.
 cd "$(dirname "$0")/.." || exit 1
 export MONO_IOMAP=all
-dotnet build PcBoost.sln -nologo -v q || exit 1
+dotnet build PcBoost.sln -nologo -v q -clp:ErrorsOnly || exit 1
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 rc=0; total=0; failed=0
 for t in tests/*/bin/Debug/net48/*.Tests.dll; do

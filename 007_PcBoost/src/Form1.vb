@@ -139,7 +139,7 @@ Partial Public Class Form1
     ''' Makes section n active, as activate6 does for section 6: the side buttons take its
     ''' captions, those it has no use for hide, and its first panel opens.
     ''' </summary>
-    Private Sub activate(ByVal n As Integer, ByVal ParamArray captions() As String)
+    Private Sub opensection(ByVal n As Integer, ByVal ParamArray captions() As String)
         active = n
         clearall()
         Dim buttons() As SemitransparentForm.StButton = {StButton1, StButton2, StButton3, StButton4, StButton5}
@@ -151,23 +151,23 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox18.Click, StButton108.Click
-        activate(1, "   Themes", "   Wallpaper", "   Aero colour", "   Logon screen", "   Taskbar and icons")
+        opensection(1, "   Themes", "   Wallpaper", "   Aero colour", "   Logon screen", "   Taskbar and icons")
     End Sub
 
     Private Sub PictureBox19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox19.Click, StButton109.Click
-        activate(2, "   CPU Status", "   Process List", "   Restrictions", "   Settings")
+        opensection(2, "   CPU Status", "   Process List", "   Restrictions", "   Settings")
     End Sub
 
     Private Sub PictureBox20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox20.Click, StButton110.Click
-        activate(3, "   RAM Status", "   Process List", "   Restrictions", "   RAM Boost")
+        opensection(3, "   RAM Status", "   Process List", "   Restrictions", "   RAM Boost")
     End Sub
 
     Private Sub PictureBox21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox21.Click
-        activate(4, "   Disk Status", "   File Search", "   Defragment", "   Disk Cleaner", "   Folder Arrange")
+        opensection(4, "   Disk Status", "   File Search", "   Defragment", "   Disk Cleaner", "   Folder Arrange")
     End Sub
 
     Private Sub PictureBox22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox22.Click, tbutton4.Click
-        activate(5, "   Updates", "   Feedback")
+        opensection(5, "   Updates", "   Feedback")
     End Sub
 
     ''' <summary>Marks side button n as the chosen one.</summary>

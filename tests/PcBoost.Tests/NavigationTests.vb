@@ -1,0 +1,113 @@
+Imports Microsoft.Win32
+Imports Microsoft.WindowsAPICodePack.Taskbar
+Imports Pc_Boost
+
+Public Class NavigationTests
+    <Fact>
+    Sub StartUpReadsWhatTheSetupWrote()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Assert.Equal("SOFTWARE\RalviVex Softwares\", f.regDir)
+                 Assert.Equal(Folder, f.installDirectory)
+                 Assert.NotNull(f.img(23))
+                 Assert.Equal(2, f.active)
+                 Assert.InRange(f.Left, 0, Screen.PrimaryScreen.WorkingArea.Width)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub EachSectionIconOpensItsFirstPanel()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Dim sections = {(f.PictureBox18, f.GroupBox60, True), (f.PictureBox19, f.GroupBox10, False), (f.PictureBox20, f.GroupBox21, False), (f.PictureBox21, f.GroupBox27, True), (f.PictureBox22, f.GroupBox42, False)}
+                 For n = 1 To 5
+                     Fire(sections(n - 1).Item1)
+                     Assert.Equal(n, f.active)
+                     Assert.True(sections(n - 1).Item2.Visible)
+                     Assert.Equal(sections(n - 1).Item3, f.StButton5.Visible)
+                     Assert.Equal(Color.Gold, f.StButton1.BaseColor)
+                 Next
+                 Fire(f.StButton2)
+                 Assert.True(f.GroupBox47.Visible)
+                 Assert.False(f.GroupBox42.Visible)
+                 Assert.Equal(Color.Gold, f.StButton2.BaseColor)
+                 Assert.Equal(Color.Transparent, f.StButton1.BaseColor)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub ProcessorStatusShowsTheStoredProcessorAndStopsElsewhere()
+        OnUi(Sub()
+                 Registry.SetValue(Root & "\Settings\Processor", "Name", "Test Processor 9000")
+                 Dim f As Form1 = MainWindow()
+                 Assert.Contains("Test Processor 9000", f.Label14.Text)
+                 Assert.True(f.Timer2.Enabled)
+                 Fire(f.PictureBox20)
+                 Fire(f.Timer2, "OnTick")
+                 Assert.False(f.Timer2.Enabled)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub ToolbarOpensAboutAndTheDashboardWhichBringsTheWindowBack()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Fire(f.StButton112)
+                 Assert.Single(Application.OpenForms.OfType(Of FormAbout))
+                 Fire(f.StButton118)
+                 Dim dashboard As Form6 = Application.OpenForms.OfType(Of Form6).Single()
+                 Assert.Equal(10000, f.Left)
+                 Fire(dashboard.StButton118)
+                 Assert.Equal(dashboard.Left, f.Left)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub ThumbnailButtonsReachTheirSections()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 WaitFor(Function()
+                             Try
+                                 TaskbarManager.Instance.ThumbnailToolBars.ClickButton(f.Handle, 1)
+                                 Return True
+                             Catch ex As KeyNotFoundException
+                                 Return False
+                             End Try
+                         End Function)
+                 Assert.Equal(6, f.active)
+                 Assert.True(f.GroupBox64.Visible)
+                 TaskbarManager.Instance.ThumbnailToolBars.ClickButton(f.Handle, 3)
+                 Assert.Equal(5, f.active)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub DisplayOpensTheDefragmentPanelForForm6()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 f.display(1)
+                 Assert.Equal(4, f.active)
+                 Assert.True(f.GroupBox35.Visible)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub RuleListIsSavedAndReadBack()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Fire(f.PictureBox19)
+                 Fire(f.StButton3)
+                 Fire(f.StButton10)
+                 Dim editor As Form5 = Application.OpenForms.OfType(Of Form5).Single()
+                 editor.ListView1.Items.Clear()
+                 editor.lvProcesses.Items(0).Selected = True
+                 Fire(editor.lvProcesses, "OnDoubleClick")
+                 Dim path As String = editor.ListView1.Items(0).SubItems(1).Text
+                 Fire(editor.StButton3)
+                 editor.Close()
+                 Fire(f.StButton10)
+                 editor = Application.OpenForms.OfType(Of Form5).Single()
+                 Assert.Equal(path, editor.ListView1.Items.Cast(Of ListViewItem).Single().SubItems(1).Text)
+             End Sub)
+    End Sub
+End Class
