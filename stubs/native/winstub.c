@@ -5,14 +5,17 @@
  *  - shell32: SHEmptyRecycleBin, which succeeds (there is no recycle bin here);
  *  - user32: SendMessage for the SysAnimate32 animation control (ACM_OPEN, ACM_PLAY, ACM_STOP,
  *    ACM_ISPLAYING), which keeps per window whether a clip is open and playing.
- * Loaded with LD_PRELOAD it also lets native code (libgdiplus behind Image.FromFile) open the
- * Windows-style paths with backslashes that MONO_IOMAP=all serves to managed code.
+ * Loaded with LD_PRELOAD it also lets native code (libgdiplus behind Image.FromFile) and Mono's
+ * Directory.CreateDirectory and directory listings use the Windows-style paths with backslashes that MONO_IOMAP=all serves
+ * to the rest of the managed code.
  */
 #define _GNU_SOURCE
+#include <dirent.h>
 #include <dlfcn.h>
 #include <stdint.h>
 #include <stdio.h>
 #include <string.h>
+#include <sys/stat.h>
 
 typedef struct { uint32_t v[7]; } DwmColorParams;
 static DwmColorParams colorization = { { 0x6B74B8FC, 0x6B74B8FC, 8, 43, 49, 50, 0 } };
@@ -79,20 +82,49 @@ intptr_t SendMessage(intptr_t hwnd, int msg, intptr_t wparam, intptr_t lparam)
     return 0;
 }
 
-/* fopen with backslashes turned into slashes. */
+/* A path with its backslashes turned into slashes, in buf when it has any. */
+static const char *unix_path(const char *path, char *buf, size_t size)
+{
+    char *p;
+    if (!path || !strchr(path, '\\') || strlen(path) >= size) return path;
+    strcpy(buf, path);
+    for (p = buf; *p; p++) if (*p == '\\') *p = '/';
+    return buf;
+}
+
 static FILE *open_path(const char *path, const char *mode)
 {
     static FILE *(*real)(const char *, const char *);
     char buf[4096];
     if (!real) real = (FILE *(*)(const char *, const char *))dlsym(RTLD_NEXT, "fopen");
-    if (path && strchr(path, '\\') && strlen(path) < sizeof buf) {
-        char *p;
-        strcpy(buf, path);
-        for (p = buf; *p; p++) if (*p == '\\') *p = '/';
-        path = buf;
-    }
-    return real(path, mode);
+    return real(unix_path(path, buf, sizeof buf), mode);
 }
 
 FILE *fopen(const char *path, const char *mode) { return open_path(path, mode); }
 FILE *fopen64(const char *path, const char *mode) { return open_path(path, mode); }
+
+/* Mono's Directory.CreateDirectory, Directory.Exists and directory listings pass backslash paths on
+ * as they are. */
+int stat(const char *path, struct stat *st)
+{
+    static int (*real)(const char *, struct stat *);
+    char buf[4096];
+    if (!real) real = (int (*)(const char *, struct stat *))dlsym(RTLD_NEXT, "stat");
+    return real(unix_path(path, buf, sizeof buf), st);
+}
+
+DIR *opendir(const char *path)
+{
+    static DIR *(*real)(const char *);
+    char buf[4096];
+    if (!real) real = (DIR *(*)(const char *))dlsym(RTLD_NEXT, "opendir");
+    return real(unix_path(path, buf, sizeof buf));
+}
+
+int mkdir(const char *path, mode_t mode)
+{
+    static int (*real)(const char *, mode_t);
+    char buf[4096];
+    if (!real) real = (int (*)(const char *, mode_t))dlsym(RTLD_NEXT, "mkdir");
+    return real(unix_path(path, buf, sizeof buf), mode);
+}

@@ -3,7 +3,7 @@ Imports Microsoft.Win32
 ''' <summary>What the setup leaves behind: Location names the folder where PcBoost and its data lie.</summary>
 Module Install
     Public Const Root As String = "HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost"
-    Public ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
+    Public ReadOnly Folder As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../007_PcBoost/src/bin/Debug/net48/"))
 
     Sub Setup()
         Using f As New WindowsApplication1.Form1()

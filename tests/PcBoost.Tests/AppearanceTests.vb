@@ -1,0 +1,144 @@
+Imports System.IO
+Imports System.IO.Compression
+Imports Microsoft.Win32
+Imports Pc_Boost
+
+Public Class AppearanceTests
+    Const Themes As String = Root & "\Settings\Apperance\theme"
+
+    Private Function AppearanceSection() As Form1
+        Dim f As Form1 = MainWindow()
+        Fire(f.PictureBox18)
+        Return f
+    End Function
+
+    <Fact>
+    Sub ThemeListAndPreview()
+        OnUi(Sub()
+                 Dim f As Form1 = AppearanceSection()
+                 Assert.Empty(f.ComboBox12.Items)
+                 Assert.True(f.Panel13.Visible)
+                 Registry.SetValue(Themes, "list0", "Default")
+                 Registry.SetValue(Themes, "list1", "null")
+                 Fire(f.StButton1)
+                 Assert.Equal("Default", f.ComboBox12.SelectedItem)
+                 Assert.False(f.Panel13.Visible)
+                 Assert.Equal("Author  : PC Boost", f.Label109.Text)
+                 Assert.Equal(160, f.PictureBox78.Image.Width)
+                 Assert.Same(f.img(24), f.PictureBox77.Image)
+                 Assert.NotNull(f.PictureBox81.Image)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub ApplyingDefaultWritesItsWallpapersAndColour()
+        OnUi(Sub()
+                 Dim f As Form1 = AppearanceSection()
+                 Fire(f.StButton95)
+                 Assert.Equal(Folder & "Themes\Default\Wallpaper.jpg", Registry.GetValue(Root & "\Settings\Apperance\Wallpaper\Collection", "list 0", Nothing))
+                 Assert.Equal("null", Registry.GetValue(Root & "\Settings\Apperance\Wallpaper\Collection", "list 1", Nothing))
+                 Assert.Equal("1", Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", Nothing))
+                 Dim colour As New Form1.DwmColorParams
+                 Form1.DwmpGetColorizationParameters(colour)
+                 Assert.Equal(1802811644UI, colour.ColorizationColor)
+                 Assert.Equal(50UI, colour.ColorizationGlassReflectionIntensity)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub ExportThenImportRoundTripsTheTheme()
+        Dim work As String = Path.Combine(Path.GetTempPath(), "pcboost-theme")
+        If Directory.Exists(work) Then Directory.Delete(work, True)
+        ' Export stages the theme in c:\temp, which a Windows machine has.
+        Directory.CreateDirectory(work & "/c:/temp")
+        Directory.SetCurrentDirectory(work)
+        If Directory.Exists(Folder & "Themes/Roundtrip") Then Directory.Delete(Folder & "Themes/Roundtrip", True)
+        OnUi(Sub()
+                 Dim f As Form1 = AppearanceSection()
+                 Fire(f.StButton95)
+                 AnswerNextDialog(work & "/Roundtrip.theme7")
+                 Fire(f.StButton90)
+                 WaitFor(Function() Not Application.OpenForms.OfType(Of Form2).Any())
+                 Using zip As ZipArchive = ZipFile.OpenRead(work & "/Roundtrip.theme7")
+                     Assert.NotNull(zip.GetEntry("Roundtrip/Settings.xml"))
+                     Assert.NotNull(zip.GetEntry("Roundtrip/Wall_0_Wallpaper.jpg"))
+                     Assert.NotNull(zip.GetEntry("Roundtrip/desktop.ico"))
+                 End Using
+                 Registry.SetValue(Themes, "list0", "null")
+                 AnswerNextDialog(work & "/Roundtrip.theme7")
+                 Fire(f.StButton91)
+                 WaitFor(Function() Not Application.OpenForms.OfType(Of Form2).Any())
+                 Assert.Equal("Roundtrip", f.ComboBox12.SelectedItem)
+                 Dim doc As New Xml.XmlDocument
+                 doc.Load(Folder & "Themes/Roundtrip/Settings.xml")
+                 Assert.Equal("Wall_0_Wallpaper.jpg", doc.SelectSingleNode("//Wallpaper/@list0").Value)
+                 Assert.Equal("desktop.ico,0", doc.SelectSingleNode("//icons/@Desktop").Value)
+                 Assert.Equal("1802811644", doc.SelectSingleNode("//color/@ColorizationColor").Value)
+                 Assert.True(File.Exists(Folder & "Themes/Roundtrip/Wall_0_Wallpaper.jpg"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub ColourPresetReachesTheCompositorAndIsSaved()
+        OnUi(Sub()
+                 Dim f As Form1 = AppearanceSection()
+                 Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", 0)
+                 Fire(f.StButton3)
+                 Assert.False(f.GroupBox53.Visible)
+                 Assert.True(f.GroupBox60.Visible)
+                 Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", 1)
+                 Fire(f.StButton3)
+                 Assert.True(f.GroupBox53.Visible)
+                 Fire(f.StButton68)
+                 Dim colour As New Form1.DwmColorParams
+                 Form1.DwmpGetColorizationParameters(colour)
+                 Assert.Equal(2818590381UI, colour.ColorizationColor)
+                 Fire(f.StButton85)
+                 Assert.Equal("2818590381", Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "ColorizationColor", Nothing).ToString)
+                 Assert.Equal("2", Registry.GetValue(Root & "\Settings\Apperance\color", "stdcolor", Nothing).ToString)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub WallpaperLogonAndTaskbarSettingsAreReadBackAsSaved()
+        OnUi(Sub()
+                 Dim f As Form1 = AppearanceSection()
+                 Fire(f.StButton2)
+                 f.RadioButton22.Checked = True
+                 f.ComboBox7.SelectedIndex = 5
+                 f.ComboBox8.SelectedIndex = 3
+                 f.CheckBox74.Checked = False
+                 Fire(f.StButton62)
+                 Fire(f.StButton1)
+                 Fire(f.StButton2)
+                 Assert.True(f.RadioButton22.Checked)
+                 Assert.Equal(5, f.ComboBox7.SelectedIndex)
+                 Assert.Equal(3, f.ComboBox8.SelectedIndex)
+                 Assert.False(f.CheckBox74.Checked)
+
+                 Fire(f.StButton4)
+                 f.RadioButton26.Checked = True
+                 f.CheckBox83.Checked = True
+                 f.ComboBox10.SelectedIndex = 6
+                 f.ComboBox9.SelectedIndex = 2
+                 Fire(f.StButton65)
+                 Fire(f.StButton1)
+                 Fire(f.StButton4)
+                 Assert.True(f.RadioButton26.Checked)
+                 Assert.True(f.CheckBox83.Checked)
+                 Assert.Equal(6, f.ComboBox10.SelectedIndex)
+                 Assert.Equal(2, f.ComboBox9.SelectedIndex)
+
+                 Fire(f.StButton5)
+                 f.CheckBox86.Checked = True
+                 f.CheckBox85.Checked = False
+                 f.NumericUpDown18.Value = 300
+                 Fire(f.StButton86)
+                 Fire(f.StButton1)
+                 Fire(f.StButton5)
+                 Assert.True(f.CheckBox86.Checked)
+                 Assert.False(f.CheckBox85.Checked)
+                 Assert.Equal(300D, f.NumericUpDown18.Value)
+             End Sub)
+    End Sub
+End Class
