@@ -21,6 +21,9 @@ Namespace System.ServiceProcess
             New ServiceController("UxSms", "Desktop Window Manager Session Manager"),
             New ServiceController("Themes", "Themes"),
             New ServiceController("Spooler", "Print Spooler"),
+            New ServiceController("Dnscache", "DNS Client"),
+            New ServiceController("LanmanWorkstation", "Workstation"),
+            New ServiceController("WPCSvc", "Parental Controls"),
             New ServiceController("WSearch", "Windows Search"),
             New ServiceController("wuauserv", "Windows Update"),
             New ServiceController("Fax", "Fax", ServiceControllerStatus.Stopped)}

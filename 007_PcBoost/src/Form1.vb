@@ -405,4 +405,133 @@ Partial Public Class Form1
             Form2.Show()
         End If
     End Sub
+
+#Region "One Click Optimization"
+    ''' <summary>
+    ''' Runs the optimization once StButton99 has collected the choices: onstatus 1 waits for them,
+    ''' 2 applies the service and startup choices (BackgroundWorker5), 3 cleans the temporary
+    ''' folders (OneClickCleaner), 4 cleans the registry (Form2 mode 8), 5 is done.
+    ''' </summary>
+    Private Sub TimerOneClick_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerOneClick.Tick
+        If onstatus = 1 And Label124.Visible Then
+            ' Unchecked services, with the services behind the four questions, and unchecked startup entries.
+            Dim stops As New List(Of String)
+            Dim asked() As String = {"Dnscache", "LanmanWorkstation", "Spooler", "WPCSvc"}
+            For i As Integer = 0 To CheckedListBox3.Items.Count - 1
+                If Not CheckedListBox3.GetItemChecked(i) Then stops.Add(If(i < 4, asked(i), CheckedListBox3.Items(i).ToString.Replace("Service name :", "")))
+            Next
+            Dim removes As New List(Of String)
+            For i As Integer = 0 To CheckedListBox1.Items.Count - 1
+                If Not CheckedListBox1.GetItemChecked(i) Then removes.Add(Split(CheckedListBox1.Items(i).ToString, " " & vbTab)(0))
+            Next
+            onstatus = 2
+            Label120.Text = "Optimizing system services and startup programs"
+            BackgroundWorker5.RunWorkerAsync(New String() {String.Join(vbTab, stops), String.Join(vbTab, removes)})
+        ElseIf onstatus = 2 And Not BackgroundWorker5.IsBusy Then
+            onstatus = 3
+            Label120.Text = "Cleaning temporary files"
+            OneClickCleaner.RunWorkerAsync()
+        ElseIf onstatus = 3 And Not OneClickCleaner.IsBusy Then
+            onstatus = 4
+            setper3(75)
+            Label120.Text = "Cleaning registry"
+            Form2.mode = 8
+            Form2.Show()
+        ElseIf onstatus = 4 And Not Form2.Visible Then
+            onstatus = 5
+            setper3(100)
+            Label120.Text = "One Click Optimization completed"
+            TimerOneClick.Enabled = False
+            Timer12.Enabled = False
+            Label122.Text = "One Click Optimization completed."
+            StButton99.ButtonText = "Finish"
+            StButton99.Visible = True
+        End If
+    End Sub
+
+    ''' <summary>Shows the time since the optimization started.</summary>
+    Private Sub Timer12_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer12.Tick
+        Label123.Text = FormatTimeSpan(Now.TimeOfDay - time1)
+    End Sub
+
+    ''' <summary>Skip this task: the run goes on with the next task without waiting for this one.</summary>
+    Private Sub StButton102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton102.Click, StButton101.Click
+        If onstatus = 2 Then
+            onstatus = 3
+            Label120.Text = "Cleaning temporary files"
+            OneClickCleaner.RunWorkerAsync()
+        ElseIf onstatus = 3 Then
+            OneClickCleaner.CancelAsync()
+            onstatus = 4
+            Label120.Text = "Cleaning registry"
+            Form2.mode = 8
+            Form2.Show()
+        ElseIf onstatus = 4 Then
+            Form2.Close()
+        End If
+    End Sub
+
+    ''' <summary>Stops the services named in the first argument and removes the startup entries named in the second.</summary>
+    Private Sub BackgroundWorker5_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker5.DoWork
+        BackgroundWorker5.WorkerReportsProgress = True
+        Dim stops() As String = Split(e.Argument(0), vbTab)
+        For Each objService As System.ServiceProcess.ServiceController In System.ServiceProcess.ServiceController.GetServices
+            If Array.IndexOf(stops, objService.ServiceName) >= 0 Or Array.IndexOf(stops, objService.DisplayName) >= 0 Then
+                Try
+                    objService.Stop()
+                Catch ex As Exception
+                End Try
+            End If
+        Next
+        BackgroundWorker5.ReportProgress(25)
+        Using run As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+            For Each keyName As String In Split(e.Argument(1), vbTab)
+                If keyName <> "" Then run.DeleteValue(keyName, False)
+            Next
+        End Using
+        BackgroundWorker5.ReportProgress(50)
+    End Sub
+
+    Private Sub BackgroundWorker5_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker5.ProgressChanged
+        setper3(e.ProgressPercentage)
+        TaskbarManager.Instance.SetProgressValue(e.ProgressPercentage, 100, Me.Handle)
+    End Sub
+
+    ''' <summary>Empties the temporary folders of the disk cleaner's list, as BackgroundWorker1 does.</summary>
+    Private Sub OneClickCleaner_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles OneClickCleaner.DoWork
+        OneClickCleaner.WorkerReportsProgress = True
+        OneClickCleaner.WorkerSupportsCancellation = True
+        Dim maxcount As Short = Val(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Disk\clener\list", "count", 0))
+        For i As Short = 0 To maxcount - 1
+            If OneClickCleaner.CancellationPending Then Exit For
+            deldir(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Disk\clener\list", "item " & i.ToString.Trim, ":\temp"))
+            OneClickCleaner.ReportProgress(50 + 25 * (i + 1) / maxcount)
+        Next
+    End Sub
+
+    Private Sub OneClickCleaner_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles OneClickCleaner.ProgressChanged
+        setper3(e.ProgressPercentage)
+        TaskbarManager.Instance.SetProgressValue(e.ProgressPercentage, 100, Me.Handle)
+    End Sub
+#End Region
+
+    Private Sub StButton111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton111.Click
+        pcur = "gamemode"
+        Form5.Show()
+    End Sub
+
+    Private Sub StButton115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton115.Click
+        Form2.mode = 6
+        Form2.Show()
+    End Sub
+
+    Private Sub StButton116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton116.Click
+        Form2.mode = 8
+        Form2.Show()
+    End Sub
+
+    Private Sub StButton117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton117.Click
+        Form2.mode = 7
+        Form2.Show()
+    End Sub
 End Class

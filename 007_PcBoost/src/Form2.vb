@@ -429,7 +429,7 @@ outside:
 Jump:
         For Each oService As ServiceController In ServiceController.GetServices()
 
-            If oService.DisplayName = "UxSms" Then
+            If oService.ServiceName = "UxSms" Then
 
                 Try
                     oService.Stop()
@@ -483,15 +483,15 @@ Jump:
     End Sub
 
     Private Sub BackgroundWorker7_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker7.DoWork
-        ' Each pass sets both flags to True and starts both cleaners again; the loop ends only
-        ' when both values read back as "False".
-        Do
+        ' Both flags are set to True and both cleaners started once; the loop ends only when both
+        ' values read back as "False".
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Oneclick", "Reg1", "True")
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Oneclick", "Reg2", "True")
 
 
             System.Diagnostics.Process.Start(installDirectory & "\Components\Reg1.exe")
             System.Diagnostics.Process.Start(installDirectory & "\Components\Reg2.exe")
+        Do
         Loop Until Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Oneclick", "Reg1", "False") = "False" And Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Oneclick", "Reg2", "True") = "False"
         
 
