@@ -148,7 +148,7 @@ Partial Public Class Form1
             Else
                 extention = extention + letter
             End If
-            If letter = "\" Then
+            If letter = "\" Or letter = Path.DirectorySeparatorChar Then
                 drivefolders = filename
                 filename = ""
             Else

@@ -237,7 +237,7 @@ Partial Public Class Form1
 
                                 If (Not (RadioButton13.Checked)) Or (tstr = "jpg" Or tstr = "png" Or tstr = "bmp" Or tstr = "psd" Or tstr = "gif" Or tstr = "tif") Then
 
-                                    If (Not (RadioButton13.Checked)) Or (tstr = "exe") Then
+                                    If (Not (RadioButton12.Checked)) Or (tstr = "exe") Then
                                         Dim sizka As Long
                                         ' The size is stored in KB, rounded. For example, 1536
                                         ' bytes gives 2.
@@ -396,7 +396,7 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Disk\defrag", "exedrive", driveL)
             Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Disk\defrag", "exestatus", 1)
             Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Disk\defrag", "exeper", 0)
-            Process.Start(installDirectory & "components\DefragAll.exe")
+            Process.Start(installDirectory & "Components\DefragAll.exe")
             t10 = 0
             Timer10.Enabled = True
         Else

@@ -307,7 +307,7 @@ Partial Public Class Form1
                     ' Puts every file straight into the base folder.
                     .fullname = basedir
                 End If
-                .fullname = Replace(.fullname, "<folder name>", "[" + getfiledetail(.fullname, 1) + "]")
+                .name = Replace(.name, "<folder name>", "[" + getfiledetail(.fullname, 1) + "]")
                 newFileSystem(d1) = fin
                 d1 = d1 + 1
                 ' Maps this pass onto 50 to 60 percent; with 200 files, the 100th file gives 55.

@@ -534,4 +534,50 @@ Partial Public Class Form1
         Form2.mode = 7
         Form2.Show()
     End Sub
+
+#Region "Disk"
+    ''' <summary>Delete: takes the selected folder off the search list.</summary>
+    Private Sub StButton38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton38.Click
+        If ListView4.SelectedIndices.Count > 0 Then
+            ListView4.Items.Remove(ListView4.Items(ListView4.SelectedIndices(0)))
+        End If
+    End Sub
+
+    ''' <summary>Select Folder: the folder the wizard arranges.</summary>
+    Private Sub StButton42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton42.Click
+        FolderBrowserDialog1.SelectedPath = TextBox9.Text
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then TextBox9.Text = FolderBrowserDialog1.SelectedPath
+    End Sub
+
+    ''' <summary>Puts the token of a ticked name part into the new-name pattern, and takes it out when unticked.</summary>
+    Private Sub CheckBox101_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox101.CheckedChanged, CheckBox104.CheckedChanged, CheckBox105.CheckedChanged, CheckBox106.CheckedChanged, CheckBox107.CheckedChanged
+        Dim token As String = New Dictionary(Of Object, String) From {{CheckBox101, "<old file name>"}, {CheckBox104, "<folder name>"}, {CheckBox105, "<modification date>"}, {CheckBox106, "<file number>"}, {CheckBox107, "<file size>"}}(sender)
+        If sender.Checked Then
+            If Not TextBox10.Text.Contains(token) Then TextBox10.Text = (TextBox10.Text & " " & token).Trim
+        Else
+            TextBox10.Text = TextBox10.Text.Replace(token, "").Replace("  ", " ").Trim
+        End If
+    End Sub
+
+    ''' <summary>Next: folder options (Panel3), file options (Panel4), then the arrangement (Panel12); Finish starts again.</summary>
+    Private Sub StButton43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton43.Click
+        If StButton43.ButtonText = "Finish" Then
+            Panel12.Visible = False
+            StButton44.Visible = False
+            StButton45.Visible = False
+            StButton43.ButtonText = "Next > >"
+        ElseIf Panel3.Visible Then
+            Panel3.Visible = False
+            Panel4.Visible = True
+        ElseIf Panel4.Visible Then
+            Panel4.Visible = False
+            Panel12.Visible = True
+            StButton43.Enabled = False
+            cSelectedIndex = ComboBox1.SelectedIndex
+            BackgroundArrange.RunWorkerAsync()
+        Else
+            Panel3.Visible = True
+        End If
+    End Sub
+#End Region
 End Class
