@@ -2,7 +2,13 @@
 # Builds every part, then runs each test assembly with xunit's console runner under Mono and Xvfb.
 cd "$(dirname "$0")/.." || exit 1
 export MONO_IOMAP=all
+# Mono's WebBrowser takes the engine stand-in (stubs/WebBrowserEngine).
+export MONO_BROWSER_ENGINE=webkit
 dotnet build PcBoost.sln -nologo -v q -clp:ErrorsOnly || exit 1
+# The update host stand-in, reached as the HTTP proxy.
+python3 stubs/updateserver/server.py 8765 & server=$!
+trap 'kill $server' EXIT
+export http_proxy=http://127.0.0.1:8765
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 rc=0; total=0; failed=0
 for t in tests/*/bin/Debug/net48/*.Tests.dll; do

@@ -124,7 +124,13 @@ DIR *opendir(const char *path)
 int mkdir(const char *path, mode_t mode)
 {
     static int (*real)(const char *, mode_t);
-    char buf[4096];
+    char buf[4096], *p;
+    const char *target;
     if (!real) real = (int (*)(const char *, mode_t))dlsym(RTLD_NEXT, "mkdir");
-    return real(unix_path(path, buf, sizeof buf), mode);
+    target = unix_path(path, buf, sizeof buf);
+    /* Mono creates the missing parents only of paths it splits, those with slashes. */
+    if (target == buf)
+        for (p = buf + 1; *p; p++)
+            if (*p == '/') { *p = 0; real(buf, mode); *p = '/'; }
+    return real(target, mode);
 }
