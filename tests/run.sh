@@ -5,6 +5,8 @@ export MONO_IOMAP=all
 # Mono's WebBrowser takes the engine stand-in (stubs/WebBrowserEngine).
 export MONO_BROWSER_ENGINE=webkit
 dotnet build PcBoost.sln -nologo -v q -clp:ErrorsOnly || exit 1
+# The background monitor stand-in measures this machine once, as PC Boost expects to find it.
+mono stubs/Monitor/bin/Debug/net48/Monitor.exe || exit 1
 # The update host stand-in, reached as the HTTP proxy.
 python3 stubs/updateserver/server.py 8765 & server=$!
 trap 'kill $server' EXIT
