@@ -9,7 +9,7 @@ dotnet build PcBoost.sln -nologo -v q -clp:ErrorsOnly || exit 1
 mono stubs/Monitor/bin/Debug/net48/Monitor.exe || exit 1
 # The update host stand-in, reached as the HTTP proxy.
 python3 stubs/updateserver/server.py 8765 & server=$!
-trap 'kill $server' EXIT
+trap 'kill $server 2>/dev/null' EXIT
 export http_proxy=http://127.0.0.1:8765
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 rc=0; total=0; failed=0
