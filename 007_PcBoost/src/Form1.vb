@@ -427,18 +427,23 @@ Partial Public Class Form1
             onstatus = 2
             Label120.Text = "Optimizing system services and startup programs"
             BackgroundWorker5.RunWorkerAsync(New String() {String.Join(vbTab, stops), String.Join(vbTab, removes)})
-        ElseIf onstatus = 2 And Not BackgroundWorker5.IsBusy Then
-            onstatus = 3
+        ElseIf (onstatus = 2 And Not BackgroundWorker5.IsBusy) Or (onstatus = 3 And Not OneClickCleaner.IsBusy) Or (onstatus = 4 And Not Form2.Visible) Then
+            nexttask()
+        End If
+    End Sub
+
+    ''' <summary>Starts the task after the current one: temporary files, registry, then the end of the run.</summary>
+    Private Sub nexttask()
+        onstatus = onstatus + 1
+        If onstatus = 3 Then
             Label120.Text = "Cleaning temporary files"
             OneClickCleaner.RunWorkerAsync()
-        ElseIf onstatus = 3 And Not OneClickCleaner.IsBusy Then
-            onstatus = 4
+        ElseIf onstatus = 4 Then
             setper3(75)
             Label120.Text = "Cleaning registry"
             Form2.mode = 8
             Form2.Show()
-        ElseIf onstatus = 4 And Not Form2.Visible Then
-            onstatus = 5
+        Else
             setper3(100)
             Label120.Text = "One Click Optimization completed"
             TimerOneClick.Enabled = False
@@ -457,15 +462,10 @@ Partial Public Class Form1
     ''' <summary>Skip this task: the run goes on with the next task without waiting for this one.</summary>
     Private Sub StButton102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton102.Click, StButton101.Click
         If onstatus = 2 Then
-            onstatus = 3
-            Label120.Text = "Cleaning temporary files"
-            OneClickCleaner.RunWorkerAsync()
+            nexttask()
         ElseIf onstatus = 3 Then
             OneClickCleaner.CancelAsync()
-            onstatus = 4
-            Label120.Text = "Cleaning registry"
-            Form2.mode = 8
-            Form2.Show()
+            nexttask()
         ElseIf onstatus = 4 Then
             Form2.Close()
         End If
