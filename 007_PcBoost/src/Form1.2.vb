@@ -379,6 +379,9 @@ Partial Public Class Form1
         Value = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\Kill", "Notify", "True")
         CheckBox49.Checked = Value
 
+        ' The list is filled anew on each opening; Mono keeps the old index through Clear.
+        DomainUpDown1.SelectedIndex = -1
+        DomainUpDown1.Items.Clear()
         DomainUpDown1.Items.Add("All CPU")
         ' Index 0 is "All CPU" and index j is "CPU j", with the space coming from Str. With
         ' noprocessors 4, the stored Affinity value may be 0 to 4, and a SelectedIndex outside the

@@ -511,7 +511,7 @@ L0:
             GroupBox38.Visible = True
             ' The schedule values default to off, with a delay of 0.
             CheckBox65.Checked = CBool(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Disk\clener\shedule", "enable", "False"))
-            CheckBox65.Checked = CBool(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Disk\clener\shedule", "inform", "True"))
+            CheckBox66.Checked = CBool(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Disk\clener\shedule", "inform", "True"))
             ' The maximum is raised before the value is assigned, because a NumericUpDown throws
             ' when Value lies above Maximum. A stored delay above 1000 still throws.
             NumericUpDown16.Maximum = 1000

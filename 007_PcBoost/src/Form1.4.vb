@@ -225,9 +225,9 @@ Partial Public Class Form1
                 If (Not (CheckBox69.Checked)) Or ((nfi.LastWriteTime >= DateTimePicker1.Value) And (nfi.LastWriteTime <= DateTimePicker2.Value)) Then
 
                     Dim tstr As String 'check the file type
-                    ' The type is taken from the last three characters of the path and compared
-                    ' exactly, so letter case matters.
-                    tstr = Microsoft.VisualBasic.Right(DIRL, 3)
+                    ' The type is taken from the last three characters of the path, in lower
+                    ' case, as Windows names ignore letter case.
+                    tstr = LCase(Microsoft.VisualBasic.Right(DIRL, 3))
 
                     If (Not (RadioButton16.Checked)) Or (tstr = "doc" Or tstr = "pts" Or tstr = "txt" Or tstr = "pdf" Or tstr = "psd" Or tstr = "dat") Then
 
@@ -514,6 +514,7 @@ Partial Public Class Form1
                 dir_current = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Disk\clener\list", "item " & i.ToString.Trim, ":\temp")
                 direct = My.Computer.FileSystem.GetDirectoryInfo(dir_current)
                 frsize = GetDirectorySize(direct)
+                tsize = tsize + frsize
                 temp = Str(frsize / (1024 * 1024))
                 bw.Items.Add("DELETING TEMPORORY FOLDER [" & temp.ToString & "]")
                 deldir(dir_current)
@@ -523,9 +524,6 @@ Partial Public Class Form1
                 End If
             Next
         End If
-        ' frsize still holds the last measured size, so tsize grows by it whether or not the
-        ' section above ran.
-        tsize = tsize + frsize
 
         BackgroundWorker1.ReportProgress(40)
 
@@ -537,12 +535,11 @@ Partial Public Class Form1
             dir_current = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\Microsoft\Windows\Temporary Internet Files"
             direct = My.Computer.FileSystem.GetDirectoryInfo(dir_current)
             frsize = GetDirectorySize(direct)
+            tsize = tsize + frsize
             temp = Str(frsize / (1024 * 1024))
             bw.Items.Add("DELETING TEMPORORY INTERNET FILES [" & temp.ToString & "]")
             deldir(dir_current)
         End If
-
-        tsize = tsize + frsize
 
         BackgroundWorker1.ReportProgress(50)
         If (CheckBox78.Checked = True) Then
@@ -553,12 +550,11 @@ Partial Public Class Form1
             dir_current = systemDrive & "Windows\Offline Web Pages"
             direct = My.Computer.FileSystem.GetDirectoryInfo(dir_current)
             frsize = GetDirectorySize(direct)
+            tsize = tsize + frsize
             temp = Str(frsize / (1024 * 1024))
             bw.Items.Add("DELETING OFFLINE WEBPAGES [" & temp.ToString & "]")
             deldir(dir_current)
         End If
-
-        tsize = tsize + frsize
 
         BackgroundWorker1.ReportProgress(60)
 
@@ -569,13 +565,12 @@ Partial Public Class Form1
             dir_current = systemDrive & "Windows\Downloaded Program Files"
             direct = My.Computer.FileSystem.GetDirectoryInfo(dir_current)
             frsize = GetDirectorySize(direct)
+            tsize = tsize + frsize
             temp = Str(frsize / (1024 * 1024))
             bw.Items.Add("DELETING DOWNLODED PROGRAM FILES [" & temp.ToString & "]")
             deldir(dir_current)
 
         End If
-
-        tsize = tsize + frsize
 
         BackgroundWorker1.ReportProgress(80)
 

@@ -123,10 +123,10 @@ Partial Public Class Form1
         For Each fin In oldFileSystem
             ReDim Preserve newFileSystem(d1)
             newFileSystem(d1) = fin
-            ' Cut fullname down to the containing folder by removing "\name.ext". For C:\a\b.txt,
-            ' with name "b" and extention "txt", this gives C:\a. The extension is kept apart and
-            ' joined again at the move.
-            newFileSystem(d1).fullname = Replace(fin.fullname, "\" + fin.name + "." + fin.extention, "")
+            ' Cut fullname down to the containing folder by removing the separator and "name.ext".
+            ' For C:\a\b.txt, with name "b" and extention "txt", this gives C:\a. The extension is
+            ' kept apart and joined again at the move.
+            newFileSystem(d1).fullname = Replace(fin.fullname, Path.DirectorySeparatorChar + fin.name + "." + fin.extention, "")
             d1 = d1 + 1
         Next
         d1 = 0
@@ -307,7 +307,7 @@ Partial Public Class Form1
                     ' Puts every file straight into the base folder.
                     .fullname = basedir
                 End If
-                .name = Replace(.name, "<folder name>", "[" + getfiledetail(.fullname, 1) + "]")
+                .name = Replace(.name, "<folder name>", "[" + getfiledetail(.fullname, 1) + "]", , , CompareMethod.Text)
                 newFileSystem(d1) = fin
                 d1 = d1 + 1
                 ' Maps this pass onto 50 to 60 percent; with 200 files, the 100th file gives 55.

@@ -21,7 +21,7 @@ Public Class DiskTests
 
     <Fact>
     Sub SearchFindsByKindAndDeleteTakesAFolderOffTheList()
-        Dim dir As String = MadeFolder("pcboost-search", "report.jpg", "report.txt", "report.exe")
+        Dim dir As String = MadeFolder("pcboost-search", "report.jpg", "report2.JPG", "report.txt", "report.exe")
         OnUi(Sub()
                  Dim f As Form1 = DiskSection()
                  Fire(f.StButton2)
@@ -34,7 +34,7 @@ Public Class DiskTests
                  f.RadioButton13.Checked = True
                  Fire(f.StButton36)
                  WaitFor(Function() Not f.BackgroundWorker2.IsBusy AndAlso f.ListView3.Items.Count > 0)
-                 Assert.Equal({Path.Combine(dir, "report.jpg")}, f.ListView3.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
+                 Assert.Equal({Path.Combine(dir, "report.jpg"), Path.Combine(dir, "report2.JPG")}, f.ListView3.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).OrderBy(Function(n) n))
              End Sub)
     End Sub
 
@@ -58,16 +58,38 @@ Public Class DiskTests
                  Assert.True(f.Panel4.Visible)
                  f.CheckBox103.Checked = True
                  f.ComboBox1.SelectedIndex = 1
+                 f.CheckBox104.Checked = True
                  Fire(f.StButton43)
                  WaitFor(Function() f.StButton43.ButtonText = "Finish")
-                 Assert.Matches("^HOLIDAY PHOTO \[[0-2]\]\.jpg$", Path.GetFileName(Directory.GetFiles(Path.Combine(dir, "Pictures")).Single()))
-                 Assert.Matches("^MY NOTES \[[0-2]\]\.txt$", Path.GetFileName(Directory.GetFiles(Path.Combine(dir, "Documents")).Single()))
-                 Assert.Matches("^SONG \[[0-2]\]\.mp3$", Path.GetFileName(Directory.GetFiles(Path.Combine(dir, "Audio")).Single()))
+                 Assert.Matches("^HOLIDAY PHOTO \[[0-2]\] \[Pictures\]\.jpg$", Path.GetFileName(Directory.GetFiles(Path.Combine(dir, "Pictures")).Single()))
+                 Assert.Matches("^MY NOTES \[[0-2]\] \[Documents\]\.txt$", Path.GetFileName(Directory.GetFiles(Path.Combine(dir, "Documents")).Single()))
+                 Assert.Matches("^SONG \[[0-2]\] \[Audio\]\.mp3$", Path.GetFileName(Directory.GetFiles(Path.Combine(dir, "Audio")).Single()))
                  Assert.False(File.Exists(Path.Combine(dir, "song.mp3")))
                  Fire(f.StButton44)
                  WaitFor(Function() Not f.StButton44.Visible)
                  Assert.Equal({"Holiday photo.jpg", "my notes.txt", "song.mp3"}, Directory.GetFiles(dir).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
                  Assert.Empty(Directory.GetDirectories(dir))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub ArrangeInPlaceRenamesEachFileInItsOwnFolder()
+        Dim dir As String = MadeFolder("pcboost-inplace")
+        File.WriteAllBytes(Path.Combine(dir, "beach.png"), New Byte(2047) {})
+        OnUi(Sub()
+                 Dim f As Form1 = DiskSection()
+                 Fire(f.StButton5)
+                 f.TextBox9.Text = dir
+                 f.CheckBox107.Checked = True
+                 Fire(f.StButton43)
+                 f.RadioButton1.Checked = True
+                 Fire(f.StButton43)
+                 Fire(f.StButton43)
+                 WaitFor(Function() f.StButton43.ButtonText = "Finish")
+                 Assert.Equal({"beach [2KB].png"}, Directory.GetFiles(dir).Select(Function(p) Path.GetFileName(p)))
+                 Fire(f.StButton44)
+                 WaitFor(Function() Not f.StButton44.Visible)
+                 Assert.Equal({"beach.png"}, Directory.GetFiles(dir).Select(Function(p) Path.GetFileName(p)))
              End Sub)
     End Sub
 
@@ -90,19 +112,37 @@ Public Class DiskTests
     End Sub
 
     <Fact>
-    Sub CleanerEmptiesTheListedTemporaryFolders()
-        Dim dir As String = MadeFolder("pcboost-clean", "junk1.tmp", "junk2.tmp")
+    Sub CleanerEmptiesTheListedTemporaryFoldersAndAddsUpWhatItFreed()
+        Dim dirs() As String = {MadeFolder("pcboost-clean1"), MadeFolder("pcboost-clean2"), "/nowhere"}
+        File.WriteAllBytes(Path.Combine(dirs(0), "junk1.tmp"), New Byte(3 * 1024 * 1024 - 1) {})
+        File.WriteAllBytes(Path.Combine(dirs(1), "junk2.tmp"), New Byte(1024 * 1024 - 1) {})
         OnUi(Sub()
                  Dim f As Form1 = DiskSection()
-                 Registry.SetValue(Root & "\Settings\Disk\clener\list", "item 0", dir)
-                 Registry.SetValue(Root & "\Settings\Disk\clener\list", "count", "1")
+                 For i = 0 To 2
+                     Registry.SetValue(Root & "\Settings\Disk\clener\list", "item " & i, dirs(i))
+                 Next
+                 Registry.SetValue(Root & "\Settings\Disk\clener\list", "count", "3")
                  Fire(f.StButton4)
                  Fire(f.StButton46)
                  Fire(f.StButton47)
                  WaitFor(Function() f.StButton51.Enabled AndAlso Not f.BackgroundWorker1.IsBusy)
-                 Assert.False(File.Exists(Path.Combine(dir, "junk1.tmp")))
-                 Assert.Contains("DELETING TEMPORORY FOLDER [0]", f.ListBox3.Items.Cast(Of String))
-                 Assert.StartsWith("CLENING COMPLETED", f.ListBox3.Items.Cast(Of String).Last())
+                 Assert.False(File.Exists(Path.Combine(dirs(0), "junk1.tmp")))
+                 Assert.Contains("DELETING TEMPORORY FOLDER [3]", f.ListBox3.Items.Cast(Of String))
+                 Assert.Equal("CLENING COMPLETED  4 MB FREE SPACE OBTAINED", f.ListBox3.Items.Cast(Of String).Last())
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub CleanerScheduleReadsBackAsSaved()
+        OnUi(Sub()
+                 Dim f As Form1 = DiskSection()
+                 Fire(f.StButton4)
+                 f.CheckBox65.Checked = True
+                 f.CheckBox66.Checked = False
+                 Fire(f.StButton41)
+                 Fire(f.StButton4)
+                 Assert.True(f.CheckBox65.Checked)
+                 Assert.False(f.CheckBox66.Checked)
              End Sub)
     End Sub
 End Class

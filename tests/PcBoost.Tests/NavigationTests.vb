@@ -49,6 +49,21 @@ Public Class NavigationTests
     End Sub
 
     <Fact>
+    Sub RestrictionsListEachProcessorOnceAndReadTheSavedAffinityBack()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Registry.SetValue(Root & "\Settings\Processor", "noprocessors", "2")
+                 Fire(f.StButton3)
+                 Fire(f.StButton3)
+                 Assert.Equal({"All CPU", "CPU 1", "CPU 2"}, f.DomainUpDown1.Items.Cast(Of String))
+                 f.DomainUpDown1.SelectedIndex = 1
+                 Fire(f.StButton8)
+                 Fire(f.StButton3)
+                 Assert.Equal("CPU 1", f.DomainUpDown1.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
     Sub ToolbarOpensAboutAndTheDashboardWhichBringsTheWindowBack()
         OnUi(Sub()
                  Dim f As Form1 = MainWindow()
