@@ -146,9 +146,8 @@ L0:
         ElseIf type = 2 Then
             RadioButton28.Checked = True
             RadioButton28_CheckedChanged(notusedb, e)
-            ' Preset numbers map to buttons in this fixed order. From 9 upward the button numbers
-            ' do not ascend (9 is StButton81, 16 is StButton75). Any number outside 1 to 16
-            ' applies no preset.
+            ' Preset numbers map to the buttons that store them (9 is StButton75, 16 is
+            ' StButton82). Any number outside 1 to 16 applies no preset.
             If set1 = 1 Then
                 StButton67_Click(notusedb, e)
             ElseIf set1 = 2 Then
@@ -166,21 +165,21 @@ L0:
             ElseIf set1 = 8 Then
                 StButton74_Click(notusedb, e)
             ElseIf set1 = 9 Then
-                StButton81_Click(notusedb, e)
+                StButton75_Click(notusedb, e)
             ElseIf set1 = 10 Then
-                StButton80_Click(notusedb, e)
+                StButton76_Click(notusedb, e)
             ElseIf set1 = 11 Then
-                StButton79_Click(notusedb, e)
+                StButton77_Click(notusedb, e)
             ElseIf set1 = 12 Then
                 StButton78_Click(notusedb, e)
             ElseIf set1 = 13 Then
-                StButton77_Click(notusedb, e)
+                StButton79_Click(notusedb, e)
             ElseIf set1 = 14 Then
-                StButton76_Click(notusedb, e)
+                StButton80_Click(notusedb, e)
             ElseIf set1 = 15 Then
-                StButton82_Click(notusedb, e)
+                StButton81_Click(notusedb, e)
             ElseIf set1 = 16 Then
-                StButton75_Click(notusedb, e)
+                StButton82_Click(notusedb, e)
             End If
         ElseIf type = 3 Then
             RadioButton29.Checked = True

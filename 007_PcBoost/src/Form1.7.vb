@@ -133,7 +133,7 @@ Partial Public Class Form1
         ' receives its path.
         Registry.LocalMachine.CreateSubKey(_dir)
         Dim SS As String = installDirectory + "Components\Icon change.exe"
-        Process.Start(SS, pointername & " HKEY_LOCAL_MACHINE\" & _dir)
+        Process.Start(SS, pointername & " ""HKEY_LOCAL_MACHINE\" & _dir & """")
     End Sub
 
     Private Sub StButton86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton86.Click
@@ -248,7 +248,7 @@ Partial Public Class Form1
 
             Dim SS As String = installDirectory + "Components\Icon change.exe"
 
-            Process.Start(SS, pointername & " HKEY_CURRENT_USER\" & _dir)
+            Process.Start(SS, pointername & " ""HKEY_CURRENT_USER\" & _dir & """")
             Exit Sub
         End If
         Dim _dir2 As String = ""
@@ -306,9 +306,9 @@ Partial Public Class Form1
             Registry.LocalMachine.CreateSubKey(_dir)
             Dim SS As String = installDirectory + "Components\Icon change.exe"
 
-            ' The helper receives the space-free item name, the full key path, and the Shell Icons
-            ' value name, separated by spaces.
-            Process.Start(SS, pointername & " HKEY_LOCAL_MACHINE\" & _dir & " " & _dir2)
+            ' The helper receives the space-free item name, the full key path in quotes, and the
+            ' Shell Icons value name, separated by spaces.
+            Process.Start(SS, pointername & " ""HKEY_LOCAL_MACHINE\" & _dir & """ " & _dir2)
             Exit Sub
         End If
     End Sub

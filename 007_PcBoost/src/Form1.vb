@@ -267,7 +267,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Opens, for Form6, the panel of tool n: 1 defragment, 2 registry cleanup, 3 control panel
-    ''' (taskbar, start menu and icons), 4 switch theme (to themenames), 7 update.
+    ''' (taskbar, start menu and icons), 4 switch theme (applies themenames), 7 update.
     ''' </summary>
     Public Sub display(ByVal n As Integer)
         Select Case n
@@ -282,6 +282,7 @@ Partial Public Class Form1
             Case 4
                 PictureBox18_Click(Me, EventArgs.Empty)
                 ComboBox12.SelectedItem = themenames
+                applaytheme(themenames)
             Case 7
                 PictureBox22_Click(Me, EventArgs.Empty)
         End Select

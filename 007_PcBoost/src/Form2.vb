@@ -173,7 +173,7 @@ L0:
             filepath = xRoot.GetAttribute("list" & c.ToString.Trim)
             theme = ""
             For Each a In filepath
-                If a = "\" Then
+                If a = "\" Or a = "/" Then
                     theme = ""
                 Else
                     theme = theme & a
@@ -192,7 +192,7 @@ L0:
             theme = ""
 
             For Each a In filepath
-                If a = "\" Then
+                If a = "\" Or a = "/" Then
                     theme = ""
                 Else
                     theme = theme & a
@@ -235,7 +235,7 @@ L0:
 
                 filepath = ""
                 For Each a In theme
-                    If (a <> "\") Then
+                    If (a <> "\" And a <> "/") Then
                         filepath = filepath & a
                     Else
                         filepath = ""
@@ -266,7 +266,7 @@ L0:
 
                 filepath = ""
                 For Each a In theme
-                    If (a <> "\") Then
+                    If (a <> "\" And a <> "/") Then
                         filepath = filepath & a
                     Else
                         filepath = ""
@@ -299,7 +299,7 @@ L0:
 
                 filepath = ""
                 For Each a In theme
-                    If (a <> "\") Then
+                    If (a <> "\" And a <> "/") Then
                         filepath = filepath & a
                     Else
                         filepath = ""
@@ -313,7 +313,7 @@ L0:
         BackgroundWorker2.ReportProgress(85)
         ' xDoc itself has been rewritten to package-relative names, so the caller's document no
         ' longer holds the original paths.
-        xDoc.Save(tempDirectory & "\Settings.xml")
+        xDoc.Save(tempDirectory & "\settings.xml")
 
         BackgroundWorker2.ReportProgress(90)
         Using oZipper As New CompressedFolder(fname)

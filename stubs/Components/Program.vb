@@ -30,15 +30,9 @@ Module Program
             Case "Reg1", "Reg2"
                 Registry.SetValue(Settings & "Oneclick", name, "False")
             Case "Icon change"
-                ' The Shell Icons key has a space in its name, so it may come in several arguments.
-                Dim valueName As String = ""
-                Dim keyParts As Integer = args.Length - 1
-                If args.Length > 2 Then
-                    valueName = args(args.Length - 1)
-                    keyParts -= 1
-                End If
-                Dim icon As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "Themes", "Default", "desktop.ico"))
-                Registry.SetValue(String.Join(" ", args, 1, keyParts), valueName, icon & ", 0")
+                ' The key comes in quotes, as one argument; a Shell Icons value name may follow.
+                Dim icon As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Environment.GetCommandLineArgs()(0)), "..", "Themes", "Default", "desktop.ico"))
+                Registry.SetValue(args(1), If(args.Length > 2, args(2), ""), icon & ", 0")
         End Select
         Return 0
     End Function

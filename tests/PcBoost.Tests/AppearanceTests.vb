@@ -5,6 +5,7 @@ Imports Pc_Boost
 
 Public Class AppearanceTests
     Const Themes As String = Root & "\Settings\Apperance\theme"
+    Const DesktopIcon As String = "HKEY_CURRENT_USER\Software\Classes\CLSID\{59031a47-3f72-44a7-89c5-5595fe6b30ee}\DefaultIcon"
 
     Private Function AppearanceSection() As Form1
         Dim f As Form1 = MainWindow()
@@ -53,33 +54,42 @@ Public Class AppearanceTests
         Directory.CreateDirectory(work & "/c:/temp")
         Directory.SetCurrentDirectory(work)
         If Directory.Exists(Folder & "Themes/Roundtrip") Then Directory.Delete(Folder & "Themes/Roundtrip", True)
+        ' Pictures and an icon of the user's own, chosen in the file dialogs.
+        File.Copy(Folder & "Themes/Default/Wallpaper.jpg", work & "/birch.jpg")
+        File.Copy(Folder & "Themes/Default/Logon.jpg", work & "/dawn.jpg")
+        File.Copy(Folder & "Themes/Default/desktop.ico", work & "/mine.ico")
         OnUi(Sub()
                  Dim f As Form1 = AppearanceSection()
                  Fire(f.StButton95)
+                 Registry.SetValue(Root & "\Settings\Apperance\Wallpaper\Collection", "list 1", work & "/birch.jpg")
+                 Registry.SetValue(Root & "\Settings\Apperance\Wallpaper\Collection", "list 2", "null")
+                 Registry.SetValue(Root & "\Settings\Apperance\logon\Collection", "list 0", work & "/dawn.jpg")
+                 Registry.SetValue(DesktopIcon, "", work & "/mine.ico,0")
                  AnswerNextDialog(work & "/Roundtrip.theme7")
                  Fire(f.StButton90)
                  WaitFor(Function() Not Application.OpenForms.OfType(Of Form2).Any())
                  Using zip As ZipArchive = ZipFile.OpenRead(work & "/Roundtrip.theme7")
-                     Assert.NotNull(zip.GetEntry("Roundtrip/Settings.xml"))
-                     Assert.NotNull(zip.GetEntry("Roundtrip/Wall_0_Wallpaper.jpg"))
-                     Assert.NotNull(zip.GetEntry("Roundtrip/desktop.ico"))
+                     For Each entry In {"settings.xml", "Wall_0_Wallpaper.jpg", "Wall_1_birch.jpg", "Login_0_dawn.jpg", "mine.ico"}
+                         Assert.NotNull(zip.GetEntry("Roundtrip/" & entry))
+                     Next
                  End Using
                  Registry.SetValue(Themes, "list0", "null")
                  AnswerNextDialog(work & "/Roundtrip.theme7")
                  Fire(f.StButton91)
                  WaitFor(Function() Not Application.OpenForms.OfType(Of Form2).Any())
                  Assert.Equal("Roundtrip", f.ComboBox12.SelectedItem)
+                 Assert.Equal("Date     : " & Today.ToShortDateString, f.Label110.Text)
                  Dim doc As New Xml.XmlDocument
-                 doc.Load(Folder & "Themes/Roundtrip/Settings.xml")
-                 Assert.Equal("Wall_0_Wallpaper.jpg", doc.SelectSingleNode("//Wallpaper/@list0").Value)
-                 Assert.Equal("desktop.ico,0", doc.SelectSingleNode("//icons/@Desktop").Value)
+                 doc.Load(Folder & "Themes/Roundtrip/settings.xml")
+                 Assert.Equal("Wall_1_birch.jpg", doc.SelectSingleNode("//Wallpaper/@list1").Value)
+                 Assert.Equal("mine.ico,0", doc.SelectSingleNode("//icons/@Desktop").Value)
                  Assert.Equal("1802811644", doc.SelectSingleNode("//color/@ColorizationColor").Value)
-                 Assert.True(File.Exists(Folder & "Themes/Roundtrip/Wall_0_Wallpaper.jpg"))
+                 Assert.True(File.Exists(Folder & "Themes/Roundtrip/Login_0_dawn.jpg"))
              End Sub)
     End Sub
 
     <Fact>
-    Sub ColourPresetReachesTheCompositorAndIsSaved()
+    Sub ColourPresetReachesTheCompositorIsSavedAndReopensMarked()
         OnUi(Sub()
                  Dim f As Form1 = AppearanceSection()
                  Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", 0)
@@ -89,14 +99,55 @@ Public Class AppearanceTests
                  Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", 1)
                  Fire(f.StButton3)
                  Assert.True(f.GroupBox53.Visible)
-                 Fire(f.StButton68)
+                 f.RadioButton28.Checked = True
+                 Fire(f.StButton75)
                  Dim colour As New Form1.DwmColorParams
                  Form1.DwmpGetColorizationParameters(colour)
-                 Assert.Equal(2818590381UI, colour.ColorizationColor)
+                 Assert.Equal(1425865980UI, colour.ColorizationColor)
                  Fire(f.StButton85)
-                 Assert.Equal("2818590381", Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "ColorizationColor", Nothing).ToString)
-                 Assert.Equal("2", Registry.GetValue(Root & "\Settings\Apperance\color", "stdcolor", Nothing).ToString)
+                 Assert.Equal("1425865980", Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "ColorizationColor", Nothing).ToString)
+                 Assert.Equal("9", Registry.GetValue(Root & "\Settings\Apperance\color", "stdcolor", Nothing).ToString)
+                 Fire(f.StButton3)
+                 Assert.Equal(Color.Red, f.StButton75.BaseColor)
+                 Form1.DwmpGetColorizationParameters(colour)
+                 Assert.Equal(1425865980UI, colour.ColorizationColor)
              End Sub)
+    End Sub
+
+    ''' <summary>Runs a statement in another process, which sees what the helper programs wrote.</summary>
+    Private Shared Function Outside(statement As String) As String
+        Dim shell As Process = Process.Start(New ProcessStartInfo("csharp", "-e '" & statement & "'") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim answer As String = shell.StandardOutput.ReadToEnd().Trim()
+        shell.WaitForExit()
+        Return answer
+    End Function
+
+    <Fact>
+    Sub ChangeIconHasTheHelperWriteItsIconUnderTheKey()
+        ' Both values start as "old" on disk, where other processes read them.
+        Dim keys() As RegistryKey = {Registry.CurrentUser.CreateSubKey(DesktopIcon.Substring(18)), Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Icons")}
+        Dim names() As String = {"", "8"}
+        For i = 0 To 1
+            keys(i).SetValue(names(i), "old")
+            keys(i).Flush()
+        Next
+        OnUi(Sub()
+                 Dim f As Form1 = AppearanceSection()
+                 Fire(f.StButton5)
+                 For Each item In {"Desktop", "Hard disk"}
+                     f.ComboBox11.SelectedItem = item
+                     Fire(f.StButton88)
+                 Next
+             End Sub)
+        Dim icon As String = Path.GetFullPath(Folder & "Themes/Default/desktop.ico") & ", 0"
+        For i = 0 To 1
+            Dim read As String = "print(Microsoft.Win32.Registry.GetValue(@""" & keys(i).Name & """, """ & names(i) & """, """"));"
+            For attempt = 1 To 60
+                If Outside(read) = icon Then Exit For
+                Threading.Thread.Sleep(500)
+            Next
+            Assert.Equal(icon, Outside(read))
+        Next
     End Sub
 
     <Fact>

@@ -22,4 +22,30 @@ Public Class DashboardTests
                  Assert.Equal(2, Registry.GetValue(Root & "\Settings\Memory\RAMBoost", "Level", Nothing))
              End Sub)
     End Sub
+
+    <Fact>
+    Sub SwitchThemeAppliesTheChosenThemeAndStaysOnTheDashboard()
+        Dim theme As String = Folder & "Themes/Dash"
+        If IO.Directory.Exists(theme) Then IO.Directory.Delete(theme, True)
+        IO.Directory.CreateDirectory(theme)
+        For Each file In IO.Directory.GetFiles(Folder & "Themes/Default")
+            IO.File.Copy(file, theme & "/" & IO.Path.GetFileName(file))
+        Next
+        IO.File.WriteAllText(theme & "/settings.xml", IO.File.ReadAllText(theme & "/settings.xml").Replace("1802811644", "1425865980"))
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Registry.SetValue(Root & "\Settings\Apperance\theme", "list0", "Dash")
+                 Registry.SetValue(Root & "\Settings\Apperance\theme", "list1", "null")
+                 Fire(f.StButton118)
+                 Dim d As Form6 = Application.OpenForms.OfType(Of Form6).Single()
+                 Fire(d.StButton11)
+                 Assert.Equal(Folder & "Themes\Dash\Wallpaper.jpg", Registry.GetValue(Root & "\Settings\Apperance\Wallpaper\Collection", "list 0", Nothing))
+                 Assert.Equal(Folder & "Themes\Dash\Logon.jpg", Registry.GetValue(Root & "\Settings\Apperance\logon\Collection", "list 0", Nothing))
+                 Dim colour As New Form6.DwmColorParams
+                 Form6.DwmpGetColorizationParameters(colour)
+                 Assert.Equal(1425865980UI, colour.ColorizationColor)
+                 Assert.True(d.Visible)
+                 Assert.Equal(10000, f.Left)
+             End Sub)
+    End Sub
 End Class
