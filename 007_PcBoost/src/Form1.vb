@@ -461,7 +461,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>Skip this task: the run goes on with the next task without waiting for this one.</summary>
-    Private Sub StButton102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton102.Click, StButton101.Click
+    Private Sub StButton102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton102.Click
         If onstatus = 2 Then
             nexttask()
         ElseIf onstatus = 3 Then
@@ -470,6 +470,14 @@ Partial Public Class Form1
         ElseIf onstatus = 4 Then
             Form2.Close()
         End If
+    End Sub
+
+    ''' <summary>Stop: the run ends where it is, as after its last task; no later task starts.</summary>
+    Private Sub StButton101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton101.Click
+        If onstatus = 3 Then OneClickCleaner.CancelAsync()
+        If onstatus = 4 Then Form2.Close()
+        onstatus = 4
+        nexttask()
     End Sub
 
     ''' <summary>Stops the services named in the first argument and removes the startup entries named in the second.</summary>

@@ -459,15 +459,15 @@ Partial Public Class Form6
         Next
     End Sub
     ''' <summary>
-    ''' Searches depth-first, subfolders before this folder's files. Folders that cannot be listed
-    ''' are passed over silently. A failed GetDirectories still lets the files of that folder be
-    ''' tried.
+    ''' Searches depth-first, subfolders before this folder's files. Folders that cannot be listed,
+    ''' and linked folders, are passed over silently. A failed GetDirectories still lets the files of
+    ''' that folder be tried.
     ''' </summary>
     Private Sub listfiles(dirs As String)
         Try
             For Each foundDirectory As String _
              In My.Computer.FileSystem.GetDirectories(dirs, Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly)
-                listfiles(foundDirectory)
+                If (File.GetAttributes(foundDirectory) And FileAttributes.ReparsePoint) = 0 Then listfiles(foundDirectory)
             Next
         Catch ex As Exception
 

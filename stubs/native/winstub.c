@@ -4,7 +4,8 @@
  *  - dwmapi: the desktop compositor's colorization parameters (ordinals 127 and 131), kept as set;
  *  - shell32: SHEmptyRecycleBin, which succeeds (there is no recycle bin here);
  *  - user32: SendMessage for the SysAnimate32 animation control (ACM_OPEN, ACM_PLAY, ACM_STOP,
- *    ACM_ISPLAYING), which keeps per window whether a clip is open and playing.
+ *    ACM_ISPLAYING), which keeps per window whether a clip is open and playing, and tells the
+ *    parent window when a clip starts or stops (WM_COMMAND with ACN_START or ACN_STOP).
  * Loaded with LD_PRELOAD it also lets native code (libgdiplus behind Image.FromFile) and Mono's
  * Directory.CreateDirectory and directory listings use the Windows-style paths with backslashes that MONO_IOMAP=all serves
  * to the rest of the managed code.
@@ -58,6 +59,42 @@ static int clip(intptr_t hwnd)
 
 static FILE *open_path(const char *path, const char *mode);
 
+#define WM_COMMAND 0x0111
+#define ACN_START 1
+#define ACN_STOP 2
+
+/* Posts WM_COMMAND, with the notification code in the high word of wParam, to the parent of hwnd.
+ * The windows are Mono's WinForms windows, reached through its XplatUI class with the embedding
+ * API that the mono executable exports. */
+static void notify(intptr_t hwnd, int32_t code)
+{
+    static void *get_parent, *post_message;
+    static void *(*invoke)(void *, void *, void **, void **);
+    static void *(*unbox)(void *);
+    uint8_t with_owner = 0;
+    int32_t msg = WM_COMMAND;
+    intptr_t parent, wparam = (intptr_t)code << 16;
+    void *args[4] = { &hwnd, &with_owner };
+    if (!post_message) {
+        void *(*image_loaded)(const char *) = (void *(*)(const char *))dlsym(RTLD_DEFAULT, "mono_image_loaded");
+        void *(*class_from_name)(void *, const char *, const char *) = (void *(*)(void *, const char *, const char *))dlsym(RTLD_DEFAULT, "mono_class_from_name");
+        void *(*method)(void *, const char *, int) = (void *(*)(void *, const char *, int))dlsym(RTLD_DEFAULT, "mono_class_get_method_from_name");
+        void *image = image_loaded ? image_loaded("System.Windows.Forms") : NULL;
+        void *xplatui = image ? class_from_name(image, "System.Windows.Forms", "XplatUI") : NULL;
+        if (!xplatui) return;
+        invoke = (void *(*)(void *, void *, void **, void **))dlsym(RTLD_DEFAULT, "mono_runtime_invoke");
+        unbox = (void *(*)(void *))dlsym(RTLD_DEFAULT, "mono_object_unbox");
+        get_parent = method(xplatui, "GetParent", 2);
+        post_message = method(xplatui, "PostMessage", 4);
+    }
+    parent = *(intptr_t *)unbox(invoke(get_parent, NULL, args, NULL));
+    args[0] = &parent;
+    args[1] = &msg;
+    args[2] = &wparam;
+    args[3] = &hwnd;
+    invoke(post_message, NULL, args, NULL);
+}
+
 intptr_t SendMessage(intptr_t hwnd, int msg, intptr_t wparam, intptr_t lparam)
 {
     int c = clip(hwnd);
@@ -71,8 +108,10 @@ intptr_t SendMessage(intptr_t hwnd, int msg, intptr_t wparam, intptr_t lparam)
         return clips[c].open;
     case ACM_PLAY:
         clips[c].playing = clips[c].open;
+        if (clips[c].playing) notify(hwnd, ACN_START);
         return clips[c].playing;
     case ACM_STOP:
+        if (clips[c].playing) notify(hwnd, ACN_STOP);
         clips[c].playing = 0;
         return 1;
     case ACM_ISPLAYING:

@@ -6,6 +6,9 @@ Public Class BackgroundTests
         Using f As New Form2()
             f.Show()
             Assert.True(f.TopMost)
+            ' The pie is cut out of the background picture, which must not take the transparent colour.
+            Assert.Equal(New Size(90, 90), f.BackgroundImage.Size)
+            Assert.NotEqual(Color.DarkOrange.ToArgb(), CType(f.BackgroundImage, Bitmap).GetPixel(45, 45).ToArgb())
             For status As Short = 0 To 3
                 f.status = status
                 For i = 1 To 91

@@ -24,6 +24,23 @@ Public Class DashboardTests
     End Sub
 
     <Fact>
+    Sub SearchFindsAFileInAFolderUnderTheDrive()
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "pcboost-dashboard")
+        IO.Directory.CreateDirectory(dir)
+        IO.File.WriteAllText(dir & "/pcboostneedle.txt", "")
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Fire(f.StButton118)
+                 Dim d As Form6 = Application.OpenForms.OfType(Of Form6).Single()
+                 d.TextBox1.Text = "pcboostneedle"
+                 Fire(d.StButton18)
+                 WaitFor(Function() Not d.BackgroundWorker1.IsBusy, 600)
+                 Fire(d.Timer9, "OnTick")
+                 Assert.Contains(dir & "/pcboostneedle.txt", d.ListView3.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
+             End Sub)
+    End Sub
+
+    <Fact>
     Sub SwitchThemeAppliesTheChosenThemeAndStaysOnTheDashboard()
         Dim theme As String = Folder & "Themes/Dash"
         If IO.Directory.Exists(theme) Then IO.Directory.Delete(theme, True)

@@ -46,6 +46,28 @@ Public Class OptimizationTests
     End Sub
 
     <Fact>
+    Sub OneClickStopEndsTheRunWhereItIs()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Fire(f.StButton105)
+                 Fire(f.StButton104)
+                 Fire(f.StButton99)
+                 Fire(f.StButton99)
+                 Fire(f.TimerOneClick, "OnTick")
+                 Assert.Equal(2, f.onstatus)
+                 Fire(f.StButton101)
+                 Assert.False(f.TimerOneClick.Enabled)
+                 Assert.False(f.Timer12.Enabled)
+                 Assert.Equal("Finish", f.StButton99.ButtonText)
+                 WaitFor(Function() Not f.BackgroundWorker5.IsBusy)
+                 Threading.Thread.Sleep(500)
+                 Application.DoEvents()
+                 Assert.False(f.OneClickCleaner.IsBusy)
+                 Assert.Empty(Application.OpenForms.OfType(Of Form2))
+             End Sub)
+    End Sub
+
+    <Fact>
     Sub GamesListOpensTheGameModeRuleList()
         OnUi(Sub()
                  Dim f As Form1 = MainWindow()

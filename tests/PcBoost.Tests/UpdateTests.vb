@@ -53,16 +53,24 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Sub AnimationOpensAndPlaysItsClipAndStopEndsIt()
+    Sub AnimationOpensPlaysAndStopsItsClipAndTellsWhen()
         OnUi(Sub()
                  Dim clip As New AnimationControl.AnimationControl()
+                 Dim started, stopped As Integer
+                 AddHandler clip.OnAVIStarted, Sub() started += 1
+                 AddHandler clip.OnAVIStopped, Sub() stopped += 1
                  clip.FileName = Folder & "Golden\Video1.avi"
                  Assert.True(Playing(clip))
+                 WaitFor(Function() started = 1)
                  clip.Stop()
                  Assert.False(Playing(clip))
+                 WaitFor(Function() stopped = 1)
                  clip.FileName = Folder & "Golden\Missing.avi"
                  clip.Play()
+                 clip.Stop()
                  Assert.False(Playing(clip))
+                 Application.DoEvents()
+                 Assert.Equal((1, 1), (started, stopped))
              End Sub)
     End Sub
 
