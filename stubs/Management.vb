@@ -1,6 +1,7 @@
 ' Stand-in for WMI (System.Management), a Windows service that is not here (and whose searcher Mono
 ' does not implement). It answers Win32_Processor from the processors the kernel reports in
-' /proc/cpuinfo, one object per physical processor; other classes are not served.
+' /proc/cpuinfo (CPUID fields on x86, the main ID register's fields on Arm), one object per physical
+' processor; other classes are not served. What the machine does not report stays empty or 0.
 Imports System.Collections.ObjectModel
 Imports System.IO
 
@@ -30,7 +31,8 @@ Namespace System.Management
         End Function
 
         Private Shared Function Processor(ByVal info As Dictionary(Of String, String), ByVal deviceId As String) As ManagementObject
-            Dim family As Integer = Val(Find(info, "cpu family"))
+            Dim x86 As Boolean = info.ContainsKey("cpu family")
+            Dim family As Integer = Val(Find(info, If(x86, "cpu family", "CPU architecture")))
             Dim model As Integer = Val(Find(info, "model"))
             Dim stepping As Integer = Val(Find(info, "stepping"))
             ' The CPUID signature: stepping, model and family with their extended parts.
@@ -38,15 +40,41 @@ Namespace System.Management
             Dim p As New ManagementObject()
             p.properties("Availability") = CUShort(3)
             p.properties("CpuStatus") = CUShort(1)
-            p.properties("Caption") = Find(info, "vendor_id").Replace("GenuineIntel", "Intel64").Replace("AuthenticAMD", "AMD64") & " Family " & family & " Model " & model & " Stepping " & stepping
-            p.properties("CurrentClockSpeed") = CUInt(Math.Round(Val(Find(info, "cpu MHz"))))
+            If x86 Then
+                p.properties("Caption") = Find(info, "vendor_id").Replace("GenuineIntel", "Intel64").Replace("AuthenticAMD", "AMD64") & " Family " & family & " Model " & model & " Stepping " & stepping
+                p.properties("ProcessorId") = signature.ToString("X16")
+            Else
+                p.properties("Caption") = "ARMv" & family & " Family " & family & " Model " & Find(info, "CPU part") & " Revision " & Val(Find(info, "CPU revision"))
+                p.properties("ProcessorId") = SysValue("regs/identification/midr_el1").Replace("0x", "").ToUpperInvariant()
+            End If
+            ' The kernel's current clock where it gives one (x86), else the highest clock cpufreq knows.
+            Dim mhz As Double = Val(Find(info, "cpu MHz"))
+            If mhz = 0 Then mhz = Val(SysValue("cpufreq/cpuinfo_max_freq")) / 1000
+            p.properties("CurrentClockSpeed") = CUInt(Math.Round(mhz))
             p.properties("DeviceID") = deviceId
             p.properties("Level") = CUShort(family)
-            p.properties("Name") = Find(info, "model name")
-            p.properties("ProcessorId") = signature.ToString("X16")
+            p.properties("Name") = If(info.ContainsKey("model name"), info("model name"), ModelName())
             p.properties("ProcessorType") = CUShort(3)
             p.properties("SystemName") = Environment.MachineName
             Return p
+        End Function
+
+        ''' <summary>A value of the first processor under /sys/devices/system/cpu/cpu0, "" where the kernel has none.</summary>
+        Private Shared Function SysValue(ByVal name As String) As String
+            Dim path As String = "/sys/devices/system/cpu/cpu0/" & name
+            Return If(File.Exists(path), File.ReadAllText(path).Trim(), "")
+        End Function
+
+        ''' <summary>The model name that lscpu makes of the implementer and part (Arm kernels give no name).</summary>
+        Private Shared Function ModelName() As String
+            Dim start As New Diagnostics.ProcessStartInfo("lscpu") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            start.EnvironmentVariables("LC_ALL") = "C"
+            Using lscpu As Diagnostics.Process = Diagnostics.Process.Start(start)
+                Dim line As String = lscpu.StandardOutput.ReadToEnd().Split(ChrW(10)).FirstOrDefault(Function(l) l.StartsWith("Model name:"))
+                lscpu.WaitForExit()
+                Dim name As String = If(line Is Nothing, "", line.Substring(11).Trim())
+                Return If(name = "-", "", name)
+            End Using
         End Function
 
         Private Shared Function Find(ByVal info As Dictionary(Of String, String), ByVal key As String) As String
