@@ -10,7 +10,6 @@ Public Class DashboardTests
                  Fire(f.StButton118)
                  Dim d As Form6 = Application.OpenForms.OfType(Of Form6).Single()
                  Assert.Equal("Dashboard Processor", d.Label36.Text)
-                 Fire(d.Timer5, "OnTick")
                  Fire(d.Timer3, "OnTick")
                  Assert.Equal(1, d.asd)
                  d.TrackBar1.Value = 200

@@ -20,6 +20,23 @@ Public Class DiskTests
     End Function
 
     <Fact>
+    Sub DiskStatusShowsTheDrivesSizesAndItsFreeShare()
+        OnUi(Sub()
+                 Dim f As Form1 = DiskSection()
+                 Dim drive As DriveInfo = DriveInfo.GetDrives()(0)
+                 Assert.InRange(Val(f.Label53.Text.Substring(1)), drive.TotalSize / 1073741824 - 1, drive.TotalSize / 1073741824)
+                 Assert.InRange(Val(f.Label52.Text.Substring(1)), drive.AvailableFreeSpace / 1073741824 - 1, drive.AvailableFreeSpace / 1073741824 + 1)
+                 ' The pie sweeps the used share, one degree a tick.
+                 Dim degrees As Integer = 0
+                 Do While f.Timer7.Enabled
+                     Fire(f.Timer7, "OnTick")
+                     degrees += 1
+                 Loop
+                 Assert.InRange(degrees / 3.6, 99 - 100 * drive.AvailableFreeSpace / drive.TotalSize, 101 - 100 * drive.AvailableFreeSpace / drive.TotalSize)
+             End Sub)
+    End Sub
+
+    <Fact>
     Sub SearchFindsByKindAndDeleteTakesAFolderOffTheList()
         Dim dir As String = MadeFolder("pcboost-search", "report.jpg", "report2.JPG", "report.txt", "report.exe")
         OnUi(Sub()
@@ -94,7 +111,7 @@ Public Class DiskTests
     End Sub
 
     <Fact>
-    Sub DefragmentationStartsTheHelperAndStopAborts()
+    Sub DefragmentationStartsTheHelperStopAbortsAndTheHelpersEndCompletes()
         OnUi(Sub()
                  Dim f As Form1 = DiskSection()
                  Fire(f.StButton3)
@@ -107,6 +124,14 @@ Public Class DiskTests
                  Fire(f.Timer10, "OnTick")
                  Assert.Equal("Defragmentation process aborted !", f.ListBox4.Items(f.ListBox4.Items.Count - 1).ToString)
                  Assert.Equal("Start Defragmentation", f.StButton39.ButtonText)
+                 Assert.False(f.Timer10.Enabled)
+                 ' The helper's answer at the end, as the program's own process would read it.
+                 Fire(f.StButton39)
+                 Registry.SetValue(Root & "\Settings\Disk\defrag", "exestatus", 3)
+                 Registry.SetValue(Root & "\Settings\Disk\defrag", "exeper", 100)
+                 Fire(f.Timer10, "OnTick")
+                 Assert.Equal("Defragmentation process successfully completed", f.ListBox4.Items(f.ListBox4.Items.Count - 1).ToString)
+                 Assert.Equal(" 100 %", f.Label71.Text)
                  Assert.False(f.Timer10.Enabled)
              End Sub)
     End Sub

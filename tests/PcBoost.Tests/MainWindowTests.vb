@@ -24,6 +24,18 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Sub EndProcessEndsTheSelectedProcess()
+        Dim sleeper As Process = Process.Start("sleep", "60")
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Fire(f.StButton2)
+                 f.lvProcesses.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = sleeper.Id.ToString).Selected = True
+                 Fire(f.StButton96)
+             End Sub)
+        Assert.True(sleeper.WaitForExit(10000))
+    End Sub
+
+    <Fact>
     Sub ViewDetailsShowsTheSelectedProcess()
         OnUi(Sub()
                  Dim f As Form1 = MainWindow()

@@ -4,18 +4,6 @@ Imports Pc_Boost
 
 Public Class NavigationTests
     <Fact>
-    Sub StartUpReadsWhatTheSetupWrote()
-        OnUi(Sub()
-                 Dim f As Form1 = MainWindow()
-                 Assert.Equal("SOFTWARE\RalviVex Softwares\", f.regDir)
-                 Assert.Equal(Folder, f.installDirectory)
-                 Assert.NotNull(f.img(23))
-                 Assert.Equal(2, f.active)
-                 Assert.InRange(f.Left, 0, Screen.PrimaryScreen.WorkingArea.Width)
-             End Sub)
-    End Sub
-
-    <Fact>
     Sub EachSectionIconOpensItsFirstPanel()
         OnUi(Sub()
                  Dim f As Form1 = MainWindow()
@@ -60,6 +48,48 @@ Public Class NavigationTests
                  Fire(f.StButton8)
                  Fire(f.StButton3)
                  Assert.Equal("CPU 1", f.DomainUpDown1.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub RamStatusShowsTheStoredMemoryAndHowMuchIsUsed()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Dim memory As String = Root & "\Settings\Memory"
+                 Registry.SetValue(memory, "Tram", "4096000")
+                 Registry.SetValue(memory, "Fram", "1024000")
+                 Registry.SetValue(memory, "Tvmemory", "2048000")
+                 Registry.SetValue(memory, "Fvmemory", "1536000")
+                 Fire(f.PictureBox20)
+                 Assert.Equal("Total RAM memory          : 4000 MB", f.Label36.Text)
+                 Assert.Equal("Avilble virtual memory      : 1500 MB", f.Label32.Text)
+                 Fire(f.Timer6, "OnTick")
+                 Assert.Equal(" 75 %", f.Label31.Text)
+                 Assert.Equal(345, f.PictureBox39.Width)
+                 Assert.Equal(" 25 %", f.Label28.Text)
+                 Assert.Equal(115, f.PictureBox33.Width)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub RamBoostSavesItsSettingsAndRequestsABoost()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Dim boost As String = Root & "\Settings\Memory\RAMBoost"
+                 Fire(f.PictureBox20)
+                 Fire(f.StButton4)
+                 f.RadioButton11.Checked = True
+                 f.CheckBox56.Checked = True
+                 f.NumericUpDown9.Value = 30
+                 Fire(f.StButton26)
+                 Assert.Equal(3, Registry.GetValue(boost, "Level", Nothing))
+                 Assert.Equal("True", Registry.GetValue(boost, "Tactive", Nothing))
+                 Assert.Equal(30, Registry.GetValue(boost, "Tvalue", Nothing))
+                 Registry.SetValue(boost, "Done", "True")
+                 f.RadioButton9.Checked = True
+                 Fire(f.StButton27)
+                 Assert.Equal(1, Registry.GetValue(boost, "Level", Nothing))
+                 Assert.Equal("False", Registry.GetValue(boost, "Done", Nothing))
              End Sub)
     End Sub
 

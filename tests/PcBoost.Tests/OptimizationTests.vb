@@ -67,6 +67,41 @@ Public Class OptimizationTests
              End Sub)
     End Sub
 
+    ''' <summary>Whether a process of this machine runs the named program.</summary>
+    Private Shared Function Running(program As String) As Boolean
+        For Each folder As String In Directory.GetDirectories("/proc")
+            Try
+                If File.ReadAllText(folder & "/cmdline").Contains(program) Then Return True
+            Catch ex As IOException
+            Catch ex As UnauthorizedAccessException
+            End Try
+        Next
+        Return False
+    End Function
+
+    <Fact>
+    Sub RegistryCleanupStartsBothCleanersAndClosesWhenBothAnswer()
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Dim oneclick As String = Root & "\Settings\Oneclick"
+                 Fire(f.StButton107)
+                 Fire(f.StButton116)
+                 Dim started As New HashSet(Of String)
+                 WaitFor(Function()
+                             For Each cleaner In {"Reg1.exe", "Reg2.exe"}
+                                 If Running(cleaner) Then started.Add(cleaner)
+                             Next
+                             Return started.Count = 2
+                         End Function)
+                 Assert.Equal({"True", "True"}, {Registry.GetValue(oneclick, "Reg1", Nothing), Registry.GetValue(oneclick, "Reg2", Nothing)})
+                 ' The cleaners' answers, as the program's own process would read them.
+                 Registry.SetValue(oneclick, "Reg1", "False")
+                 Assert.Single(Application.OpenForms.OfType(Of Form2))
+                 Registry.SetValue(oneclick, "Reg2", "False")
+                 WaitFor(Function() Not Application.OpenForms.OfType(Of Form2).Any())
+             End Sub)
+    End Sub
+
     <Fact>
     Sub GamesListOpensTheGameModeRuleList()
         OnUi(Sub()

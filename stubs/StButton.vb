@@ -1,8 +1,12 @@
+' Stand-in for the StButton of the SemitransparentForm control library, outside code that is not
+' here: a button control with the properties the program's designers set.
+Imports System.Drawing
 Imports System.Drawing.Drawing2D
+Imports System.Windows.Forms
 
 Namespace Global.SemitransparentForm
     ''' <summary>
-    ''' The program's own button: a rounded, semi-transparent face in ButtonColor edged with
+    ''' A rounded, semi-transparent face in ButtonColor edged with
     ''' BaseColor, a HighlightColor sheen on its upper half, a GlowColor glow while the mouse is over
     ''' it, and its Image and ButtonText drawn where ImageAlign and TextAlign put them.
     ''' </summary>
