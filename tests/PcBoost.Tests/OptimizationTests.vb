@@ -67,16 +67,25 @@ Public Class OptimizationTests
              End Sub)
     End Sub
 
-    ''' <summary>Whether a process of this machine runs the named program.</summary>
-    Private Shared Function Running(program As String) As Boolean
-        For Each folder As String In Directory.GetDirectories("/proc")
-            Try
-                If File.ReadAllText(folder & "/cmdline").Contains(program) Then Return True
-            Catch ex As IOException
-            Catch ex As UnauthorizedAccessException
-            End Try
-        Next
-        Return False
+    Private Declare Function inotify_init1 Lib "libc" (flags As Integer) As Integer
+    Private Declare Function inotify_add_watch Lib "libc" (watch As Integer, folder As String, mask As Integer) As Integer
+    Private Declare Function read Lib "libc" (watch As Integer, buffer As Byte(), count As IntPtr) As IntPtr
+    Private Declare Function close Lib "libc" (watch As Integer) As Integer
+
+    ''' <summary>
+    ''' Names of the files that were opened in the watched folder since the last call. The kernel
+    ''' keeps every open (IN_OPEN) until it is read, so none is missed, however short its program runs.
+    ''' </summary>
+    Private Shared Function Opened(watch As Integer) As List(Of String)
+        Dim names As New List(Of String), buffer(4095) As Byte
+        Dim count As Integer = read(watch, buffer, New IntPtr(buffer.Length)).ToInt32()
+        Dim at As Integer = 0
+        Do While at < count
+            Dim length As Integer = BitConverter.ToInt32(buffer, at + 12)
+            names.Add(Text.Encoding.UTF8.GetString(buffer, at + 16, length).TrimEnd(ChrW(0)))
+            at += 16 + length
+        Loop
+        Return names
     End Function
 
     <Fact>
@@ -85,14 +94,15 @@ Public Class OptimizationTests
                  Dim f As Form1 = MainWindow()
                  Dim oneclick As String = Root & "\Settings\Oneclick"
                  Fire(f.StButton107)
+                 Dim watch As Integer = inotify_init1(&H800) ' IN_NONBLOCK
+                 inotify_add_watch(watch, Folder & "Components", &H20) ' IN_OPEN
                  Fire(f.StButton116)
                  Dim started As New HashSet(Of String)
                  WaitFor(Function()
-                             For Each cleaner In {"Reg1.exe", "Reg2.exe"}
-                                 If Running(cleaner) Then started.Add(cleaner)
-                             Next
-                             Return started.Count = 2
+                             started.UnionWith(Opened(watch))
+                             Return started.IsSupersetOf({"Reg1.exe", "Reg2.exe"})
                          End Function)
+                 close(watch)
                  Assert.Equal({"True", "True"}, {Registry.GetValue(oneclick, "Reg1", Nothing), Registry.GetValue(oneclick, "Reg2", Nothing)})
                  ' The cleaners' answers, as the program's own process would read them.
                  Registry.SetValue(oneclick, "Reg1", "False")
