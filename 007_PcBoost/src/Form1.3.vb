@@ -192,11 +192,11 @@ L0:
         custcolor = defcolor
         TrackBar2.Value = CInt(custcolor.ColorizationColorBalance)
         TrackBar3.Value = CInt(custcolor.ColorizationGlassReflectionIntensity)
-        ' The inner FromArgb keeps the alpha byte stored in the colorization colour. The outer
-        ' call replaces it with 255 so the swatch is opaque: alpha 0x6B with RGB 116,184,252 is
-        ' shown as a solid 116,184,252.
-        PictureBox71.BackColor = Color.FromArgb(255, Color.FromArgb(custcolor.ColorizationColor))
-        StButton83.BaseColor = Color.FromArgb(255, Color.FromArgb(custcolor.ColorizationColor))
+        ' The inner FromArgb takes only the RGB part of the colorization colour, which from alpha
+        ' 0x80 up would not fit an Integer. The outer call sets alpha 255 so the swatch is opaque:
+        ' alpha 0x6B with RGB 116,184,252 is shown as a solid 116,184,252.
+        PictureBox71.BackColor = Color.FromArgb(255, Color.FromArgb(CInt(custcolor.ColorizationColor And &HFFFFFF)))
+        StButton83.BaseColor = Color.FromArgb(255, Color.FromArgb(CInt(custcolor.ColorizationColor And &HFFFFFF)))
         Label103.Text = "[ R:" + PictureBox71.BackColor.R.ToString + " G:" + PictureBox71.BackColor.G.ToString + " B:" + PictureBox71.BackColor.B.ToString + " ]"
     End Sub
 

@@ -606,8 +606,8 @@ final:  End Sub
         TrackBar2.Value = CInt(custcolor.ColorizationColorBalance)
         TrackBar3.Value = CInt(custcolor.ColorizationGlassReflectionIntensity)
         ' The colour's alpha byte is replaced with 255, so the swatch shows only the RGB part.
-        PictureBox71.BackColor = Color.FromArgb(255, Color.FromArgb(CInt(custcolor.ColorizationColor)))
-        StButton83.BaseColor = Color.FromArgb(255, Color.FromArgb(CInt(custcolor.ColorizationColor)))
+        PictureBox71.BackColor = Color.FromArgb(255, Color.FromArgb(CInt(custcolor.ColorizationColor And &HFFFFFF)))
+        StButton83.BaseColor = Color.FromArgb(255, Color.FromArgb(CInt(custcolor.ColorizationColor And &HFFFFFF)))
         Label103.Text = "[ R:" & PictureBox71.BackColor.R.ToString() & " G:" & PictureBox71.BackColor.G.ToString() & " B:" & PictureBox71.BackColor.B.ToString() & " ]"
     End Sub
 

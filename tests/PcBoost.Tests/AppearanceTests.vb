@@ -100,17 +100,20 @@ Public Class AppearanceTests
                  Fire(f.StButton3)
                  Assert.True(f.GroupBox53.Visible)
                  f.RadioButton28.Checked = True
-                 Fire(f.StButton75)
+                 Fire(f.StButton82)
+                 Assert.Equal("[ R:85 G:85 B:85 ]", f.Label103.Text)
                  Dim colour As New Form1.DwmColorParams
                  Form1.DwmpGetColorizationParameters(colour)
-                 Assert.Equal(1425865980UI, colour.ColorizationColor)
+                 Assert.Equal(2153076053UI, colour.ColorizationColor)
                  Fire(f.StButton85)
-                 Assert.Equal("1425865980", Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "ColorizationColor", Nothing).ToString)
-                 Assert.Equal("9", Registry.GetValue(Root & "\Settings\Apperance\color", "stdcolor", Nothing).ToString)
+                 Assert.Equal("2153076053", Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "ColorizationColor", Nothing).ToString)
+                 Assert.Equal("16", Registry.GetValue(Root & "\Settings\Apperance\color", "stdcolor", Nothing).ToString)
+                 f.PictureBox71.BackColor = Color.Maroon ' as the designer leaves it in a new window
                  Fire(f.StButton3)
-                 Assert.Equal(Color.Red, f.StButton75.BaseColor)
+                 Assert.Equal(Color.Red, f.StButton82.BaseColor)
+                 Assert.Equal(Color.FromArgb(85, 85, 85), f.PictureBox71.BackColor)
                  Form1.DwmpGetColorizationParameters(colour)
-                 Assert.Equal(1425865980UI, colour.ColorizationColor)
+                 Assert.Equal(2153076053UI, colour.ColorizationColor)
              End Sub)
     End Sub
 
