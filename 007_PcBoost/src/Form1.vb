@@ -502,6 +502,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub BackgroundWorker5_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker5.ProgressChanged
+        If onstatus <> 2 Then Exit Sub ' a report after Stop or Skip comes too late for the bar
         setper3(e.ProgressPercentage)
         TaskbarManager.Instance.SetProgressValue(e.ProgressPercentage, 100, Me.Handle)
     End Sub
@@ -519,6 +520,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OneClickCleaner_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles OneClickCleaner.ProgressChanged
+        If onstatus <> 3 Then Exit Sub ' a report after Stop or Skip comes too late for the bar
         setper3(e.ProgressPercentage)
         TaskbarManager.Instance.SetProgressValue(e.ProgressPercentage, 100, Me.Handle)
     End Sub

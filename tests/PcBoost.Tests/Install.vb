@@ -11,6 +11,7 @@ Module Install
             Fire(f.Button2)
         End Using
         Registry.SetValue(Root, "Location", Folder)
+        Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").Close() ' as Windows has it
     End Sub
 
     ''' <summary>The main window as the program opens it (its default instance), after the setup.</summary>

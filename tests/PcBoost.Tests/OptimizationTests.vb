@@ -64,6 +64,39 @@ Public Class OptimizationTests
                  Application.DoEvents()
                  Assert.False(f.OneClickCleaner.IsBusy)
                  Assert.Empty(Application.OpenForms.OfType(Of Form2))
+                 Assert.Equal("100%", f.Label115.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub OneClickStopDuringCleaningKeepsTheBarAtTheEnd()
+        Dim temp As String = Path.Combine(Path.GetTempPath(), "pcboost-stop")
+        Dim later As String = temp & "-later"
+        Directory.CreateDirectory(later)
+        File.WriteAllText(Path.Combine(later, "junk.tmp"), "junk")
+        Directory.CreateDirectory(temp)
+        For i As Integer = 0 To 3999
+            File.WriteAllText(Path.Combine(temp, i & ".tmp"), "")
+        Next
+        OnUi(Sub()
+                 Dim f As Form1 = MainWindow()
+                 Registry.SetValue(Root & "\Settings\Disk\clener\list", "item 0", temp)
+                 Registry.SetValue(Root & "\Settings\Disk\clener\list", "item 1", later)
+                 Registry.SetValue(Root & "\Settings\Disk\clener\list", "count", "2")
+                 Fire(f.StButton105)
+                 Fire(f.StButton104)
+                 Fire(f.StButton99)
+                 Fire(f.StButton99)
+                 WaitFor(Function() f.onstatus = 3 AndAlso Enumerable.Range(0, 4000).Any(Function(i) Not File.Exists(Path.Combine(temp, i & ".tmp"))))
+                 Fire(f.StButton101)
+                 Assert.Equal("100%", f.Label115.Text)
+                 ' The cleaner ends the folder it is in and reports it, too late to move the bar.
+                 WaitFor(Function() Not f.OneClickCleaner.IsBusy)
+                 Application.DoEvents()
+                 Assert.Equal("100%", f.Label115.Text)
+                 Assert.False(Directory.Exists(temp))
+                 Assert.True(Directory.Exists(later))
+                 Assert.Empty(Application.OpenForms.OfType(Of Form2))
              End Sub)
     End Sub
 
