@@ -54,5 +54,10 @@ Namespace System.ServiceProcess
             If _Status = ServiceControllerStatus.Stopped Then Throw New InvalidOperationException(ServiceName & " is not started.")
             _Status = ServiceControllerStatus.Stopped
         End Sub
+
+        ''' <summary>Start and Stop take effect at once here, so a status not reached now never comes.</summary>
+        Public Sub WaitForStatus(desiredStatus As ServiceControllerStatus, timeout As TimeSpan)
+            If _Status <> desiredStatus Then Throw New TimeoutException(ServiceName & " did not reach " & desiredStatus.ToString() & ".")
+        End Sub
     End Class
 End Namespace

@@ -21,14 +21,14 @@ Public Class Form1
     ''' only matter for keys that get no values, such as Disk\Status and Settings\Update.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        systemDrive = (Microsoft.VisualBasic.Left(FileIO.SpecialDirectories.MyDocuments.ToString, 3))
+        ' The drive Windows runs from, e.g. "C:\", wherever the documents folder lies.
+        systemDrive = Environment.GetEnvironmentVariable("SystemDrive") & "\"
         installtionDirectory = Application.StartupPath()
         ' This keeps only the drive letter, with no colon or backslash, e.g. "D" from "D:\Tools".
         installationDrive = (Microsoft.VisualBasic.Left(Application.StartupPath, 1))
         Dim i As Short
         Dim scn As String
-        ' This is the first character of the current user's screen saver setting. It is prefixed
-        ' to each cleaner path below.
+        ' This is the first character of the current user's screen saver setting.
         scn = (Microsoft.VisualBasic.Mid(Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "SCRNSAVE.EXE", defaultValue), 1, 1))
         ' Install Scan 
         Registry.LocalMachine.CreateSubKey("SOFTWARE\RalviVex Softwares\PC Boost")
@@ -158,9 +158,9 @@ Public Class Form1
         ' command line section install 
 
         Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Command", "data1", "")
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Command", "data1", "")
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Command", "data1", "")
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Command", "data1", "")
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Command", "data2", "")
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Command", "data3", "")
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Command", "data4", "")
         Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Command", "execute", 0)
         ' ===================================================================================
         ' Disk section install 
@@ -189,11 +189,11 @@ Public Class Form1
         Registry.LocalMachine.CreateSubKey("SOFTWARE\RalviVex Softwares\PC Boost\Settings\Disk\clener\list")
         ' i starts at 0 as a Short. Str puts a leading space before non-negative numbers, so the
         ' names are "item 0", "item 1" and so on, not "item0".
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Settings\Disk\clener\list", "item" & Str(i), scn & systemDrive & "temp")
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Settings\Disk\clener\list", "item" & Str(i), systemDrive & "temp")
         i += 1
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Settings\Disk\clener\list", "item" & Str(i), scn & systemDrive & "Windows\Prefetch")
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Settings\Disk\clener\list", "item" & Str(i), systemDrive & "Windows\Prefetch")
         i += 1
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Settings\Disk\clener\list", "item" & Str(i), scn & systemDrive & "Windows\Temp")
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Settings\Disk\clener\list", "item" & Str(i), systemDrive & "Windows\Temp")
         i += 1
         Dim tempdir As String
         tempdir = gettempdir(FileIO.SpecialDirectories.CurrentUserApplicationData.ToString) & "\AppData\Local\Temp"

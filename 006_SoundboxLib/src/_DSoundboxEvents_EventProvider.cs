@@ -30,6 +30,17 @@ namespace SoundboxLib
         
         public void Dispose()
         {
+            // Each advised sink is unadvised by its cookie, then the connection point is released.
+            if (m_ConnectionPoint != null)
+            {
+                foreach (_DSoundboxEvents_SinkHelper sink in m_aEventSinkHelpers)
+                {
+                    m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                }
+                m_aEventSinkHelpers = null;
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                m_ConnectionPoint = null;
+            }
             GC.SuppressFinalize(this);
         }
     }

@@ -119,7 +119,7 @@ Partial Public Class Form1
     End Sub
 
     'to return no of files
-    Private Function countFiles(ByVal dir As String) As Short
+    Private Function countFiles(ByVal dir As String) As Long
         Dim returncount As Long
         Dim ex As Exception
 
@@ -140,8 +140,8 @@ Partial Public Class Form1
         extention = ""
         filename = ""
         drivefolders = ""
-        ' The extension is whatever follows the last dot, and the folder is only the last segment
-        ' before the last backslash.
+        ' The extension is whatever follows the last dot of the file name, none if the name has no
+        ' dot, and the folder is only the last segment before the last backslash.
         For Each letter As Char In fullfilename
             If letter = "." Then
                 extention = ""
@@ -155,6 +155,7 @@ Partial Public Class Form1
                 filename = filename + letter
             End If
         Next
+        If InStr(filename, ".") = 0 Then extention = ""
         ' Every ".ext" in the name is removed, so "a.txt.txt" becomes "a".
         filename = Replace(filename, "." + extention, "")
         ' Any code other than 1, 2 or 3 returns an empty string.
@@ -250,7 +251,7 @@ Partial Public Class Form1
         For Each fileinfo As fileinfos In oldFileSystem
             ' Entry x of newFileSystem describes the same file as entry x of oldFileSystem, and
             ' its fullname holds the folder, not the file path.
-            movedfile = newFileSystem(x).fullname + "\" + newFileSystem(x).name + "." + newFileSystem(x).extention
+            movedfile = newFileSystem(x).fullname + "\" + newFileSystem(x).name + If(newFileSystem(x).extention = "", "", "." + newFileSystem(x).extention)
             oldFile = fileinfo.fullname
             Try
                 ' When checked, sorted files are deleted instead of being moved back.
@@ -283,6 +284,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub StButton44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton44.Click
+        ' A rollback still running is not started again.
+        If BackgroundRollback.IsBusy Then Exit Sub
         BackgroundRollback.RunWorkerAsync()
     End Sub
 

@@ -82,6 +82,8 @@ Partial Public Class Form1
         For i = 0 To fc Step 4
             g.DrawLine(p, 0, (fc - i) * f, fc - i, fc * f)
         Next
+        p.Dispose()
+        b.Dispose()
     End Sub
     ''' <summary>
     ''' Returns, as a rounded percentage, the longest prefix of yy found anywhere in tt, ignoring
@@ -316,27 +318,27 @@ Partial Public Class Form1
     End Sub
     Private Sub restriram()
         Dim Value As String
-        Value = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\maxram", "Enable", "False")
-        ' The string is converted to Boolean, so only text such as "True" or "False" works. Other
-        ' text throws, and nothing here catches it.
+        Value = If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\maxram", "Enable", "False"), "False")
+        ' A missing key gives the default. The string is converted to Boolean, so only text such
+        ' as "True" or "False" works. Other text throws, and nothing here catches it.
         CheckBox60.Checked = Value
-        Value = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\maxram", "Egame", "True")
+        Value = If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\maxram", "Egame", "True"), "True")
         CheckBox59.Checked = Value
-        Value = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\maxram", "Notify", "False")
+        Value = If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\maxram", "Notify", "False"), "False")
         CheckBox58.Checked = Value
 
-        Value = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\minram", "Enable", "False")
+        Value = If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\minram", "Enable", "False"), "False")
         CheckBox63.Checked = Value
-        Value = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\minram", "Egame", "True")
+        Value = If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\minram", "Egame", "True"), "True")
         CheckBox62.Checked = Value
-        Value = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\minram", "Notify", "False")
+        Value = If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\minram", "Notify", "False"), "False")
         CheckBox61.Checked = Value
 
-        a = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\maxram", "Value", 1)
+        a = If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\maxram", "Value", 1), 1)
         ' Setting a NumericUpDown to a value outside its Minimum to Maximum range throws.
         NumericUpDown11.Value = a
 
-        a = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\minram", "Value", 1)
+        a = If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Processor\minram", "Value", 1), 1)
         NumericUpDown12.Value = a
 
     End Sub

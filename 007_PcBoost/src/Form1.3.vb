@@ -441,12 +441,13 @@ L0:
             x = 0
             ' Str puts a leading space before non-negative numbers, so Str(0) gives " 0" and the
             ' value names are "list 0", "list 1" and so on, the same name read in the single-image
-            ' branch. The loop stops at the first missing number, so the entries must run without
-            ' gaps from "list 0". A stored path that is literally "null" also ends the list.
-            While Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon\Collection", "list" & Str(x), "null") <> "null"
+            ' branch. The loop stops at the first missing number or key, so the entries must run
+            ' without gaps from "list 0". A stored path that is literally "null" also ends the list.
+            While If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon\Collection", "list" & Str(x), "null"), "null") <> "null"
                 p = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon\Collection", "list" & Str(x), "null"))
                 ' The second argument is the item's image index in ImageList1, and it matches the
-                ' item's position x.
+                ' item's position x, as each picture is added just before its item.
+                ImageList1.Images.Add(Image.FromFile(p))
                 ListView6.Items.Add(p, CInt(x))
                 ListView6.Items(CInt(x)).Checked = True
                 x += 1

@@ -63,7 +63,8 @@ Partial Public Class Form1
                 ' Each point is 10 px apart. 0 % maps to y = 77 (bottom) and 100 % maps to y = 0
                 ' (top).
                 y1 = 77 - ((usagehm(i) * 77) / 100)
-
+                ' The line starts at the first sample.
+                If i = 0 Then lastx = x1 : lasty = y1
                 graphic.DrawLine(Drawing.Pens.Aquamarine, lastx, lasty, x1, y1)
                 lastx = x1
                 lasty = y1
@@ -193,8 +194,8 @@ Partial Public Class Form1
             ' it. Only the read part stays cyan.
             graphic.FillPolygon(Brushes.Cyan, poly2)
             graphic.FillPolygon(Brushes.Pink, poly1)
-            graphic.Dispose()
         End If
+        graphic.Dispose()
 
     End Sub
     Private Sub StButton37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton37.Click
@@ -243,10 +244,10 @@ Partial Public Class Form1
                                         ' bytes gives 2.
                                         sizka = nfi.Length / 1024
 
-                                        ' Each record is "score,path,size,date," with a trailing
-                                        ' comma. splits depends on that trailing comma to cut out
-                                        ' each field.
-                                        bw1.Items.Add(Str(vef) + "," + DIRL + "," + Str(sizka) + "," + nfi.LastWriteTime.ToString + ",")
+                                        ' Each record is "score|path|size|date|" with a trailing
+                                        ' bar, which no Windows path holds. splits depends on that
+                                        ' trailing bar to cut out each field.
+                                        bw1.Items.Add(Str(vef) + "|" + DIRL + "|" + Str(sizka) + "|" + nfi.LastWriteTime.ToString + "|")
                                     End If
                                 End If
                             End If
@@ -267,7 +268,7 @@ Partial Public Class Form1
         Catch ex As System.Security.SecurityException
         End Try
 
-        If (ListView4.Items.Count = 0) Then Exit Sub
+        If (ListView4.Items.Count = 0) Or BackgroundWorker2.IsBusy Then Exit Sub
 
         Label65.Text = "Initialising...."
         GroupBox33.Visible = False
@@ -293,9 +294,9 @@ Partial Public Class Form1
         GroupBox33.Visible = Not (GroupBox33.Visible)
     End Sub
     ''' <summary>
-    ''' Returns the field at the zero-based index of a comma-separated record. The collected text
-    ''' includes the closing comma, which Left removes. For example, splits("95,C:\a.txt,2,", 1)
-    ''' returns "C:\a.txt". The field must exist and end with a comma; otherwise Len(rstr) - 1 is -1
+    ''' Returns the field at the zero-based index of a bar-separated record. The collected text
+    ''' includes the closing bar, which Left removes. For example, splits("95|C:\a.txt|2|", 1)
+    ''' returns "C:\a.txt". The field must exist and end with a bar; otherwise Len(rstr) - 1 is -1
     ''' and Left raises an error.
     ''' </summary>
     Private Function splits(ByVal s As String, ByVal index As Short) As String
@@ -306,7 +307,7 @@ Partial Public Class Form1
             If (i = index) Then
                 rstr = rstr + ch
             End If
-            If (ch = ",") Then
+            If (ch = "|") Then
                 i = i + 1
             End If
 
@@ -318,11 +319,12 @@ Partial Public Class Form1
         Dim tim As String
         Dim i As Short
         ' State 3 moves each batch of results while the search runs. State 4 does a last move,
-        ' shows the final count and returns to 0. bw1 is cleared after each batch so no row is
-        ' added twice.
+        ' shows the final count and returns to 0. The rows of each batch leave bw1 once moved, so
+        ' no row is added twice, and rows that the search adds meanwhile wait for the next tick.
         If (t9state = 3) Then
             Label65.Text = "Searching .." & Str(ListView3.Items.Count) + " Files found so far...."
-            For i = 0 To bw1.Items.Count - 1
+            Dim copied As Short = bw1.Items.Count
+            For i = 0 To copied - 1
                 tim = bw1.Items(i).ToString
                 With ListView3.Items.Add(splits(tim, 0))
                     .SubItems.Add(splits(tim, 1))
@@ -330,7 +332,9 @@ Partial Public Class Form1
                     .SubItems.Add(splits(tim, 3))
                 End With
             Next
-            bw1.Items.Clear()
+            For i = copied - 1 To 0 Step -1
+                bw1.Items.RemoveAt(i)
+            Next
         End If
         If (t9state = 4) Then
             Label65.Text = "Searching .." & Str(ListView3.Items.Count) + " Files found so far...."

@@ -279,6 +279,12 @@ Last:
         If WebBrowser1.IsBusy Then Exit Sub
         If t11 = 0 Then
             t11 = 2
+            ' The previews of an earlier check hold their files until disposed.
+            For Each p As PictureBox In {PictureBox65, PictureBox60, PictureBox59, PictureBox61, PictureBox62}
+                p.Image?.Dispose()
+                p.Image = Nothing
+            Next
+            System.IO.Directory.CreateDirectory(systemDrive & "temp\update")
             For Each foundFile As String In System.IO.Directory.EnumerateFiles(systemDrive & "temp\update")
                 Kill(foundFile)
             Next
@@ -493,7 +499,8 @@ Last:
                 iExistLen = iExistLen + iByteSize
                 Dim tpe As Int16
                 Dim tpe2 As Int16
-                tpe = (iExistLen * 100) / iFileSize
+                ' A server that sends no length gives -1, which leaves this file's share at 0.
+                If iFileSize > 0 Then tpe = (CLng(iExistLen) * 100) / iFileSize
                 tpe2 = CDbl(i - 1) / (j * 7) * 100
                 tpe2 = tpe2 + (tpe / j)
                 BackgroundWorker3.ReportProgress(tpe2)
@@ -592,7 +599,7 @@ Last:
     End Sub
     Private Sub wload()
         Dim index As Int64 = 0
-        While (Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper\Collection", "list" & Str(index), "null") <> "null")
+        While (If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper\Collection", "list" & Str(index), "null"), "null") <> "null")
             Dim d As String
             d = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper\Collection", "list" & Str(index), "null")
             ReDim Preserve wName(index), wEnabled(index)

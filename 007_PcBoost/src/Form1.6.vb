@@ -254,9 +254,9 @@ final:
             Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "done", "False")
             Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "done", "False")
             Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "change", 2)
-            ' Needs at least one item in ListView6, or Items(0) throws. The "null" in "list 1"
-            ' ends the one-entry list.
-            Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon\Collection", "list 0", ListView6.Items(0).Text)
+            ' With no picture chosen the stored one stays. The "null" in "list 1" ends the
+            ' one-entry list.
+            If ListView6.Items.Count > 0 Then Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon\Collection", "list 0", ListView6.Items(0).Text)
             Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon\Collection", "list 1", "null")
             Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon\Collection", "current", 0)
         ElseIf RadioButton26.Checked Then
@@ -315,9 +315,8 @@ final:  End Sub
         Dim i As Int16 = 0, ext As String
 
         For Each file In Directory.GetFiles(dirPath)
-            ext = Strings.Right(file, 3)
-            ' Unlike the wallpaper loader, this test does not lowercase, so only lowercase
-            ' extensions match.
+            ' Lowercased, as the wallpaper loader does, so "JPG" matches too.
+            ext = LCase(Strings.Right(file, 3))
             If ext = "jpg" Or ext = "bmp" Or ext = "png" Or ext = "peg" Or ext = "gif" Then
                 ' Images and items are added in the same order, so item i uses image i.
                 ImageList1.Images.Add(Image.FromFile(file))
@@ -415,6 +414,7 @@ final:  End Sub
         custcolor.ColorizationColorBalance = 56
         DwmpSetColorizationParameters(custcolor, True)
         STDCOLOR = 2
+        affectcust()
     End Sub
 
     Private Sub StButton69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton69.Click

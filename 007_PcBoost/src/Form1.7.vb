@@ -90,20 +90,20 @@ Partial Public Class Form1
         CheckBox86.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarSmallIcons", 0)
         CheckBox87.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarGlomLevel", 0)
         'start menu
-        CheckBox89.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyComputer", 0) - 2
-        CheckBox90.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyGames", 0) - 2
-        CheckBox91.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyDocs", 0) - 2
-        CheckBox92.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowControlPanel", 0) - 2
-        CheckBox93.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowDownloads", 0) - 2
+        ' Each box reads back the value that the save writes for it: 1 for the menu alone, 2 for
+        ' the icon (with or without the menu), 0 for neither.
+        CheckBox89.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyComputer", 0) = 1
+        CheckBox90.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyGames", 0) = 1
+        CheckBox91.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyDocs", 0) = 1
+        CheckBox92.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowControlPanel", 0) = 1
+        CheckBox93.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowDownloads", 0) = 1
 
 
-        ' These boxes are checked unless the value is 1: 0 gives -1 (checked), 1 gives 0
-        ' (unchecked), 2 gives 1 (checked).
-        CheckBox88.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyComputer", 0) - 1
-        CheckBox94.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyGames", 0) - 1
-        CheckBox95.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyDocs", 0) - 1
-        CheckBox96.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowControlPanel", 0) - 1
-        CheckBox97.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowDownloads", 0) - 1
+        CheckBox88.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyComputer", 0) = 2
+        CheckBox94.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyGames", 0) = 2
+        CheckBox95.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyDocs", 0) = 2
+        CheckBox96.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowControlPanel", 0) = 2
+        CheckBox97.Checked = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowDownloads", 0) = 2
 
         ' NumericUpDown.Value throws ArgumentOutOfRangeException if the stored value lies outside
         ' the control's Minimum and Maximum.
@@ -131,7 +131,7 @@ Partial Public Class Form1
         _dir = "SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\DriveIcons\" & Microsoft.VisualBasic.Left(DriveListBox5.SelectedItem.ToString, 1) & "\DefaultIcon"
         ' The key is created before the helper starts, so it already exists when the helper
         ' receives its path.
-        Registry.LocalMachine.CreateSubKey(_dir)
+        Registry.LocalMachine.CreateSubKey(_dir).Close()
         Dim SS As String = installDirectory + "Components\Icon change.exe"
         Process.Start(SS, pointername & " ""HKEY_LOCAL_MACHINE\" & _dir & """")
     End Sub
@@ -206,7 +206,8 @@ Partial Public Class Form1
         Dim pointername As String = ""
         Dim ch As Char
         Dim i As Integer
-        ' With no item selected, SelectedItem is Nothing and ToString throws.
+        ' With no item selected there is nothing to change.
+        If ComboBox11.SelectedItem Is Nothing Then Exit Sub
         Dim name As String = ComboBox11.SelectedItem.ToString
         For i = 0 To name.Length - 1
             ch = name.Chars(i)
@@ -244,7 +245,7 @@ Partial Public Class Form1
             _dir = "Software\Classes\CLSID\" & _dir1 & "\DefaultIcon"
             ' This path is per user under HKCU Classes, so no admin rights are needed. The Shell
             ' Icons path below is under HKLM.
-            Registry.CurrentUser.CreateSubKey(_dir)
+            Registry.CurrentUser.CreateSubKey(_dir).Close()
 
             Dim SS As String = installDirectory + "Components\Icon change.exe"
 
@@ -289,7 +290,7 @@ Partial Public Class Form1
             _dir2 = "77"
         End If
         If ComboBox11.SelectedItem = "Entire Network" Then
-            _dir2 = "12"
+            _dir2 = "13"
         End If
         If ComboBox11.SelectedItem = "Network Computer" Then
             _dir2 = "15"
@@ -303,7 +304,7 @@ Partial Public Class Form1
         If _dir2 <> "" Then
             Dim _dir As String
             _dir = "SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Icons"
-            Registry.LocalMachine.CreateSubKey(_dir)
+            Registry.LocalMachine.CreateSubKey(_dir).Close()
             Dim SS As String = installDirectory + "Components\Icon change.exe"
 
             ' The helper receives the space-free item name, the full key path in quotes, and the
@@ -340,8 +341,9 @@ Partial Public Class Form1
         Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{450D8FBA-AD25-11D0-98A8-0800361B1103}\DefaultIcon", "", installDirectory + "Themes\Default\mydocuments.ico, 0")
         Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\DefaultIcon", "", installDirectory + "Themes\Default\mycomputer.ico, 0")
         Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{F02C1A0D-BE21-4350-88B0-7367FC96EF3C}\DefaultIcon", "", installDirectory + "Themes\Default\network.ico, 0")
-        Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "", installDirectory + "Themes\Default\rempty.ico, 0")
-        Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "", installDirectory + "Themes\Default\rfull.ico, 0")
+        ' The recycle bin keeps its two icons in the values "empty" and "full".
+        Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "empty", installDirectory + "Themes\Default\rempty.ico, 0")
+        Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "full", installDirectory + "Themes\Default\rfull.ico, 0")
 
         ' The per-drive and shell-index overrides are removed entirely rather than rewritten, so
         ' only the CLSID icons above keep custom paths.

@@ -23,7 +23,7 @@ Partial Public Class Form1
 
         Select Case selectedItem
             Case ""
-                Exit Sub
+                Exit Select
             Case Else
                 ssitem = installDirectory & "Themes\" & selectedItem & "\"
                 doc.Load(ssitem & "settings.xml")
@@ -36,7 +36,7 @@ Partial Public Class Form1
                     Process.Start(ssitem + "settings.exe")
 
                     If Val(XMLnodeList.GetAttribute("version")) >= 3000 Then
-                        Exit Sub
+                        Exit Select
                     End If
                 End If
 
@@ -61,7 +61,7 @@ Partial Public Class Form1
 
                 'OF COLOR
                 XMLnodeList = doc.GetElementsByTagName("color").Item(0)
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", XMLnodeList.GetAttribute("areoenable"))
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", Val(XMLnodeList.GetAttribute("areoenable")), Microsoft.Win32.RegistryValueKind.DWord)
                 Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\color", "change", XMLnodeList.GetAttribute("change"))
                 Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\color", "stdcolor", XMLnodeList.GetAttribute("stdcolor"))
 
@@ -117,8 +117,8 @@ Partial Public Class Form1
                 If XMLnodeList.HasAttribute("MyDocuments") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{450D8FBA-AD25-11D0-98A8-0800361B1103}\DefaultIcon", "", ssitem & XMLnodeList.GetAttribute("MyDocuments"))
                 If XMLnodeList.HasAttribute("Computer") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\DefaultIcon", "", ssitem & XMLnodeList.GetAttribute("Computer"))
                 If XMLnodeList.HasAttribute("Network") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{F02C1A0D-BE21-4350-88B0-7367FC96EF3C}\DefaultIcon", "", ssitem & XMLnodeList.GetAttribute("Network"))
-                If XMLnodeList.HasAttribute("Recylebinempty") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "", ssitem & XMLnodeList.GetAttribute("Recylebinempty"))
-                If XMLnodeList.HasAttribute("Recylebinfull") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "", ssitem & XMLnodeList.GetAttribute("Recylebinfull"))
+                If XMLnodeList.HasAttribute("Recylebinempty") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "empty", ssitem & XMLnodeList.GetAttribute("Recylebinempty"))
+                If XMLnodeList.HasAttribute("Recylebinfull") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "full", ssitem & XMLnodeList.GetAttribute("Recylebinfull"))
 
                 'drives
                 For PN = 0 To DriveListBox5.Items.Count - 1

@@ -125,8 +125,8 @@ Partial Public Class Form1
             newFileSystem(d1) = fin
             ' Cut fullname down to the containing folder by removing the separator and "name.ext".
             ' For C:\a\b.txt, with name "b" and extention "txt", this gives C:\a. The extension is
-            ' kept apart and joined again at the move.
-            newFileSystem(d1).fullname = Replace(fin.fullname, Path.DirectorySeparatorChar + fin.name + "." + fin.extention, "")
+            ' kept apart and joined again at the move; a file without one gets no dot.
+            newFileSystem(d1).fullname = Replace(fin.fullname, Path.DirectorySeparatorChar + fin.name + If(fin.extention = "", "", "." + fin.extention), "")
             d1 = d1 + 1
         Next
         d1 = 0
@@ -331,14 +331,14 @@ Partial Public Class Form1
                 ' The source path comes from oldFileSystem at the same index. Every pass above
                 ' must therefore write back at d1, starting from 0, so both arrays stay aligned.
                 oldPath = oldFileSystem(d1).fullname
-                newPath = .fullname & "\" & .name & "." & .extention
+                newPath = .fullname & "\" & .name & If(.extention = "", "", "." & .extention)
                 i = 0
 
                 ' Tries the plain name first, then " [0]", " [1]" and so on until the name is
                 ' free. The suffix is built from the unchanged name each time, so "a" becomes "a
                 ' [1]", never "a [0] [1]". newFileSystem keeps the name actually used.
                 While FileIO.FileSystem.FileExists(newPath)
-                    newPath = .fullname & "\" & .name & " [" & i.ToString.Trim & "]." & .extention
+                    newPath = .fullname & "\" & .name & " [" & i.ToString.Trim & "]" & If(.extention = "", "", "." & .extention)
                     newFileSystem(d1).name = .name & " [" & i.ToString.Trim & "]"
                     i = i + 1
                 End While

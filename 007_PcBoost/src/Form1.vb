@@ -97,7 +97,7 @@ Partial Public Class Form1
         regDir = "SOFTWARE\RalviVex Softwares\"
         ' The setup writes its own folder, which holds PcBoost and its data, as Location.
         installDirectory = Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost", "Location", Application.StartupPath & "\")
-        systemDrive = Microsoft.VisualBasic.Left(FileIO.SpecialDirectories.MyDocuments, 3)
+        systemDrive = Environment.GetEnvironmentVariable("SystemDrive") & "\"
         For Each i As Integer In {0, 1, 2, 3, 4, 5, 23, 24, 27, 29, 30}
             img(i) = getimage(installDirectory & "Images\img" & i & ".png")
         Next
@@ -292,7 +292,7 @@ Partial Public Class Form1
     Public Sub inittheme()
         ComboBox12.Items.Clear()
         Dim lp As Short = 0
-        Do Until "" & Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\theme", "list" & lp.ToString.Trim, "null") = "null"
+        Do Until If(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\theme", "list" & lp.ToString.Trim, "null"), "null") = "null"
             ComboBox12.Items.Add(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\theme", "list" & lp.ToString.Trim, "null"))
             lp = lp + 1
         Loop
@@ -343,7 +343,7 @@ Partial Public Class Form1
     ''' <summary>Copies a collection's "list 0", "list 1", ... up to "null" into listN attributes.</summary>
     Private Sub themeList(ByVal node As Xml.XmlElement, ByVal key As String)
         Dim x As Short = 0
-        Do Until "" & Registry.GetValue(key, "list " & x.ToString.Trim, "null") = "null"
+        Do Until If(Registry.GetValue(key, "list " & x.ToString.Trim, "null"), "null") = "null"
             node.SetAttribute("list" & x.ToString.Trim, Registry.GetValue(key, "list " & x.ToString.Trim, "null"))
             x = x + 1
         Loop
@@ -376,7 +376,8 @@ Partial Public Class Form1
         Dim clsid As String = "HKEY_CURRENT_USER\Software\Classes\CLSID\{"
         Dim icons(,) As String = {{"Desktop", "59031a47-3f72-44a7-89c5-5595fe6b30ee"}, {"MyDocuments", "450D8FBA-AD25-11D0-98A8-0800361B1103"}, {"Computer", "20D04FE0-3AEA-1069-A2D8-08002B30309D"}, {"Network", "F02C1A0D-BE21-4350-88B0-7367FC96EF3C"}, {"Recylebinempty", "645FF040-5081-101B-9F08-00AA002F954E"}, {"Recylebinfull", "645FF040-5081-101B-9F08-00AA002F954E"}}
         For i As Integer = 0 To 5
-            Dim data As Object = Registry.GetValue(clsid & icons(i, 1) & "}\DefaultIcon", "", Nothing)
+            ' The recycle bin keeps its two icons in the values "empty" and "full".
+            Dim data As Object = Registry.GetValue(clsid & icons(i, 1) & "}\DefaultIcon", If(i < 4, "", If(i = 4, "empty", "full")), Nothing)
             If data IsNot Nothing Then node.SetAttribute(icons(i, 0), data)
         Next
         For Each drive As Object In DriveListBox5.Items

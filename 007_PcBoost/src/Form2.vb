@@ -156,8 +156,8 @@ L0:
         Dim tempDirectory As String = "c:\temp\" & theme
         If Directory.Exists(tempDirectory) = True Then
             Try
+                Directory.Delete(tempDirectory, True)
                 Kill(fname)
-                Kill(tempDirectory)
             Catch
             End Try
         End If
@@ -365,7 +365,8 @@ L0:
             Dim sc As StringCollection = sf.GetFiles
             If (Directory.Exists(installDirectory & "\Themes\" & theme)) Then
                 Try
-                    Kill(installDirectory & "\Themes\" & theme)
+                    Directory.Delete(installDirectory & "\Themes\" & theme, True)
+                    Directory.CreateDirectory(installDirectory & "\Themes\" & theme)
                 Catch ex As Exception
                 End Try
             Else
@@ -385,7 +386,7 @@ L0:
 
             'theme mapping
 
-            Do While Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\theme", ("list" & C.ToString.Trim), "null") <> "null"
+            Do While If(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\theme", ("list" & C.ToString.Trim), "null"), "null") <> "null"
                 If (Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\theme", ("list" & C.ToString.Trim), "null") = theme) Then
                     GoTo outside
                 End If
@@ -435,6 +436,12 @@ Jump:
                     oService.Stop()
                 Catch ex As Exception
 
+                End Try
+                Try
+                    oService.WaitForStatus(ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(30))
+                Catch ex As Exception
+                    ' A service that does not stop keeps running and is not restarted.
+                    Exit For
                 End Try
 
                 ' Start is tried only once the service reports Stopped; otherwise the service list

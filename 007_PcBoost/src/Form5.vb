@@ -64,7 +64,9 @@ Public Class Form5
                     With item
                         .SubItems.Add(proc.Id.ToString())
                         .SubItems.Add(ST)
-                        .SubItems.Add(proc.MainModule.FileName)
+                        ' The path column stays empty where the executable cannot be read.
+                        .SubItems.Add("")
+                        .SubItems(3).Text = proc.MainModule.FileName
                     End With
                 Catch expProc As System.Exception
                 End Try
@@ -98,8 +100,7 @@ Public Class Form5
                 arr = Microsoft.VisualBasic.Right(arr, Len(arr) - 1)
                 fb.SubItems.Add(arr)
                 fb = Nothing
-            End If
-            If Microsoft.VisualBasic.Left(arr, 1) = "f" Then
+            ElseIf Microsoft.VisualBasic.Left(arr, 1) = "f" Then
                 Dim fls As System.Windows.Forms.ListViewItem = ListView1.Items.Add("File")
                 arr = Microsoft.VisualBasic.Right(arr, Len(arr) - 1)
                 fls.SubItems.Add(arr)
@@ -228,8 +229,8 @@ Public Class Form5
         Dim cntn As Int16
 
         ' The key is deleted and recreated so that values left over from a longer earlier list do
-        ' not survive. DeleteSubKeyTree expects the key to exist.
-        Registry.LocalMachine.DeleteSubKeyTree("" & Form1.regDir & "PC Boost\Settings\Processor\" & Form1.pcur & "\List")
+        ' not survive. A list that was never saved has no key to delete.
+        Registry.LocalMachine.DeleteSubKeyTree("" & Form1.regDir & "PC Boost\Settings\Processor\" & Form1.pcur & "\List", False)
         Registry.LocalMachine.CreateSubKey("" & Form1.regDir & "PC Boost\Settings\Processor\" & Form1.pcur & "\List")
 
         cntn = 0

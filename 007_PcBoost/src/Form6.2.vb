@@ -17,17 +17,19 @@ Partial Public Class Form6
         defcolor = custcolor
         TrackBar4.Value = CInt(custcolor.ColorizationColorBalance)
         ' The outer FromArgb forces alpha to 255, so the stored alpha is dropped and the three
-        ' track bars only carry R, G and B.
-        StButton10.BaseColor = Color.FromArgb(255, Color.FromArgb(custcolor.ColorizationColor))
+        ' track bars only carry R, G and B. The inner one takes only the RGB part, which from
+        ' alpha 0x80 up would not fit an Integer.
+        StButton10.BaseColor = Color.FromArgb(255, Color.FromArgb(CInt(custcolor.ColorizationColor And &HFFFFFF)))
         TrackBar1.Value = StButton10.BaseColor.R
         TrackBar2.Value = StButton10.BaseColor.G
         TrackBar3.Value = StButton10.BaseColor.B
         lastchange = Now
         ComboBox12.Items.Clear()
         Dim lp As Short = 0
-        ' Theme names sit in values list0, list1, … and reading stops at the first missing one, so
-        ' the numbering must be contiguous; a gap hides every later entry.
-        Do Until Registry.GetValue("HKEY_LOCAL_MACHINE\" + Form1.regDir + "PC Boost\Settings\Apperance\theme", "list" & lp.ToString.Trim, "null") = "null"
+        ' Theme names sit in values list0, list1, … and reading stops at the first missing one, or
+        ' at once without the key, so the numbering must be contiguous; a gap hides every later
+        ' entry.
+        Do Until If(Registry.GetValue("HKEY_LOCAL_MACHINE\" + Form1.regDir + "PC Boost\Settings\Apperance\theme", "list" & lp.ToString.Trim, "null"), "null") = "null"
             ComboBox12.Items.Add(Registry.GetValue("HKEY_LOCAL_MACHINE\" + Form1.regDir + "PC Boost\Settings\Apperance\theme", "list" & lp.ToString.Trim, "null"))
             lp = lp + 1
         Loop
@@ -92,7 +94,8 @@ Partial Public Class Form6
 
         xmlnode = loadxml.GetElementsByTagName("color").Item(0)
         Dim tmp As UInt32 = Val(xmlnode.GetAttribute("ColorizationColor"))
-        tmp = tmp / 255
+        ' The swatch takes the RGB part; the alpha byte is replaced by 255 below.
+        tmp = tmp And &HFFFFFF
         StButton94.BaseColor = Color.FromArgb(255, Color.FromArgb(tmp))
 
         ' Seven slots, indexes 0 to 6.
@@ -114,23 +117,23 @@ Partial Public Class Form6
         End If
 
         If xmlnode.HasAttribute("MyDocuments") Then
-            img(0) = Image.FromFile(dir & splitfname(xmlnode.GetAttribute("MyDocuments"), ","c))
+            img(1) = Image.FromFile(dir & splitfname(xmlnode.GetAttribute("MyDocuments"), ","c))
         End If
 
         If xmlnode.HasAttribute("ICON8") Then
-            img(0) = Image.FromFile(dir & splitfname(xmlnode.GetAttribute("ICON8"), ","c))
+            img(2) = Image.FromFile(dir & splitfname(xmlnode.GetAttribute("ICON8"), ","c))
         End If
         If xmlnode.HasAttribute("ICON3") Then
-            img(0) = Image.FromFile(dir & splitfname(xmlnode.GetAttribute("ICON3"), ","c))
+            img(3) = Image.FromFile(dir & splitfname(xmlnode.GetAttribute("ICON3"), ","c))
         End If
 
         If xmlnode.HasAttribute("Computer") Then
-            img(0) = Image.FromFile(dir & splitfname(xmlnode.GetAttribute("Computer"), ","c))
+            img(4) = Image.FromFile(dir & splitfname(xmlnode.GetAttribute("Computer"), ","c))
         End If
 
 
         If xmlnode.HasAttribute("Recylebinempty") Then
-            img(0) = Image.FromFile(dir & splitfname(xmlnode.GetAttribute("Recylebinempty"), ","c))
+            img(5) = Image.FromFile(dir & splitfname(xmlnode.GetAttribute("Recylebinempty"), ","c))
         End If
 
     End Sub

@@ -270,6 +270,8 @@ Partial Public Class Form6
             x1 = i * 5
             ' Maps 0-100 % onto 130-0 px, top being 100 %. 40 % gives y = 78.
             y1 = 130 - usageh(i) * 130 / 100
+            ' The line starts at the first sample.
+            If i = 0 Then x2 = x1 : y2 = y1
             g.DrawLine(Pens.Aquamarine, x2, y2, x1, y1)
             x2 = x1
             y2 = y1
@@ -341,7 +343,8 @@ Partial Public Class Form6
         g.FillPie(Brushes.Cyan, 0, 0, 58, 58, 270, fr)
 
         g.Dispose()
-        y = total / 3
+        ' total holds degrees of the three pies; the cut-offs below are percent.
+        y = total / 3 * 100 / 360
         If y < 30 Then
             PictureBox19.Image = Form1.img(1)
         ElseIf y < 70 Then
@@ -434,10 +437,11 @@ Partial Public Class Form6
 #Region "SetBackground"
 
     ''' <summary>
-    ''' DIRC must have a slot for every drive. RunWorkerAsync throws while a search is still
-    ''' running, so the button must not start a second one.
+    ''' DIRC must have a slot for every drive. While a search is still running the button starts
+    ''' no second one.
     ''' </summary>
     Private Sub StButton18_Click(sender As Object, e As EventArgs) Handles StButton18.Click
+        If BackgroundWorker1.IsBusy Then Exit Sub
         DIRCP = 0
         ListView3.Items.Clear()
         Dim i As Int16
@@ -495,9 +499,10 @@ Partial Public Class Form6
             ' Length is rounded to whole KB, so 1536 bytes gives 2.
             len = abc.Length / 1024
 
-            ' The line is score, path, size in KB and last write time, each followed by a comma,
-            ' because splits drops the final character of whatever field it returns.
-            bw1.Items.Add(Str(compare1) & "," & tempc & "," & Str(len) & "," & abc.LastWriteTime.ToString & ",")
+            ' The line is score, path, size in KB and last write time, each followed by a bar,
+            ' which no Windows path holds, because splits drops the final character of whatever
+            ' field it returns.
+            bw1.Items.Add(Str(compare1) & "|" & tempc & "|" & Str(len) & "|" & abc.LastWriteTime.ToString & "|")
         End If
     End Sub
     ''' <summary>
@@ -527,9 +532,9 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Returns the zero-based field index of a comma-separated line. Each field is collected with
-    ''' its closing comma, which the last step drops, so every field, the last included, must end in
-    ''' a comma. If index names no field, Strings.Left gets length -1 and throws.
+    ''' Returns the zero-based field index of a bar-separated line. Each field is collected with
+    ''' its closing bar, which the last step drops, so every field, the last included, must end in
+    ''' a bar. If index names no field, Strings.Left gets length -1 and throws.
     ''' </summary>
     Private Function splits(s As String, index As Int16) As String
         Dim c As Char
@@ -537,7 +542,7 @@ Partial Public Class Form6
         Dim i As Int16
         For Each c In s
             If i = index Then splits += c
-            If c = "," Then
+            If c = "|" Then
                 i += 1
             End If
         Next
@@ -549,7 +554,10 @@ Partial Public Class Form6
     Private Sub Timer9_Tick(sender As Object, e As EventArgs) Handles Timer9.Tick
         If t9state = 3 Then
             Dim i As Int16
-            For i = 0 To bw1.Items.Count - 1
+            ' Only the rows copied here leave bw1; rows that the search adds meanwhile wait for
+            ' the next tick.
+            Dim copied As Int16 = bw1.Items.Count
+            For i = 0 To copied - 1
                 Dim t2 As String
                 t2 = bw1.Items(i).ToString
                 Dim trt As ListViewItem = ListView3.Items.Add(splits(t2, 0))
@@ -558,7 +566,9 @@ Partial Public Class Form6
                 trt.SubItems.Add(splits(t2, 3))
                 trt = Nothing
             Next
-            bw1.Items.Clear()
+            For i = copied - 1 To 0 Step -1
+                bw1.Items.RemoveAt(i)
+            Next
         End If
 
         If t9state = 4 Then

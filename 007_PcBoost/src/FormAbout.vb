@@ -46,6 +46,7 @@ Public Class FormAbout
         ' The designer leaves Interval at its default of 100 ms, so the first credit shows almost
         ' at once and later ones every 2 s.
         Me.Timer1.Interval = 2000
+        Me.PictureBox1.Image?.Dispose()
         Me.PictureBox1.Image = System.Drawing.Image.FromFile(Me.than(Me.cur, 0))
         Me.Label7.Text = Me.than(Me.cur, 1)
         Me.Label8.Text = Me.than(Me.cur, 2)

@@ -6,6 +6,7 @@ Imports Pc_Boost
 Public Class AppearanceTests
     Const Themes As String = Root & "\Settings\Apperance\theme"
     Const DesktopIcon As String = "HKEY_CURRENT_USER\Software\Classes\CLSID\{59031a47-3f72-44a7-89c5-5595fe6b30ee}\DefaultIcon"
+    Public Const RecycleBinIcon As String = "HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon"
 
     Private Function AppearanceSection() As Form1
         Dim f As Form1 = MainWindow()
@@ -39,6 +40,9 @@ Public Class AppearanceTests
                  Assert.Equal(Folder & "Themes\Default\Wallpaper.jpg", Registry.GetValue(Root & "\Settings\Apperance\Wallpaper\Collection", "list 0", Nothing))
                  Assert.Equal("null", Registry.GetValue(Root & "\Settings\Apperance\Wallpaper\Collection", "list 1", Nothing))
                  Assert.Equal("1", Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", Nothing))
+                 Assert.Equal(RegistryValueKind.DWord, Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\DWM").GetValueKind("Composition"))
+                 Assert.Equal(Folder & "Themes\Default\rempty.ico, 0", Registry.GetValue(RecycleBinIcon, "empty", Nothing))
+                 Assert.Equal(Folder & "Themes\Default\rfull.ico, 0", Registry.GetValue(RecycleBinIcon, "full", Nothing))
                  Dim colour As New Form1.DwmColorParams
                  Form1.DwmpGetColorizationParameters(colour)
                  Assert.Equal(1802811644UI, colour.ColorizationColor)
@@ -182,6 +186,20 @@ Public Class AppearanceTests
                  Assert.True(f.CheckBox83.Checked)
                  Assert.Equal(6, f.ComboBox10.SelectedIndex)
                  Assert.Equal(2, f.ComboBox9.SelectedIndex)
+                 ' Single picture mode without a picture saves the rest.
+                 f.RadioButton23.Checked = True
+                 f.ListView6.Items.Clear()
+                 f.ComboBox10.SelectedIndex = 4
+                 Fire(f.StButton65)
+                 Assert.Equal(4, Registry.GetValue(Root & "\Settings\Apperance\logon", "delay", Nothing))
+                 ' Folder mode shows a thumbnail for each stored picture.
+                 Registry.SetValue(Root & "\Settings\Apperance\logon", "change", 3)
+                 Registry.SetValue(Root & "\Settings\Apperance\logon\Collection", "list 0", Folder & "Themes/Default/Wallpaper.jpg")
+                 Registry.SetValue(Root & "\Settings\Apperance\logon\Collection", "list 1", Folder & "Themes/Default/Logon.jpg")
+                 Registry.SetValue(Root & "\Settings\Apperance\logon\Collection", "list 2", "null")
+                 Fire(f.StButton4)
+                 Assert.Equal(2, f.ListView6.Items.Count)
+                 Assert.Equal(2, f.ListView6.LargeImageList.Images.Count)
 
                  Fire(f.StButton5)
                  f.CheckBox86.Checked = True
@@ -193,6 +211,35 @@ Public Class AppearanceTests
                  Assert.True(f.CheckBox86.Checked)
                  Assert.False(f.CheckBox85.Checked)
                  Assert.Equal(300D, f.NumericUpDown18.Value)
+                 ' Start menu items: menu alone, icon alone, neither.
+                 Dim choices = {(f.CheckBox89, f.CheckBox88, True, False), (f.CheckBox90, f.CheckBox94, False, True), (f.CheckBox91, f.CheckBox95, False, False)}
+                 For Each c In choices
+                     c.Item1.Checked = c.Item3
+                     c.Item2.Checked = c.Item4
+                 Next
+                 Fire(f.StButton86)
+                 Fire(f.StButton1)
+                 Fire(f.StButton5)
+                 Assert.Equal(choices.Select(Function(c) (c.Item3, c.Item4)), choices.Select(Function(c) (c.Item1.Checked, c.Item2.Checked)))
+                 ' Change Icon with no item chosen does nothing.
+                 f.ComboBox11.SelectedIndex = -1
+                 Fire(f.StButton88)
              End Sub)
+    End Sub
+
+    <Fact>
+    Sub ListsWithoutTheirKeysOpenEmpty()
+        Dim opened As Task = Task.Run(Sub() OnUi(Sub()
+                                                     Dim f As Form1 = MainWindow()
+                                                     For Each key In {"theme", "Wallpaper\Collection"}
+                                                         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\RalviVex Softwares\PC Boost\Settings\Apperance\" & key)
+                                                     Next
+                                                     Fire(f.PictureBox18)
+                                                     Assert.Empty(f.ComboBox12.Items)
+                                                     Fire(f.StButton2)
+                                                     Fire(f.StButton118)
+                                                     Assert.Empty(Application.OpenForms.OfType(Of Form6).Single().ComboBox12.Items)
+                                                 End Sub))
+        Assert.True(opened.Wait(120000))
     End Sub
 End Class

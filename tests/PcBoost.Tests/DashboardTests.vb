@@ -19,6 +19,12 @@ Public Class DashboardTests
                  Assert.Equal(200UI, (colour.ColorizationColor >> 16) And 255UI)
                  Fire(d.StButton16)
                  Assert.Equal(2, Registry.GetValue(Root & "\Settings\Memory\RAMBoost", "Level", Nothing))
+                 ' Disks at 20 % (read and write 10 % each) are in light use.
+                 For Each value In {"CR", "CW", "DR", "DW", "ER", "EW"}
+                     Registry.SetValue(Root & "\Settings\Disk\Status", value, 10)
+                 Next
+                 Fire(d.Timer5, "OnTick")
+                 Assert.Same(f.img(1), d.PictureBox19.Image)
              End Sub)
     End Sub
 
@@ -33,6 +39,7 @@ Public Class DashboardTests
                  Dim d As Form6 = Application.OpenForms.OfType(Of Form6).Single()
                  d.TextBox1.Text = "pcboostneedle"
                  Fire(d.StButton18)
+                 Fire(d.StButton18) ' while the first search runs
                  WaitFor(Function() Not d.BackgroundWorker1.IsBusy, 600)
                  Fire(d.Timer9, "OnTick")
                  Assert.Contains(dir & "/pcboostneedle.txt", d.ListView3.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
@@ -54,12 +61,14 @@ Public Class DashboardTests
                  Registry.SetValue(Root & "\Settings\Apperance\theme", "list1", "null")
                  Fire(f.StButton118)
                  Dim d As Form6 = Application.OpenForms.OfType(Of Form6).Single()
+                 Assert.Equal(&HFCFCFC, d.StButton94.BaseColor.ToArgb() And &HFFFFFF)
                  Fire(d.StButton11)
                  Assert.Equal(Folder & "Themes\Dash\Wallpaper.jpg", Registry.GetValue(Root & "\Settings\Apperance\Wallpaper\Collection", "list 0", Nothing))
                  Assert.Equal(Folder & "Themes\Dash\Logon.jpg", Registry.GetValue(Root & "\Settings\Apperance\logon\Collection", "list 0", Nothing))
                  Dim colour As New Form6.DwmColorParams
                  Form6.DwmpGetColorizationParameters(colour)
                  Assert.Equal(1425865980UI, colour.ColorizationColor)
+                 Assert.Equal(Folder & "Themes\Dash\rempty.ico, 0", Registry.GetValue(AppearanceTests.RecycleBinIcon, "empty", Nothing))
                  Assert.True(d.Visible)
                  Assert.Equal(10000, f.Left)
              End Sub)

@@ -50,6 +50,7 @@ Public Class DiskTests
                  f.TextBox2.Text = "report"
                  f.RadioButton13.Checked = True
                  Fire(f.StButton36)
+                 Fire(f.StButton36) ' while the first search runs
                  WaitFor(Function() Not f.BackgroundWorker2.IsBusy AndAlso f.ListView3.Items.Count > 0)
                  Assert.Equal({Path.Combine(dir, "report.jpg"), Path.Combine(dir, "report2.JPG")}, f.ListView3.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).OrderBy(Function(n) n))
              End Sub)
@@ -83,6 +84,7 @@ Public Class DiskTests
                  Assert.Matches("^SONG \[[0-2]\] \[Audio\]\.mp3$", Path.GetFileName(Directory.GetFiles(Path.Combine(dir, "Audio")).Single()))
                  Assert.False(File.Exists(Path.Combine(dir, "song.mp3")))
                  Fire(f.StButton44)
+                 Fire(f.StButton44) ' while the first rollback runs
                  WaitFor(Function() Not f.StButton44.Visible)
                  Assert.Equal({"Holiday photo.jpg", "my notes.txt", "song.mp3"}, Directory.GetFiles(dir).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
                  Assert.Empty(Directory.GetDirectories(dir))
@@ -93,6 +95,9 @@ Public Class DiskTests
     Sub ArrangeInPlaceRenamesEachFileInItsOwnFolder()
         Dim dir As String = MadeFolder("pcboost-inplace")
         File.WriteAllBytes(Path.Combine(dir, "beach.png"), New Byte(2047) {})
+        ' A file without an extension, in a folder whose name has a dot.
+        Directory.CreateDirectory(Path.Combine(dir, "v1.2"))
+        File.WriteAllBytes(Path.Combine(dir, "v1.2", "notes"), New Byte(1023) {})
         OnUi(Sub()
                  Dim f As Form1 = DiskSection()
                  Fire(f.StButton5)
@@ -104,9 +109,11 @@ Public Class DiskTests
                  Fire(f.StButton43)
                  WaitFor(Function() f.StButton43.ButtonText = "Finish")
                  Assert.Equal({"beach [2KB].png"}, Directory.GetFiles(dir).Select(Function(p) Path.GetFileName(p)))
+                 Assert.Equal({"notes [1KB]"}, Directory.GetFiles(Path.Combine(dir, "v1.2")).Select(Function(p) Path.GetFileName(p)))
                  Fire(f.StButton44)
                  WaitFor(Function() Not f.StButton44.Visible)
                  Assert.Equal({"beach.png"}, Directory.GetFiles(dir).Select(Function(p) Path.GetFileName(p)))
+                 Assert.Equal({"notes"}, Directory.GetFiles(Path.Combine(dir, "v1.2")).Select(Function(p) Path.GetFileName(p)))
              End Sub)
     End Sub
 

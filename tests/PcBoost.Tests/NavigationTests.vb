@@ -68,6 +68,12 @@ Public Class NavigationTests
                  Assert.Equal(345, f.PictureBox39.Width)
                  Assert.Equal(" 25 %", f.Label28.Text)
                  Assert.Equal(115, f.PictureBox33.Width)
+                 ' The RAM restrictions open with their defaults where nothing was saved yet.
+                 Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\RalviVex Softwares\PC Boost\Settings\Processor\maxram", False)
+                 Fire(f.StButton3)
+                 Assert.True(f.GroupBox24.Visible)
+                 Assert.True(f.CheckBox59.Checked)
+                 Assert.False(f.CheckBox60.Checked)
              End Sub)
     End Sub
 
@@ -148,6 +154,8 @@ Public Class NavigationTests
                  editor.lvProcesses.Items(0).Selected = True
                  Fire(editor.lvProcesses, "OnDoubleClick")
                  Dim path As String = editor.ListView1.Items(0).SubItems(1).Text
+                 ' A list saved for the first time has no key yet.
+                 Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\RalviVex Softwares\PC Boost\Settings\Processor\" & f.pcur & "\List", False)
                  Fire(editor.StButton3)
                  editor.Close()
                  Fire(f.StButton10)

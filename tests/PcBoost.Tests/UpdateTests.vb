@@ -16,6 +16,8 @@ Public Class UpdateTests
 
     Private Shared Function CheckedForUpdates() As Form1
         Dim f As Form1 = MainWindow()
+        ' The first check on a machine makes the download folder itself.
+        IO.Directory.Delete(f.systemDrive & "temp\update", True)
         Fire(f.PictureBox22)
         Fire(f.StButton52)
         WaitFor(Function() Not f.Timer11.Enabled)

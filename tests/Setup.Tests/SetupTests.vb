@@ -6,9 +6,15 @@ Public Class SetupTests
 
     <Fact>
     Sub Button1WritesTheDefaultTree()
+        ' The cleaner's folders lie on Windows' own drive, whatever the screen saver setting.
+        Dim drive As String = IO.Path.Combine(IO.Path.GetTempPath(), "pcboost-systemdrive")
+        Environment.SetEnvironmentVariable("SystemDrive", drive)
+        Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "SCRNSAVE.EXE", "C:\Windows\system32\Mystify.scr")
         Using f As New Form1()
             Fire(f.Button1)
         End Using
+        Environment.SetEnvironmentVariable("SystemDrive", Nothing)
+        Assert.Equal(drive & "\temp", Registry.GetValue(Root & "\Settings\Disk\clener\list", "item 0", Nothing))
         Assert.Equal(Application.StartupPath & "\", Registry.GetValue(Root, "Location", Nothing))
         Assert.Equal(3, Registry.GetValue(Root & "\Settings\Processor\TTime", "Value", Nothing))
         Assert.Equal("4", Registry.GetValue(Root & "\Settings\Disk\clener\list", "count", Nothing))
