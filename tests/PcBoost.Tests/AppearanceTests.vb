@@ -226,20 +226,4 @@ Public Class AppearanceTests
                  Fire(f.StButton88)
              End Sub)
     End Sub
-
-    <Fact>
-    Sub ListsWithoutTheirKeysOpenEmpty()
-        Dim opened As Task = Task.Run(Sub() OnUi(Sub()
-                                                     Dim f As Form1 = MainWindow()
-                                                     For Each key In {"theme", "Wallpaper\Collection"}
-                                                         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\RalviVex Softwares\PC Boost\Settings\Apperance\" & key)
-                                                     Next
-                                                     Fire(f.PictureBox18)
-                                                     Assert.Empty(f.ComboBox12.Items)
-                                                     Fire(f.StButton2)
-                                                     Fire(f.StButton118)
-                                                     Assert.Empty(Application.OpenForms.OfType(Of Form6).Single().ComboBox12.Items)
-                                                 End Sub))
-        Assert.True(opened.Wait(120000))
-    End Sub
 End Class

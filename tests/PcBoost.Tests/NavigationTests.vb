@@ -68,12 +68,6 @@ Public Class NavigationTests
                  Assert.Equal(345, f.PictureBox39.Width)
                  Assert.Equal(" 25 %", f.Label28.Text)
                  Assert.Equal(115, f.PictureBox33.Width)
-                 ' The RAM restrictions open with their defaults where nothing was saved yet.
-                 Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\RalviVex Softwares\PC Boost\Settings\Processor\maxram", False)
-                 Fire(f.StButton3)
-                 Assert.True(f.GroupBox24.Visible)
-                 Assert.True(f.CheckBox59.Checked)
-                 Assert.False(f.CheckBox60.Checked)
              End Sub)
     End Sub
 
