@@ -251,13 +251,14 @@ err:
         CheckedListBox1.Items.Clear()
         Dim keyName As String
 
-        For Each keyName In Registry.LocalMachine.OpenSubKey _
-            ("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").GetValueNames
+        Using run As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+            For Each keyName In run.GetValueNames
 
-            CheckedListBox1.Items.Add(keyName + " " + vbTab + "Location" + _
-            Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Run", keyName, ""), True)
+                CheckedListBox1.Items.Add(keyName + " " + vbTab + "Location" + _
+                Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Run", keyName, ""), True)
 
-        Next
+            Next
+        End Using
         Label121.Text = "System Services"
         Label122.Text = "System services are running on system .Removing unwanted services will increase system performance"
         CheckedListBox3.Visible = True

@@ -200,6 +200,15 @@ Public Class AppearanceTests
                  Fire(f.StButton4)
                  Assert.Equal(2, f.ListView6.Items.Count)
                  Assert.Equal(2, f.ListView6.LargeImageList.Images.Count)
+                 ' A chosen folder gives its pictures, whatever the case of their extension.
+                 Dim pictures As String = Path.Combine(Path.GetTempPath(), "pcboost-logon")
+                 Directory.CreateDirectory(pictures)
+                 File.Copy(Folder & "Themes/Default/Logon.jpg", Path.Combine(pictures, "Night.JPG"), True)
+                 File.Copy(Folder & "Themes/Default/Logon.jpg", Path.Combine(pictures, "day.jpg"), True)
+                 f.FolderBrowserDialog1.SelectedPath = pictures
+                 ConfirmNextFolderDialog()
+                 Fire(f.StButton66)
+                 Assert.Equal(2, f.ListView6.Items.Count)
 
                  Fire(f.StButton5)
                  f.CheckBox86.Checked = True

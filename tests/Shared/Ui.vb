@@ -77,4 +77,15 @@ Module Dialogs
                                All(dialog).OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
                            End Sub
     End Sub
+
+    ''' <summary>The user's side of the next folder dialog: confirms the folder it opens on.</summary>
+    Sub ConfirmNextFolderDialog()
+        Dim t As New Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
+        AddHandler t.Tick, Sub()
+                               Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.GetType().Name = "DialogForm")
+                               If dialog Is Nothing Then Exit Sub
+                               t.Dispose()
+                               All(dialog).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                           End Sub
+    End Sub
 End Module
