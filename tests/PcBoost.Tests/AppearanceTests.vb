@@ -206,7 +206,7 @@ Public Class AppearanceTests
                  File.Copy(Folder & "Themes/Default/Logon.jpg", Path.Combine(pictures, "Night.JPG"), True)
                  File.Copy(Folder & "Themes/Default/Logon.jpg", Path.Combine(pictures, "day.jpg"), True)
                  f.FolderBrowserDialog1.SelectedPath = pictures
-                 ConfirmNextFolderDialog()
+                 AnswerNextDialog()
                  Fire(f.StButton66)
                  Assert.Equal(2, f.ListView6.Items.Count)
 

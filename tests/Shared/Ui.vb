@@ -56,7 +56,7 @@ Module Ui
     End Sub
 End Module
 
-''' <summary>The user's side of the next file dialog: types a name and confirms.</summary>
+''' <summary>The user's side of the next file or folder dialog: types a name, if any, and confirms.</summary>
 Module Dialogs
     Private Iterator Function All(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls
@@ -67,25 +67,15 @@ Module Dialogs
         Next
     End Function
 
-    Sub AnswerNextDialog(fileName As String)
+    ''' <summary>A folder dialog (no fileName) is confirmed on the folder it opens on.</summary>
+    Sub AnswerNextDialog(Optional fileName As String = Nothing)
         Dim t As New Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
         AddHandler t.Tick, Sub()
                                Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.GetType().Name = "DialogForm")
                                If dialog Is Nothing Then Exit Sub
                                t.Dispose()
-                               All(dialog).OfType(Of ComboBox).First(Function(b) b.Parent Is dialog AndAlso b.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                               All(dialog).OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
-                           End Sub
-    End Sub
-
-    ''' <summary>The user's side of the next folder dialog: confirms the folder it opens on.</summary>
-    Sub ConfirmNextFolderDialog()
-        Dim t As New Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
-        AddHandler t.Tick, Sub()
-                               Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.GetType().Name = "DialogForm")
-                               If dialog Is Nothing Then Exit Sub
-                               t.Dispose()
-                               All(dialog).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                               If fileName IsNot Nothing Then All(dialog).OfType(Of ComboBox).First(Function(b) b.Parent Is dialog AndAlso b.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                               All(dialog).OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open" OrElse b.Text = "OK").PerformClick()
                            End Sub
     End Sub
 End Module
