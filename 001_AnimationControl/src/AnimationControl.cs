@@ -16,7 +16,7 @@ namespace AnimationControl
 		private const int ACN_STOP         = 2;
 		private const int ACN_START         = 1;
 		private const int ACS_TRANSPARENT   = 2;
-		private const int WS_VISIBLE        = 268435456;
+		private const int WS_VISIBLE        = 0x10000000;
 		private const int WS_CHILD          = 0x40000000;
 	
 		[DllImport("user32.dll", CharSet = CharSet.Ansi)]
@@ -101,7 +101,7 @@ namespace AnimationControl
 				if((null != _fileName) && _fileName.Length>0)
 				{
 
-					SendMessage(_window.Handle,ACM_OPEN,0,(string)value);
+					SendMessage(_window.Handle,ACM_OPEN,0,value);
 
 					// AutoStart is read only here, so changing it after a clip is open has no
 					// effect until FileName is set again.
@@ -148,9 +148,9 @@ namespace AnimationControl
 		/// to 10 this gives 0x000A0002; for from 0 and to -1 it gives 0xFFFF0000, which the
 		/// animation control reads as "through the last frame".
 		/// </summary>
-		private int MakeDWord(int a, int b)
+		private int MakeDWord(int low, int high)
 		{
-			return ((a|(b*0x10000)));
+			return ((low|(high*0x10000)));
 		}
 		protected override void WndProc(ref Message m) 
 		{
