@@ -64,10 +64,10 @@ Module globals
     ''' <summary>
     ''' Only works on a table from getStructure, the one with Property and Value columns.
     ''' </summary>
-    Public Sub addRow(ByRef dt As DataTable, ByVal p As String, ByVal v As String)
+    Public Sub addRow(ByRef dt As DataTable, ByVal propertyName As String, ByVal value As String)
         Dim dr As DataRow = dt.NewRow
-        dr.Item("Property") = p
-        dr.Item("Value") = v
+        dr.Item("Property") = propertyName
+        dr.Item("Value") = value
         dt.Rows.Add(dr)
     End Sub
 
