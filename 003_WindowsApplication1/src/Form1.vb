@@ -8,7 +8,7 @@ Imports Microsoft.Win32
 Public Class Form1
 
     Public systemDrive As String
-    Public installtionDirectory As String
+    Public installationDirectory As String
     Public installationDrive As String
     ''' <summary>
     ''' This is never assigned, so it stays Nothing. GetValue then returns Nothing when the value
@@ -23,21 +23,21 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The drive Windows runs from, e.g. "C:\", wherever the documents folder lies.
         systemDrive = Environment.GetEnvironmentVariable("SystemDrive") & "\"
-        installtionDirectory = Application.StartupPath()
+        installationDirectory = Application.StartupPath()
         ' This keeps only the drive letter, with no colon or backslash, e.g. "D" from "D:\Tools".
         installationDrive = (Microsoft.VisualBasic.Left(Application.StartupPath, 1))
         Dim i As Short
-        Dim scn As String
+        Dim screenSaverLetter As String
         ' This is the first character of the current user's screen saver setting.
-        scn = (Microsoft.VisualBasic.Mid(Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "SCRNSAVE.EXE", defaultValue), 1, 1))
+        screenSaverLetter = (Microsoft.VisualBasic.Mid(Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "SCRNSAVE.EXE", defaultValue), 1, 1))
         ' Install Scan 
         Registry.LocalMachine.CreateSubKey("SOFTWARE\RalviVex Softwares\PC Boost")
         Registry.LocalMachine.CreateSubKey("SOFTWARE\RalviVex Softwares\PC Boost\Settings")
-        scn = (Microsoft.VisualBasic.Mid(Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "SCRNSAVE.EXE", defaultValue), 1, 1))
+        screenSaverLetter = (Microsoft.VisualBasic.Mid(Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "SCRNSAVE.EXE", defaultValue), 1, 1))
         Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost", "Drive", installationDrive)
         ' StartupPath has no trailing backslash, so one is added. Readers can then append file
         ' names directly, e.g. "C:\Tools" is stored as "C:\Tools\".
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost", "Location", installtionDirectory & "\")
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost", "Location", installationDirectory & "\")
         ' Install the Wallapaper
         Dim wallpaper As String
         Registry.LocalMachine.CreateSubKey("SOFTWARE\RalviVex Softwares\PC Boost\Settings\Wallpaper")
@@ -196,7 +196,7 @@ Public Class Form1
         Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Settings\Disk\clener\list", "item" & Str(i), systemDrive & "Windows\Temp")
         i += 1
         Dim tempdir As String
-        tempdir = gettempdir(FileIO.SpecialDirectories.CurrentUserApplicationData.ToString) & "\AppData\Local\Temp"
+        tempdir = getprofiledir(FileIO.SpecialDirectories.CurrentUserApplicationData.ToString) & "\AppData\Local\Temp"
         Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\RalviVex Softwares\PC Boost\Settings\Disk\clener\list", "item" & Str(i), tempdir)
         i += 1
         ' After four items i is 4. Because i is a Short rather than an Integer, SetValue stores it
@@ -288,7 +288,7 @@ Public Class Form1
 
         End Try
     End Sub
-    Private Function gettempdir(ByVal dir As String) As String
+    Private Function getprofiledir(ByVal dir As String) As String
         Dim cntr As String
         Dim retstr As String
         For Each ch As Char In dir
