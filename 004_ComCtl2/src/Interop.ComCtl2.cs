@@ -7,7 +7,7 @@ namespace ComCtl2
     using System.Runtime.InteropServices;
     using System.Security;
 
-    [ComImport, Guid("FF3626A0-1B7B-11CF-9D53-00AA003C9CB6"), TypeLibType((short) 0x10d0), DefaultMember("Value")]
+    [ComImport, Guid("FF3626A0-1B7B-11CF-9D53-00AA003C9CB6"), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable), DefaultMember("Value")]
     public interface IUpDown
     {
         /// <summary>
@@ -19,7 +19,7 @@ namespace ComCtl2
         /// PreserveSig stops a failing HRESULT from becoming an exception, so a failed about box is
         /// silent. DispId -552 is the standard OLE about-box dispatch id.
         /// </summary>
-        [DispId(-552), TypeLibFunc((short) 0x40), PreserveSig, MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(-552), TypeLibFunc(TypeLibFuncFlags.FHidden), PreserveSig, MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         void AboutBox();
         [DispId(0x610), MethodImpl(MethodImplOptions.InternalCall)]
         void OLEDrag();
@@ -30,7 +30,7 @@ namespace ComCtl2
     {
     }
 
-    [TypeLibType((short) 0x10), ComVisible(false)]
+    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
     public interface DUpDownEvents_Event
     {
     }
@@ -66,7 +66,7 @@ namespace ComCtl2
     /// The source-interface list is separated by null characters and ends with a double null.
     /// Dropping the trailing "\0\0" breaks event hookup for DUpDownEvents.
     /// </summary>
-    [ComImport, ComSourceInterfaces("ComCtl2.DUpDownEvents\0\0"), DefaultMember("Value"), Guid("026371C0-1B7C-11CF-9D53-00AA003C9CB6"), TypeLibType((short) 0x26), ClassInterface(ClassInterfaceType.None)]
+    [ComImport, ComSourceInterfaces("ComCtl2.DUpDownEvents\0\0"), DefaultMember("Value"), Guid("026371C0-1B7C-11CF-9D53-00AA003C9CB6"), TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl), ClassInterface(ClassInterfaceType.None)]
     public class UpDownClass : IUpDown, UpDown, DUpDownEvents_Event
     {
         /// <summary>
@@ -75,13 +75,13 @@ namespace ComCtl2
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall), DispId(4), SpecialName]
         public virtual extern void let_BuddyControl([In, MarshalAs(UnmanagedType.Struct)] object pvarBuddyCtl);
-        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(-552), TypeLibFunc((short) 0x40)]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(-552), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void AboutBox();
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x610)]
         public virtual extern void OLEDrag();
     }
 
-    [ComImport, Guid("2334D2B1-713E-11CF-8AE5-00AA00C00905"), TypeLibType((short) 0x10d0)]
+    [ComImport, Guid("2334D2B1-713E-11CF-8AE5-00AA00C00905"), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
     public interface IVBDataObject
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1)]
@@ -98,7 +98,7 @@ namespace ComCtl2
         void SetData([Optional, MarshalAs(UnmanagedType.Struct), In] object vValue, [Optional, MarshalAs(UnmanagedType.Struct), In] object vFormat);
     }
 
-    [ComImport, Guid("2334D2B3-713E-11CF-8AE5-00AA00C00905"), TypeLibType((short) 0x10d0)]
+    [ComImport, Guid("2334D2B3-713E-11CF-8AE5-00AA00C00905"), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
     public interface IVBDataObjectFiles : IEnumerable
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(2)]
@@ -111,7 +111,7 @@ namespace ComCtl2
         /// DispId -4 is the standard new-enum id. The custom marshaler wraps the returned
         /// IEnumVARIANT as an IEnumerator, which lets foreach walk the file list.
         /// </summary>
-        [DispId(-4), TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(-4), TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         IEnumerator GetEnumerator();
     }
