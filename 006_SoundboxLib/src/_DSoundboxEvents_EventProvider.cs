@@ -13,11 +13,11 @@ namespace SoundboxLib
         private void Init()
         {
             IConnectionPoint pConnPoint = null;
-            System.Guid _uuid = new System.Guid(new byte[] {174, 228, 17, 164, 15, 228, 29, 72, 153, 192, 12, 19, 103, 193, 38, 105});
+            System.Guid _uuid = typeof(_DSoundboxEvents).GUID;
             // Looks up the event source by its interface id, so Init must run after the
             // constructor has set the container.
             m_ConnectionPointContainer.FindConnectionPoint(ref _uuid, out pConnPoint);
-            m_ConnectionPoint = ((IConnectionPoint)(pConnPoint));
+            m_ConnectionPoint = pConnPoint;
             m_aEventSinkHelpers = new ArrayList();
         }
         
