@@ -14,9 +14,9 @@ Public Class BackgroundTests
                 For i = 1 To 91
                     Fire(f.Timer1, "OnTick")
                 Next
-                Assert.Equal(270 - 90 * status, f.k2)
+                Assert.Equal(270 - 90 * status, f.sweepAngle)
             Next
-            Assert.Equal(271, f.k1)
+            Assert.Equal(271, f.startAngle)
             Assert.False(f.Timer1.Enabled)
         End Using
     End Sub
