@@ -140,7 +140,7 @@ Partial Public Class Form1
         On Error Resume Next
         ' These are reset first, so if the size read fails, freespace stays 0 instead of keeping
         ' the previous drive's figure.
-        asd = 0
+        pieSweep = 0
         freespace = 0
         Dim Drive() As IO.DriveInfo
         Dim dn As Short = 0

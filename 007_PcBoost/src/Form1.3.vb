@@ -137,7 +137,7 @@ L0:
         On Error Resume Next
         ' With no stored choice, "change" defaults to 1 and "stdcolor" defaults to 3.
         Dim type As Short = CShort(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\color", "change", 1))
-        Dim set1 As Short = CShort(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\color", "stdcolor", 3))
+        Dim preset As Short = CShort(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\color", "stdcolor", 3))
         If type = 1 Then
             RadioButton27.Checked = True
             ' The handler is called directly so its work runs even when the button was already
@@ -148,37 +148,37 @@ L0:
             RadioButton28_CheckedChanged(notusedb, e)
             ' Preset numbers map to the buttons that store them (9 is StButton75, 16 is
             ' StButton82). Any number outside 1 to 16 applies no preset.
-            If set1 = 1 Then
+            If preset = 1 Then
                 StButton67_Click(notusedb, e)
-            ElseIf set1 = 2 Then
+            ElseIf preset = 2 Then
                 StButton68_Click(notusedb, e)
-            ElseIf set1 = 3 Then
+            ElseIf preset = 3 Then
                 StButton69_Click(notusedb, e)
-            ElseIf set1 = 4 Then
+            ElseIf preset = 4 Then
                 StButton70_Click(notusedb, e)
-            ElseIf set1 = 5 Then
+            ElseIf preset = 5 Then
                 StButton71_Click(notusedb, e)
-            ElseIf set1 = 6 Then
+            ElseIf preset = 6 Then
                 StButton72_Click(notusedb, e)
-            ElseIf set1 = 7 Then
+            ElseIf preset = 7 Then
                 StButton73_Click(notusedb, e)
-            ElseIf set1 = 8 Then
+            ElseIf preset = 8 Then
                 StButton74_Click(notusedb, e)
-            ElseIf set1 = 9 Then
+            ElseIf preset = 9 Then
                 StButton75_Click(notusedb, e)
-            ElseIf set1 = 10 Then
+            ElseIf preset = 10 Then
                 StButton76_Click(notusedb, e)
-            ElseIf set1 = 11 Then
+            ElseIf preset = 11 Then
                 StButton77_Click(notusedb, e)
-            ElseIf set1 = 12 Then
+            ElseIf preset = 12 Then
                 StButton78_Click(notusedb, e)
-            ElseIf set1 = 13 Then
+            ElseIf preset = 13 Then
                 StButton79_Click(notusedb, e)
-            ElseIf set1 = 14 Then
+            ElseIf preset = 14 Then
                 StButton80_Click(notusedb, e)
-            ElseIf set1 = 15 Then
+            ElseIf preset = 15 Then
                 StButton81_Click(notusedb, e)
-            ElseIf set1 = 16 Then
+            ElseIf preset = 16 Then
                 StButton82_Click(notusedb, e)
             End If
         ElseIf type = 3 Then
@@ -486,17 +486,17 @@ L0:
             GroupBox23.Top = 82
             GroupBox23.Left = 165
             GroupBox23.Visible = True
-            Dim zwq As Short
+            Dim level As Short
             ' A missing level reads as 1. Levels outside 1 to 3 leave all three radio buttons
             ' unchanged.
-            zwq = CShort(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory\RAMBoost", "Level", 1))
-            If zwq = 1 Then
+            level = CShort(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory\RAMBoost", "Level", 1))
+            If level = 1 Then
                 RadioButton9.Checked = True
             End If
-            If zwq = 2 Then
+            If level = 2 Then
                 RadioButton10.Checked = True
             End If
-            If zwq = 3 Then
+            If level = 3 Then
                 RadioButton11.Checked = True
             End If
             CheckBox56.Checked = CBool(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory\RAMBoost", "Tactive", "False"))

@@ -24,17 +24,17 @@ Partial Public Class Form1
         If (active = 3) Then
             Dim graphic As Graphics = PictureBox36.CreateGraphics()
             graphic.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-            Dim reee As Long
-            reee = Val(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory", "Fvmemory", a))
-            reee = reee * 100 / Val(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory", "Tvmemory", a))
-            reee = 100 - reee
-            Label28.Text = Str(reee) & " %"
-            PictureBox33.Width = (reee * 460) / 100
-            reee = Val(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory", "Fram", a))
-            reee = reee * 100 / Val(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory", "Tram", a))
-            reee = 100 - reee
-            Label31.Text = Str(reee) & " %"
-            PictureBox39.Width = (reee * 460) / 100
+            Dim usedPercent As Long
+            usedPercent = Val(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory", "Fvmemory", a))
+            usedPercent = usedPercent * 100 / Val(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory", "Tvmemory", a))
+            usedPercent = 100 - usedPercent
+            Label28.Text = Str(usedPercent) & " %"
+            PictureBox33.Width = (usedPercent * 460) / 100
+            usedPercent = Val(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory", "Fram", a))
+            usedPercent = usedPercent * 100 / Val(Registry.GetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Memory", "Tram", a))
+            usedPercent = 100 - usedPercent
+            Label31.Text = Str(usedPercent) & " %"
+            PictureBox39.Width = (usedPercent * 460) / 100
             Dim avg As Short
             Dim i As Short
             Dim lastx As Short
@@ -49,9 +49,9 @@ Partial Public Class Form1
             ' the current value.
             avg = avg / 48
             Label37.Text = Str(avg) & " %"
-            ' reee holds the physical memory percentage at this point (Fram/Tram), so the history
+            ' usedPercent holds the physical memory percentage at this point (Fram/Tram), so the history
             ' graph charts RAM, not virtual memory.
-            usagehm(48) = reee
+            usagehm(48) = usedPercent
 
             ' Drawing done through CreateGraphics is not kept, so the background image is painted
             ' again each tick to erase the previous line.
@@ -110,18 +110,18 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Animates the disk pie one degree per tick, starting from 270 (the top). It stops once the
-    ''' swept share passes the used percentage. With freespace = 40, it stops when asd reaches 217,
-    ''' which is just over 60 %. asd is then reset so the next run starts from zero.
+    ''' swept share passes the used percentage. With freespace = 40, it stops when pieSweep reaches 217,
+    ''' which is just over 60 %. pieSweep is then reset so the next run starts from zero.
     ''' </summary>
     Private Sub Timer7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer7.Tick
         Dim graphic As Graphics = PictureBox42.CreateGraphics()
         graphic.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         graphic.FillPie(Brushes.Aqua, 0, 0, 150, 150, 0, 360)
-        graphic.FillPie(Brushes.Pink, 0, 0, 150, 150, 270, asd)
-        asd = asd + 1
-        If (100 - freespace < ((asd * 100) / 360)) Then
+        graphic.FillPie(Brushes.Pink, 0, 0, 150, 150, 270, pieSweep)
+        pieSweep = pieSweep + 1
+        If (100 - freespace < ((pieSweep * 100) / 360)) Then
             Timer7.Enabled = False
-            asd = 0
+            pieSweep = 0
         End If
         graphic.Dispose()
     End Sub
@@ -212,23 +212,21 @@ Partial Public Class Form1
     ''' passes every enabled filter. A filter whose checkbox or radio button is off lets every file
     ''' through.
     ''' </summary>
-    Private Sub ADDSUBDIR(ByVal DIRC As String)
+    Private Sub ADDSUBDIR(ByVal fileName As String)
 
-        Dim DIRL As String
-        Dim vef As Short
-        DIRL = DIRC
-        vef = compare(DIRL, TextBox2.Text)
-        If (vef > 89) Then
-            Dim nfi As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(DIRL)
+        Dim score As Short
+        score = compare(fileName, TextBox2.Text)
+        If (score > 89) Then
+            Dim nfi As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(fileName)
             '  code for check the file size
-            If (Not (CheckBox70.Checked)) Or ((nfi.Length > NumericUpDown13.Value * amul) And nfi.Length < (NumericUpDown14.Value * amul)) Then
+            If (Not (CheckBox70.Checked)) Or ((nfi.Length > NumericUpDown13.Value * sizeUnit) And nfi.Length < (NumericUpDown14.Value * sizeUnit)) Then
 
                 If (Not (CheckBox69.Checked)) Or ((nfi.LastWriteTime >= DateTimePicker1.Value) And (nfi.LastWriteTime <= DateTimePicker2.Value)) Then
 
                     Dim tstr As String 'check the file type
                     ' The type is taken from the last three characters of the path, in lower
                     ' case, as Windows names ignore letter case.
-                    tstr = LCase(Microsoft.VisualBasic.Right(DIRL, 3))
+                    tstr = LCase(Microsoft.VisualBasic.Right(fileName, 3))
 
                     If (Not (RadioButton16.Checked)) Or (tstr = "doc" Or tstr = "pts" Or tstr = "txt" Or tstr = "pdf" Or tstr = "psd" Or tstr = "dat") Then
 
@@ -239,15 +237,15 @@ Partial Public Class Form1
                                 If (Not (RadioButton13.Checked)) Or (tstr = "jpg" Or tstr = "png" Or tstr = "bmp" Or tstr = "psd" Or tstr = "gif" Or tstr = "tif") Then
 
                                     If (Not (RadioButton12.Checked)) Or (tstr = "exe") Then
-                                        Dim sizka As Long
+                                        Dim sizeKB As Long
                                         ' The size is stored in KB, rounded. For example, 1536
                                         ' bytes gives 2.
-                                        sizka = nfi.Length / 1024
+                                        sizeKB = nfi.Length / 1024
 
                                         ' Each record is "score|path|size|date|" with a trailing
                                         ' bar, which no Windows path holds. splits depends on that
                                         ' trailing bar to cut out each field.
-                                        bw1.Items.Add(Str(vef) + "|" + DIRL + "|" + Str(sizka) + "|" + nfi.LastWriteTime.ToString + "|")
+                                        bw1.Items.Add(Str(score) + "|" + fileName + "|" + Str(sizeKB) + "|" + nfi.LastWriteTime.ToString + "|")
                                     End If
                                 End If
                             End If
@@ -362,21 +360,21 @@ Partial Public Class Form1
         DateTimePicker2.Enabled = (CheckBox69.Checked)
     End Sub
     ''' <summary>
-    ''' Cycles the size unit through KB, MB, GB and bytes. Any other amul value resets the unit to
+    ''' Cycles the size unit through KB, MB, GB and bytes. Any other sizeUnit value resets the unit to
     ''' KB.
     ''' </summary>
     Private Sub Label62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label62.Click
-        If (amul = 1024) Then
-            amul = 1024 * 1024
+        If (sizeUnit = 1024) Then
+            sizeUnit = 1024 * 1024
             Label62.Text = "MB"
-        ElseIf (amul = (1024 * 1024)) Then
-            amul = 1024 * 1024 * 1024
+        ElseIf (sizeUnit = (1024 * 1024)) Then
+            sizeUnit = 1024 * 1024 * 1024
             Label62.Text = "GB"
-        ElseIf (amul = (1024 * 1024 * 1024)) Then
-            amul = 1
+        ElseIf (sizeUnit = (1024 * 1024 * 1024)) Then
+            sizeUnit = 1
             Label62.Text = "B"
         Else
-            amul = 1024
+            sizeUnit = 1024
             Label62.Text = "KB"
         End If
     End Sub

@@ -497,13 +497,13 @@ Last:
                 Dim byteBuffer(4095) As Byte
                 iByteSize = response.GetResponseStream.Read(byteBuffer, 0, 4096)
                 iExistLen = iExistLen + iByteSize
-                Dim tpe As Int16
-                Dim tpe2 As Int16
+                Dim filePercent As Int16
+                Dim totalPercent As Int16
                 ' A server that sends no length gives -1, which leaves this file's share at 0.
-                If iFileSize > 0 Then tpe = (CLng(iExistLen) * 100) / iFileSize
-                tpe2 = CDbl(i - 1) / (j * 7) * 100
-                tpe2 = tpe2 + (tpe / j)
-                BackgroundWorker3.ReportProgress(tpe2)
+                If iFileSize > 0 Then filePercent = (CLng(iExistLen) * 100) / iFileSize
+                totalPercent = CDbl(i - 1) / (j * 7) * 100
+                totalPercent = totalPercent + (filePercent / j)
+                BackgroundWorker3.ReportProgress(totalPercent)
 
                 If iByteSize = 0 Then
 

@@ -55,7 +55,7 @@ Partial Public Class Form1
     ' Colour channels and the falling channel of the animated background that Draw paints.
     Private cl2, cl3, cl4, cl5 As Integer
     ' Sweep of the disk pie (Timer7) and the free share of the selected drive (loaddisk).
-    Private asd As Short
+    Private pieSweep As Short
     Private freespace As Short
     Private processes As SortedList(Of String, Process)
     ' The processor rule list that Form5 edits, a subkey of Settings\Processor.
@@ -68,7 +68,7 @@ Partial Public Class Form1
     Dim smode As Short
     Dim upcurrent As Integer
     ' Size unit of the file search; Label62_Click cycles it.
-    Dim amul As Long = 1024
+    Dim sizeUnit As Long = 1024
     ' The wallpaper page: first slot shown, and the collection with its ticks.
     Dim wIndex As Integer
     Dim wName() As String
