@@ -10,7 +10,7 @@ Partial Public Class Form1
     Friend WithEvents AnimationControl1 As AnimationControl.AnimationControl
     Friend WithEvents Timer13 As System.Windows.Forms.Timer
 
-    Private Sub frmThumbnailToolbars_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' This runs once, on Shown, when the form's handle exists. The four buttons must already
         ' be created, or Nothing goes into the array.
         TaskbarManager.Instance.ThumbnailToolBars.AddButtons(Me.Handle, New ThumbnailToolBarButton() {tbutton1, tbutton2, tbutton3, tbutton4})
@@ -86,25 +86,25 @@ Partial Public Class Form1
         b.Dispose()
     End Sub
     ''' <summary>
-    ''' Returns, as a rounded percentage, the longest prefix of yy found anywhere in tt, ignoring
-    ''' case. For example, tt "NOTEPAD" and yy "NOTX" match on "NOT", giving 75. If yy is empty or
-    ''' longer than tt, the loops do not run and the result is 0.
+    ''' Returns, as a rounded percentage, the longest prefix of query found anywhere in text, ignoring
+    ''' case. For example, text "NOTEPAD" and query "NOTX" match on "NOT", giving 75. If query is empty or
+    ''' longer than text, the loops do not run and the result is 0.
     ''' </summary>
-    Function compare(ByVal tt As String, ByVal yy As String) As Short
-        Dim ccc As Short = 0
-        tt = UCase(tt)
-        yy = UCase(yy)
+    Function compare(ByVal text As String, ByVal query As String) As Short
+        Dim best As Short = 0
+        text = UCase(text)
+        query = UCase(query)
         Dim x, y As Integer
-        For x = 1 To Len(tt) + 1 - Len(yy)
-            For y = 1 To Len(yy)
-                If Mid(tt, x, y) = Microsoft.VisualBasic.Left(yy, y) Then
-                    If ccc < (y / Len(yy)) * 100 Then
-                        ccc = Math.Round((y / Len(yy)) * 100)
+        For x = 1 To Len(text) + 1 - Len(query)
+            For y = 1 To Len(query)
+                If Mid(text, x, y) = Microsoft.VisualBasic.Left(query, y) Then
+                    If best < (y / Len(query)) * 100 Then
+                        best = Math.Round((y / Len(query)) * 100)
                     End If
                 End If
             Next
         Next
-        Return ccc
+        Return best
     End Function
     Public Sub clearall()
         ' Timer7 is stopped here, and loaddisk turns it back on.

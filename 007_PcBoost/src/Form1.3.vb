@@ -108,14 +108,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub StButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton6.Click
-        ' SelectedItems(0) throws when no process is selected. The handler then jumps to L0, which
-        ' closes Form3 and shows the hint.
-        On Error GoTo L0
+        ' SelectedItems(0) throws when no process is selected. The handler then jumps to noSelection,
+        ' which closes Form3 and shows the hint.
+        On Error GoTo noSelection
         ' The second column of the selected row is passed to Form3 through acc.
         acc = lvProcesses.SelectedItems(0).SubItems(1).Text
         Form3.Show()
         Exit Sub
-L0:
+noSelection:
         Form3.Close()
         Form4.Label1.Text = "Please select a valid process from available process list"
         Form4.Label1.Top = 73

@@ -132,8 +132,7 @@ Partial Public Class Form1
         ' The key is created before the helper starts, so it already exists when the helper
         ' receives its path.
         Registry.LocalMachine.CreateSubKey(_dir).Close()
-        Dim SS As String = installDirectory + "Components\Icon change.exe"
-        Process.Start(SS, pointername & " ""HKEY_LOCAL_MACHINE\" & _dir & """")
+        Process.Start(installDirectory + "Components\Icon change.exe", pointername & " ""HKEY_LOCAL_MACHINE\" & _dir & """")
     End Sub
 
     Private Sub StButton86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton86.Click
@@ -201,7 +200,7 @@ Partial Public Class Form1
 
     Private Sub StButton88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton88.Click
 
-        Dim _dir1 As String = ""
+        Dim clsid As String = ""
 
         Dim pointername As String = ""
         Dim ch As Char
@@ -217,99 +216,97 @@ Partial Public Class Form1
         Next
         'type1
         If ComboBox11.SelectedItem = "Desktop" Then
-            _dir1 = "{59031a47-3f72-44a7-89c5-5595fe6b30ee}"
+            clsid = "{59031a47-3f72-44a7-89c5-5595fe6b30ee}"
         End If
         If ComboBox11.SelectedItem = "My Documents" Then
-            _dir1 = "{450D8FBA-AD25-11D0-98A8-0800361B1103}"
+            clsid = "{450D8FBA-AD25-11D0-98A8-0800361B1103}"
         End If
         If ComboBox11.SelectedItem = "Computer" Then
-            _dir1 = "{20D04FE0-3AEA-1069-A2D8-08002B30309D}"
+            clsid = "{20D04FE0-3AEA-1069-A2D8-08002B30309D}"
 
         End If
         If ComboBox11.SelectedItem = "Network" Then
-            _dir1 = "{F02C1A0D-BE21-4350-88B0-7367FC96EF3C}"
+            clsid = "{F02C1A0D-BE21-4350-88B0-7367FC96EF3C}"
 
         End If
         If ComboBox11.SelectedItem = "Recylebin empty" Then
-            _dir1 = "{645FF040-5081-101B-9F08-00AA002F954E}"
+            clsid = "{645FF040-5081-101B-9F08-00AA002F954E}"
 
         End If
         If ComboBox11.SelectedItem = "Recylebin full" Then
-            _dir1 = "{645FF040-5081-101B-9F08-00AA002F954E}"
+            clsid = "{645FF040-5081-101B-9F08-00AA002F954E}"
 
         End If
         ' The CLSID branch exits before the index table is consulted. An item named in both lists,
         ' such as "Computer", therefore always takes the CLSID path.
-        If _dir1 <> "" Then
+        If clsid <> "" Then
             Dim _dir As String
-            _dir = "Software\Classes\CLSID\" & _dir1 & "\DefaultIcon"
+            _dir = "Software\Classes\CLSID\" & clsid & "\DefaultIcon"
             ' This path is per user under HKCU Classes, so no admin rights are needed. The Shell
             ' Icons path below is under HKLM.
             Registry.CurrentUser.CreateSubKey(_dir).Close()
 
-            Dim SS As String = installDirectory + "Components\Icon change.exe"
 
-            Process.Start(SS, pointername & " ""HKEY_CURRENT_USER\" & _dir & """")
+            Process.Start(installDirectory + "Components\Icon change.exe", pointername & " ""HKEY_CURRENT_USER\" & _dir & """")
             Exit Sub
         End If
-        Dim _dir2 As String = ""
+        Dim iconIndex As String = ""
         If ComboBox11.SelectedItem = "Floppy 3.5" Then
-            _dir2 = "6"
+            iconIndex = "6"
         End If
         If ComboBox11.SelectedItem = "Floppy 5.25" Then
-            _dir2 = "5"
+            iconIndex = "5"
         End If
         If ComboBox11.SelectedItem = "Hard disk" Then
-            _dir2 = "8"
+            iconIndex = "8"
         End If
         If ComboBox11.SelectedItem = "cd rom" Then
-            _dir2 = "11"
+            iconIndex = "11"
         End If
         If ComboBox11.SelectedItem = "Computer" Then
-            _dir2 = "15"
+            iconIndex = "15"
         End If
         If ComboBox11.SelectedItem = "DVD-ROM" Then
-            _dir2 = "59"
+            iconIndex = "59"
         End If
         If ComboBox11.SelectedItem = "Audio-CD" Then
-            _dir2 = "40"
+            iconIndex = "40"
         End If
         If ComboBox11.SelectedItem = "Removable Disk Drive" Then
-            _dir2 = "7"
+            iconIndex = "7"
         End If
         If ComboBox11.SelectedItem = "Network drive" Then
-            _dir2 = "9"
+            iconIndex = "9"
         End If
         If ComboBox11.SelectedItem = "Network drive offliine" Then
-            _dir2 = "10"
+            iconIndex = "10"
         End If
         If ComboBox11.SelectedItem = "RAM drive" Then
-            _dir2 = "12"
+            iconIndex = "12"
         End If
         If ComboBox11.SelectedItem = "User Account Control" Then
-            _dir2 = "77"
+            iconIndex = "77"
         End If
         If ComboBox11.SelectedItem = "Entire Network" Then
-            _dir2 = "13"
+            iconIndex = "13"
         End If
         If ComboBox11.SelectedItem = "Network Computer" Then
-            _dir2 = "15"
+            iconIndex = "15"
         End If
         If ComboBox11.SelectedItem = "Folder (Closed)" Then
-            _dir2 = "3"
+            iconIndex = "3"
         End If
         If ComboBox11.SelectedItem = "Floder (open)" Then
-            _dir2 = "4"
+            iconIndex = "4"
         End If
-        If _dir2 <> "" Then
+        If iconIndex <> "" Then
             Dim _dir As String
             _dir = "SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Icons"
             Registry.LocalMachine.CreateSubKey(_dir).Close()
-            Dim SS As String = installDirectory + "Components\Icon change.exe"
 
             ' The helper receives the space-free item name, the full key path in quotes, and the
             ' Shell Icons value name, separated by spaces.
-            Process.Start(SS, pointername & " ""HKEY_LOCAL_MACHINE\" & _dir & """ " & _dir2)
+            Process.Start(installDirectory + "Components\Icon change.exe", pointername & " ""HKEY_LOCAL_MACHINE\" & _dir & """ " & iconIndex)
             Exit Sub
         End If
     End Sub

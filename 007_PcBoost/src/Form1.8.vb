@@ -15,42 +15,40 @@ Partial Public Class Form1
             Form2.Show()
         End If
 
-        Dim ssitem, encod As String, x, PN As Short, selectedItem As String
+        Dim themeFolder, driveKey As String, x, index As Short
 
         Dim doc As New Xml.XmlDocument
 
-        selectedItem = themename
-
-        Select Case selectedItem
+        Select Case themename
             Case ""
                 Exit Select
             Case Else
-                ssitem = installDirectory & "Themes\" & selectedItem & "\"
-                doc.Load(ssitem & "settings.xml")
+                themeFolder = installDirectory & "Themes\" & themename & "\"
+                doc.Load(themeFolder & "settings.xml")
 
                 'Version 2000 analyizing
-                Dim XMLnodeList As Xml.XmlElement
-                XMLnodeList = doc.GetElementsByTagName("PcBoostTheme").Item(0)
+                Dim xmlnode As Xml.XmlElement
+                xmlnode = doc.GetElementsByTagName("PcBoostTheme").Item(0)
 
-                If Val(XMLnodeList.GetAttribute("version")) >= 2000 Then
-                    Process.Start(ssitem + "settings.exe")
+                If Val(xmlnode.GetAttribute("version")) >= 2000 Then
+                    Process.Start(themeFolder + "settings.exe")
 
-                    If Val(XMLnodeList.GetAttribute("version")) >= 3000 Then
+                    If Val(xmlnode.GetAttribute("version")) >= 3000 Then
                         Exit Select
                     End If
                 End If
 
                 'LOAD IN REGISTRY
                 'OF WALLPAPER
-                XMLnodeList = doc.GetElementsByTagName("Wallpaper").Item(0)
-                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper", "change", Val(XMLnodeList.GetAttribute("change")))
-                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper", "report", XMLnodeList.GetAttribute("report"))
-                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper", "delay", Val(XMLnodeList.GetAttribute("delay")))
-                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper", "position", XMLnodeList.GetAttribute("position"))
+                xmlnode = doc.GetElementsByTagName("Wallpaper").Item(0)
+                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper", "change", Val(xmlnode.GetAttribute("change")))
+                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper", "report", xmlnode.GetAttribute("report"))
+                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper", "delay", Val(xmlnode.GetAttribute("delay")))
+                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper", "position", xmlnode.GetAttribute("position"))
 
                 x = 0
-                Do While XMLnodeList.HasAttribute("list" & x.ToString.Trim)
-                    Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper\Collection", "list " & Str(x).Trim, ssitem & XMLnodeList.GetAttribute("list" & Str(x).Trim))
+                Do While xmlnode.HasAttribute("list" & x.ToString.Trim)
+                    Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper\Collection", "list " & Str(x).Trim, themeFolder & xmlnode.GetAttribute("list" & Str(x).Trim))
                     x = x + 1
                 Loop
                 Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper\Collection", "list " & Str(x).Trim, "null")
@@ -60,30 +58,30 @@ Partial Public Class Form1
                 Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\Wallpaper", "lastchange", "6/23/2010 3:40:01 PM")
 
                 'OF COLOR
-                XMLnodeList = doc.GetElementsByTagName("color").Item(0)
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", Val(XMLnodeList.GetAttribute("areoenable")), Microsoft.Win32.RegistryValueKind.DWord)
-                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\color", "change", XMLnodeList.GetAttribute("change"))
-                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\color", "stdcolor", XMLnodeList.GetAttribute("stdcolor"))
+                xmlnode = doc.GetElementsByTagName("color").Item(0)
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Composition", Val(xmlnode.GetAttribute("areoenable")), Microsoft.Win32.RegistryValueKind.DWord)
+                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\color", "change", xmlnode.GetAttribute("change"))
+                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\color", "stdcolor", xmlnode.GetAttribute("stdcolor"))
 
                 DwmpGetColorizationParameters(defcolor)
-                defcolor.ColorizationColorBalance = XMLnodeList.GetAttribute("ColorizationColorBalance")
-                defcolor.ColorizationGlassReflectionIntensity = XMLnodeList.GetAttribute("ColorizationGlassReflectionIntensity")
-                defcolor.ColorizationColor = XMLnodeList.GetAttribute("ColorizationColor")
+                defcolor.ColorizationColorBalance = xmlnode.GetAttribute("ColorizationColorBalance")
+                defcolor.ColorizationGlassReflectionIntensity = xmlnode.GetAttribute("ColorizationGlassReflectionIntensity")
+                defcolor.ColorizationColor = xmlnode.GetAttribute("ColorizationColor")
                 DwmpSetColorizationParameters(defcolor, True)
                 custcolor = defcolor
 
 
                 'OF LOGON
-                XMLnodeList = doc.GetElementsByTagName("login").Item(0)
-                Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\BootAnimation", "DisableStartupSound", XMLnodeList.GetAttribute("DisableStartupSound"))
-                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "change", Val(XMLnodeList.GetAttribute("change")))
-                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "report", XMLnodeList.GetAttribute("report"))
-                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "delay", Val(XMLnodeList.GetAttribute("delay")))
-                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "style", Val(XMLnodeList.GetAttribute("style")))
+                xmlnode = doc.GetElementsByTagName("login").Item(0)
+                Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\BootAnimation", "DisableStartupSound", xmlnode.GetAttribute("DisableStartupSound"))
+                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "change", Val(xmlnode.GetAttribute("change")))
+                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "report", xmlnode.GetAttribute("report"))
+                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "delay", Val(xmlnode.GetAttribute("delay")))
+                Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "style", Val(xmlnode.GetAttribute("style")))
 
                 x = 0
-                Do While XMLnodeList.HasAttribute("list" & x.ToString.Trim)
-                    Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon\Collection", "list " & Str(x).Trim, ssitem & XMLnodeList.GetAttribute("list" & Str(x).Trim))
+                Do While xmlnode.HasAttribute("list" & x.ToString.Trim)
+                    Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon\Collection", "list " & Str(x).Trim, themeFolder & xmlnode.GetAttribute("list" & Str(x).Trim))
                     x = x + 1
                 Loop
                 Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon\Collection", "list " & Str(x).Trim, "null")
@@ -93,48 +91,48 @@ Partial Public Class Form1
                 Registry.SetValue("HKEY_LOCAL_MACHINE\" & regDir & "PC Boost\Settings\Apperance\logon", "lastchange", "6/23/2010 3:40:01 PM")
 
                 'OF ADVANCED
-                XMLnodeList = doc.GetElementsByTagName("advanced").Item(0)
+                xmlnode = doc.GetElementsByTagName("advanced").Item(0)
 
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarAnimations", Val(XMLnodeList.GetAttribute("TaskbarAnimations")), Microsoft.Win32.RegistryValueKind.DWord)
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarSizeMove", Val(XMLnodeList.GetAttribute("TaskbarSizeMove")), Microsoft.Win32.RegistryValueKind.DWord)
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarSmallIcons", Val(XMLnodeList.GetAttribute("TaskbarSmallIcons")), Microsoft.Win32.RegistryValueKind.DWord)
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarGlomLevel", Val(XMLnodeList.GetAttribute("TaskbarGlomLevel")), Microsoft.Win32.RegistryValueKind.DWord)
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarAnimations", Val(xmlnode.GetAttribute("TaskbarAnimations")), Microsoft.Win32.RegistryValueKind.DWord)
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarSizeMove", Val(xmlnode.GetAttribute("TaskbarSizeMove")), Microsoft.Win32.RegistryValueKind.DWord)
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarSmallIcons", Val(xmlnode.GetAttribute("TaskbarSmallIcons")), Microsoft.Win32.RegistryValueKind.DWord)
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarGlomLevel", Val(xmlnode.GetAttribute("TaskbarGlomLevel")), Microsoft.Win32.RegistryValueKind.DWord)
 
 
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyComputer", Val(XMLnodeList.GetAttribute("Start_ShowMyComputer")))
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyGames", Val(XMLnodeList.GetAttribute("Start_ShowMyGames")))
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyDocs", Val(XMLnodeList.GetAttribute("Start_ShowMyDocs")))
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowControlPanel", Val(XMLnodeList.GetAttribute("Start_ShowControlPanel")))
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowDownloads", Val(XMLnodeList.GetAttribute("Start_ShowDownloads")))
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyComputer", Val(xmlnode.GetAttribute("Start_ShowMyComputer")))
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyGames", Val(xmlnode.GetAttribute("Start_ShowMyGames")))
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowMyDocs", Val(xmlnode.GetAttribute("Start_ShowMyDocs")))
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowControlPanel", Val(xmlnode.GetAttribute("Start_ShowControlPanel")))
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_ShowDownloads", Val(xmlnode.GetAttribute("Start_ShowDownloads")))
 
-                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "ThumbnailLivePreviewHoverTime", Val(XMLnodeList.GetAttribute("ThumbnailLivePreviewHoverTime")), Microsoft.Win32.RegistryValueKind.DWord)
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "ThumbnailLivePreviewHoverTime", Val(xmlnode.GetAttribute("ThumbnailLivePreviewHoverTime")), Microsoft.Win32.RegistryValueKind.DWord)
 
 
                 'OF ICONS
-                XMLnodeList = doc.GetElementsByTagName("icons").Item(0)
+                xmlnode = doc.GetElementsByTagName("icons").Item(0)
 
-                If XMLnodeList.HasAttribute("Desktop") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{59031a47-3f72-44a7-89c5-5595fe6b30ee}\DefaultIcon", "", ssitem & XMLnodeList.GetAttribute("Desktop"))
-                If XMLnodeList.HasAttribute("MyDocuments") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{450D8FBA-AD25-11D0-98A8-0800361B1103}\DefaultIcon", "", ssitem & XMLnodeList.GetAttribute("MyDocuments"))
-                If XMLnodeList.HasAttribute("Computer") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\DefaultIcon", "", ssitem & XMLnodeList.GetAttribute("Computer"))
-                If XMLnodeList.HasAttribute("Network") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{F02C1A0D-BE21-4350-88B0-7367FC96EF3C}\DefaultIcon", "", ssitem & XMLnodeList.GetAttribute("Network"))
-                If XMLnodeList.HasAttribute("Recylebinempty") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "empty", ssitem & XMLnodeList.GetAttribute("Recylebinempty"))
-                If XMLnodeList.HasAttribute("Recylebinfull") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "full", ssitem & XMLnodeList.GetAttribute("Recylebinfull"))
+                If xmlnode.HasAttribute("Desktop") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{59031a47-3f72-44a7-89c5-5595fe6b30ee}\DefaultIcon", "", themeFolder & xmlnode.GetAttribute("Desktop"))
+                If xmlnode.HasAttribute("MyDocuments") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{450D8FBA-AD25-11D0-98A8-0800361B1103}\DefaultIcon", "", themeFolder & xmlnode.GetAttribute("MyDocuments"))
+                If xmlnode.HasAttribute("Computer") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\DefaultIcon", "", themeFolder & xmlnode.GetAttribute("Computer"))
+                If xmlnode.HasAttribute("Network") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{F02C1A0D-BE21-4350-88B0-7367FC96EF3C}\DefaultIcon", "", themeFolder & xmlnode.GetAttribute("Network"))
+                If xmlnode.HasAttribute("Recylebinempty") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "empty", themeFolder & xmlnode.GetAttribute("Recylebinempty"))
+                If xmlnode.HasAttribute("Recylebinfull") Then Registry.SetValue("HKEY_CURRENT_USER\Software\Classes\CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\DefaultIcon", "full", themeFolder & xmlnode.GetAttribute("Recylebinfull"))
 
                 'drives
-                For PN = 0 To DriveListBox5.Items.Count - 1
+                For index = 0 To DriveListBox5.Items.Count - 1
 
-                    If XMLnodeList.HasAttribute(Strings.Left(DriveListBox5.Items(PN).ToString, 1)) Then
-                        encod = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\DriveIcons\" + Strings.Left(DriveListBox5.Items(PN).ToString, 1) + "\DefaultIcon"
-                        Registry.SetValue(encod, "", ssitem & XMLnodeList.GetAttribute(Strings.Left(DriveListBox5.Items(PN).ToString, 1)))
+                    If xmlnode.HasAttribute(Strings.Left(DriveListBox5.Items(index).ToString, 1)) Then
+                        driveKey = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\DriveIcons\" + Strings.Left(DriveListBox5.Items(index).ToString, 1) + "\DefaultIcon"
+                        Registry.SetValue(driveKey, "", themeFolder & xmlnode.GetAttribute(Strings.Left(DriveListBox5.Items(index).ToString, 1)))
                     End If
 
                 Next
 
-                For PN = 0 To 99
+                For index = 0 To 99
 
-                    If XMLnodeList.HasAttribute("ICON" & PN.ToString.Trim) Then
+                    If xmlnode.HasAttribute("ICON" & index.ToString.Trim) Then
 
-                        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Icons", PN.ToString.Trim, ssitem + XMLnodeList.GetAttribute("ICON" & PN.ToString.Trim))
+                        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Icons", index.ToString.Trim, themeFolder + xmlnode.GetAttribute("ICON" & index.ToString.Trim))
 
                     End If
 

@@ -506,19 +506,19 @@ Partial Public Class Form6
         End If
     End Sub
     ''' <summary>
-    ''' Scores, case-insensitively, the longest prefix of yy found anywhere in tt, as a percentage
-    ''' of yy's length. With "REPORT.TXT" and "PORT" it gives 100; with "PORX" it gives 75. An empty
-    ''' yy, or a yy longer than tt, scores 0.
+    ''' Scores, case-insensitively, the longest prefix of query found anywhere in text, as a percentage
+    ''' of query's length. With "REPORT.TXT" and "PORT" it gives 100; with "PORX" it gives 75. An empty
+    ''' query, or a query longer than text, scores 0.
     ''' </summary>
-    Function compare(tt As String, yy As String) As Int16
-        tt = UCase(tt)
-        yy = UCase(yy)
+    Function compare(text As String, query As String) As Int16
+        text = UCase(text)
+        query = UCase(query)
         compare = 0
-        For i = 1 To (Len(tt) + 1) - Len(yy)
-            For p = 1 To Len(yy)
-                If Mid(tt, i, p) = Strings.Left(yy, p) Then
-                    If compare < p / Len(yy) * 100 Then
-                        compare = p / Len(yy) * 100
+        For i = 1 To (Len(text) + 1) - Len(query)
+            For p = 1 To Len(query)
+                If Mid(text, i, p) = Strings.Left(query, p) Then
+                    If compare < p / Len(query) * 100 Then
+                        compare = p / Len(query) * 100
                     End If
                 End If
             Next
