@@ -114,19 +114,19 @@ Public Class Form2
 
     End Sub
 
-    Public asd As Short
+    Public movingRight As Short
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim allExplorerProcesses() As Process
 
         'check to see if Explorer is running and kill it
-        On Error GoTo L0
+        On Error GoTo done
         ' If getting or killing any process fails, the jump skips every remaining process.
         allExplorerProcesses = Process.GetProcessesByName("explorer")
 
         For Each curExplorer As Process In allExplorerProcesses
             curExplorer.Kill()
         Next
-L0:
+done:
 
     End Sub
 
@@ -206,29 +206,29 @@ L0:
         BackgroundWorker2.ReportProgress(55)
         xRoot = xDoc.GetElementsByTagName("icons").Item(0)
         ' Only slots 0 to 5 are filled and read.
-        Dim arayofStrings(7) As String
-        arayofStrings(0) = "Desktop"
-        arayofStrings(1) = "MyDocuments"
-        arayofStrings(2) = "Computer"
-        arayofStrings(3) = "Network"
-        arayofStrings(4) = "Recylebinempty"
-        arayofStrings(5) = "Recylebinfull"
-        Dim abc As Boolean
+        Dim iconNames(7) As String
+        iconNames(0) = "Desktop"
+        iconNames(1) = "MyDocuments"
+        iconNames(2) = "Computer"
+        iconNames(3) = "Network"
+        iconNames(4) = "Recylebinempty"
+        iconNames(5) = "Recylebinfull"
+        Dim afterComma As Boolean
         For c = 0 To 5
             theme = ""
             Dim data As String = ""
-            abc = False
+            afterComma = False
             ' Value format is "path,data": text before the first comma is the source path, text
             ' after it is kept trimmed, and later commas are dropped. "C:\ico\pc.ico,3" copies
             ' pc.ico and becomes "pc.ico,3".
-            If (xRoot.HasAttribute(arayofStrings(c))) Then
-                filepath = xRoot.GetAttribute(arayofStrings(c))
+            If (xRoot.HasAttribute(iconNames(c))) Then
+                filepath = xRoot.GetAttribute(iconNames(c))
                 For Each a In filepath
                     If (a = ",") Then
-                        abc = True
-                    ElseIf (abc = False) Then
+                        afterComma = True
+                    ElseIf (afterComma = False) Then
                         theme = theme & a
-                    ElseIf (abc = True) Then
+                    ElseIf (afterComma = True) Then
                         data = data & a
                     End If
                 Next
@@ -242,7 +242,7 @@ L0:
                     End If
                 Next
                 FileCopy(theme, tempDirectory & "\" & filepath)
-                xRoot.SetAttribute(arayofStrings(c), filepath & "," & data.Trim)
+                xRoot.SetAttribute(iconNames(c), filepath & "," & data.Trim)
 
             End If
         Next
@@ -251,15 +251,15 @@ L0:
         For c = 0 To 125
             theme = ""
             Dim data As String = ""
-            abc = False
+            afterComma = False
             If (xRoot.HasAttribute(Chr(c))) Then
                 filepath = xRoot.GetAttribute(Chr(c))
                 For Each a In filepath
                     If (a = ",") Then
-                        abc = True
-                    ElseIf (abc = False) Then
+                        afterComma = True
+                    ElseIf (afterComma = False) Then
                         theme = theme & a
-                    ElseIf (abc = True) Then
+                    ElseIf (afterComma = True) Then
                         data = data & a
                     End If
                 Next
@@ -284,15 +284,15 @@ L0:
         For c = 0 To 100
             theme = ""
             Dim data As String = ""
-            abc = False
+            afterComma = False
             If (xRoot.HasAttribute("ICON" & c.ToString.Trim)) Then
                 filepath = xRoot.GetAttribute("ICON" & c.ToString.Trim)
                 For Each a In filepath
                     If (a = ",") Then
-                        abc = True
-                    ElseIf (abc = False) Then
+                        afterComma = True
+                    ElseIf (afterComma = False) Then
                         theme = theme & a
-                    ElseIf (abc = True) Then
+                    ElseIf (afterComma = True) Then
                         data = data & a
                     End If
                 Next
@@ -427,7 +427,7 @@ outside:
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Blur", 0)
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Animations", 0)
 
-Jump:
+listServices:
         For Each oService As ServiceController In ServiceController.GetServices()
 
             If oService.ServiceName = "UxSms" Then
@@ -446,7 +446,7 @@ Jump:
 
                 ' Start is tried only once the service reports Stopped; otherwise the service list
                 ' is fetched again and Stop retried.
-                If oService.Status <> ServiceControllerStatus.Stopped Then GoTo Jump
+                If oService.Status <> ServiceControllerStatus.Stopped Then GoTo listServices
                 Try
 
                     oService.Start()
@@ -510,17 +510,17 @@ Jump:
     End Sub
 
     ''' <summary>
-    ''' Moves the picture 1 px per tick between Left 20 and 375. It starts at 199 with asd 0, so it
+    ''' Moves the picture 1 px per tick between Left 20 and 375. It starts at 199 with movingRight 0, so it
     ''' first moves left.
     ''' </summary>
     Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
         If PictureBox1.Left = 20 Then
-            asd = 1
+            movingRight = 1
         ElseIf PictureBox1.Left = 375 Then
-            asd = 0
+            movingRight = 0
         End If
 
-        If asd = 1 Then
+        If movingRight = 1 Then
             PictureBox1.Left = PictureBox1.Left + 1
         Else
             PictureBox1.Left = PictureBox1.Left - 1
@@ -532,7 +532,7 @@ Jump:
     Private Sub Timer7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer7.Tick
         ' Any failure in a step, such as a missing element or a page not yet loaded, jumps past
         ' the t1 increment, so the same step is tried again on the next tick.
-        On Error GoTo L0
+        On Error GoTo nextTick
         If WebBrowser1.IsBusy = True Then Exit Sub
 
         ' t1 starts at 3. With a 10 s interval the first non-busy tick fills the fields, the next
@@ -555,7 +555,7 @@ Jump:
             Me.Close()
         End If
         t1 = t1 + 1
-L0:
+nextTick:
 
 
     End Sub

@@ -240,7 +240,7 @@ Public Class Form5
         For tt = 0 To ListView1.Items.Count - 1
             For i = 0 To tt - 1
                 If ListView1.Items(tt).SubItems(1).Text = ListView1.Items(i).SubItems(1).Text Then
-                    GoTo aaa
+                    GoTo nextRow
                 End If
             Next
             cntn += 1
@@ -250,7 +250,7 @@ Public Class Form5
             If ListView1.Items(tt).SubItems(0).Text = "File" Then
                 Registry.SetValue("HKEY_LOCAL_MACHINE\" & Form1.regDir & "PC Boost\Settings\Processor\" & Form1.pcur & "\List", "item" & Str(cntn), "f" & ListView1.Items(tt).SubItems(1).Text)
             End If
-aaa:
+nextRow:
         Next
         ' Count is written as a string with Str's leading space. Load converts it back to a
         ' number.

@@ -105,15 +105,15 @@ Partial Public Class Form6
         g.SmoothingMode = SmoothingMode.AntiAlias
 
         g.FillPie(Brushes.Aqua, 0, 0, 105, 105, 0, 360)
-        g.FillPie(Brushes.Pink, 0, 0, 105, 105, 270, asd)
-        asd += 1
-        ' psd keeps the sweep so Timer5 can redraw the pie after asd is reset to 0.
-        psd = asd
-        ' 100 - perused is the used share, and asd * 100 / 360 turns the sweep into percent. With
-        ' 25 free, the last sweep drawn is 270 degrees and asd stops at 271.
-        If 100 - perused < asd * 100 / 360 Then
+        g.FillPie(Brushes.Pink, 0, 0, 105, 105, 270, pieSweep)
+        pieSweep += 1
+        ' lastSweep keeps the sweep so Timer5 can redraw the pie after pieSweep is reset to 0.
+        lastSweep = pieSweep
+        ' 100 - perused is the used share, and pieSweep * 100 / 360 turns the sweep into percent. With
+        ' 25 free, the last sweep drawn is 270 degrees and pieSweep stops at 271.
+        If 100 - perused < pieSweep * 100 / 360 Then
             Timer3.Enabled = False
-            asd = 0
+            pieSweep = 0
         End If
 
         g.Dispose()
@@ -361,7 +361,7 @@ Partial Public Class Form6
         g3.FillPie(Brushes.Aqua, 0, 0, 105, 105, 0, 360)
         ' Redraws the drive pie every tick, because drawing made through CreateGraphics is lost
         ' when PictureBox2 repaints.
-        g3.FillPie(Brushes.Pink, 0, 0, 105, 105, 270, psd)
+        g3.FillPie(Brushes.Pink, 0, 0, 105, 105, 270, lastSweep)
         g3.Dispose()
     End Sub
 #End Region
@@ -393,21 +393,21 @@ Partial Public Class Form6
 
 #End Region
 
-#Region "DigitalSignature"
+#Region "Registry Clean"
     Private Sub StButton12_Click(sender As Object, e As EventArgs) Handles StButton12.Click
         Form2.mode = 8
         Form2.Show()
     End Sub
 #End Region
 
-#Region "Font"
+#Region "Aero"
     Private Sub StButton13_Click(sender As Object, e As EventArgs) Handles StButton13.Click
         Form2.mode = 6
         Form2.Show()
     End Sub
 #End Region
 
-#Region "Icon"
+#Region "Windows Def"
     Private Sub StButton14_Click(sender As Object, e As EventArgs) Handles StButton14.Click
         Form2.mode = 7
         Form2.Show()
@@ -434,7 +434,7 @@ Partial Public Class Form6
 
 #End Region
 
-#Region "SetBackground"
+#Region "Search Files"
 
     ''' <summary>
     ''' DIRC must have a slot for every drive. While a search is still running the button starts
@@ -486,23 +486,21 @@ Partial Public Class Form6
 
         End Try
     End Sub
-    Private Sub ADDSUBDIR(DIRC As String)
-        Dim tempc As String
-        tempc = DIRC
-        Dim compare1 As Int16
+    Private Sub ADDSUBDIR(fileName As String)
+        Dim score As Int16
         ' The full path is scored, so folder names can match as well as file names.
-        compare1 = compare(tempc, TextBox1.Text)
+        score = compare(fileName, TextBox1.Text)
         ' With the cut at 89, a 10-character query needs a 9-character prefix match.
-        If compare1 > 89 Then
-            Dim abc As FileInfo = My.Computer.FileSystem.GetFileInfo(tempc)
-            Dim len As Long
+        If score > 89 Then
+            Dim info As FileInfo = My.Computer.FileSystem.GetFileInfo(fileName)
+            Dim sizeKB As Long
             ' Length is rounded to whole KB, so 1536 bytes gives 2.
-            len = abc.Length / 1024
+            sizeKB = info.Length / 1024
 
             ' The line is score, path, size in KB and last write time, each followed by a bar,
             ' which no Windows path holds, because splits drops the final character of whatever
             ' field it returns.
-            bw1.Items.Add(Str(compare1) & "|" & tempc & "|" & Str(len) & "|" & abc.LastWriteTime.ToString & "|")
+            bw1.Items.Add(Str(score) & "|" & fileName & "|" & Str(sizeKB) & "|" & info.LastWriteTime.ToString & "|")
         End If
     End Sub
     ''' <summary>
@@ -615,26 +613,26 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Cycles a through 1, 2, 3 and back to 0. Each step gives one box img(3), img(4) or img(5),
+    ''' Cycles frame through 1, 2, 3 and back to 0. Each step gives one box img(3), img(4) or img(5),
     ''' and the others show img(0), img(1) or img(2).
     ''' </summary>
     Private Sub Timer6_Tick(sender As Object, e As EventArgs) Handles Timer6.Tick
-        a += 1
-        If a = 1 Then
+        frame += 1
+        If frame = 1 Then
             PictureBox8.Image = Form1.img(3)
             PictureBox7.Image = Form1.img(1)
             PictureBox6.Image = Form1.img(2)
         End If
-        If a = 2 Then
+        If frame = 2 Then
             PictureBox8.Image = Form1.img(0)
             PictureBox7.Image = Form1.img(4)
             PictureBox6.Image = Form1.img(2)
         End If
-        If a = 3 Then
+        If frame = 3 Then
             PictureBox8.Image = Form1.img(0)
             PictureBox7.Image = Form1.img(1)
             PictureBox6.Image = Form1.img(5)
-            a = 0
+            frame = 0
         End If
     End Sub
     Private Sub StButton3_Click(sender As Object, e As EventArgs) Handles StButton3.Click

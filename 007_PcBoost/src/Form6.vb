@@ -109,14 +109,14 @@ Partial Public Class Form6
     ''' The bounds are inclusive, giving 101 entries, indices 0 to 100.
     ''' </summary>
     Public usageh(0 To 100) As Short
-    Public asd As Short
-    Public psd As Short
+    Public pieSweep As Short
+    Public lastSweep As Short
     ''' <summary>
     ''' This ListBox is created here rather than by the designer, so it is not in components and
     ''' Dispose below does not free it through that list.
     ''' </summary>
     Public bw1 As System.Windows.Forms.ListBox = New System.Windows.Forms.ListBox()
-    Public a As Short
+    Public frame As Short
 
     ''' <summary>
     ''' Field initializers such as the arrays and bw1 run before this body, so they already exist

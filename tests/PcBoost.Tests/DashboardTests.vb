@@ -11,7 +11,7 @@ Public Class DashboardTests
                  Dim d As Form6 = Application.OpenForms.OfType(Of Form6).Single()
                  Assert.Equal("Dashboard Processor", d.Label36.Text)
                  Fire(d.Timer3, "OnTick")
-                 Assert.Equal(1, d.asd)
+                 Assert.Equal(1, d.pieSweep)
                  d.TrackBar1.Value = 200
                  Fire(d.TrackBar1, "OnScroll")
                  Dim colour As New Form6.DwmColorParams
