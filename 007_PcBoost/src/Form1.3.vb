@@ -111,8 +111,8 @@ Partial Public Class Form1
         ' SelectedItems(0) throws when no process is selected. The handler then jumps to noSelection,
         ' which closes Form3 and shows the hint.
         On Error GoTo noSelection
-        ' The second column of the selected row is passed to Form3 through acc.
-        acc = lvProcesses.SelectedItems(0).SubItems(1).Text
+        ' The second column of the selected row is passed to Form3 through processId.
+        processId = lvProcesses.SelectedItems(0).SubItems(1).Text
         Form3.Show()
         Exit Sub
 noSelection:

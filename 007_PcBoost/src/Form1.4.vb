@@ -314,7 +314,7 @@ Partial Public Class Form1
     End Function
     Private Sub Timer9_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer9.Tick
 
-        Dim tim As String
+        Dim record As String
         Dim i As Short
         ' State 3 moves each batch of results while the search runs. State 4 does a last move,
         ' shows the final count and returns to 0. The rows of each batch leave bw1 once moved, so
@@ -323,11 +323,11 @@ Partial Public Class Form1
             Label65.Text = "Searching .." & Str(ListView3.Items.Count) + " Files found so far...."
             Dim copied As Short = bw1.Items.Count
             For i = 0 To copied - 1
-                tim = bw1.Items(i).ToString
-                With ListView3.Items.Add(splits(tim, 0))
-                    .SubItems.Add(splits(tim, 1))
-                    .SubItems.Add(splits(tim, 2))
-                    .SubItems.Add(splits(tim, 3))
+                record = bw1.Items(i).ToString
+                With ListView3.Items.Add(splits(record, 0))
+                    .SubItems.Add(splits(record, 1))
+                    .SubItems.Add(splits(record, 2))
+                    .SubItems.Add(splits(record, 3))
                 End With
             Next
             For i = copied - 1 To 0 Step -1
@@ -337,12 +337,12 @@ Partial Public Class Form1
         If (t9state = 4) Then
             Label65.Text = "Searching .." & Str(ListView3.Items.Count) + " Files found so far...."
             For i = 0 To bw1.Items.Count - 1
-                tim = bw1.Items(i).ToString
+                record = bw1.Items(i).ToString
 
-                With ListView3.Items.Add(splits(tim, 0))
-                    .SubItems.Add(splits(tim, 1))
-                    .SubItems.Add(splits(tim, 2))
-                    .SubItems.Add(splits(tim, 3))
+                With ListView3.Items.Add(splits(record, 0))
+                    .SubItems.Add(splits(record, 1))
+                    .SubItems.Add(splits(record, 2))
+                    .SubItems.Add(splits(record, 3))
                 End With
 
             Next

@@ -5,7 +5,7 @@ Partial Public Class Form1
 
     Public active As Integer
     Public a As Integer
-    Public acc As String
+    Public processId As String
 
     Private Sub applaytheme(ByVal themename As String)
 
@@ -161,10 +161,10 @@ Partial Public Class Form1
 
     Private Sub StButton96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton96.Click
         On Error GoTo err
-        acc = lvProcesses.SelectedItems(0).SubItems(1).Text
+        processId = lvProcesses.SelectedItems(0).SubItems(1).Text
         Dim procs() As Process = System.Diagnostics.Process.GetProcesses
         For Each p As Process In procs
-            If p.Id = Val(acc) Then
+            If p.Id = Val(processId) Then
                 p.Kill()
             End If
         Next

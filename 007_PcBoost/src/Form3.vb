@@ -1,11 +1,11 @@
 ''' <summary>
-''' Shows the details of the process whose id Form1.acc holds (StButton6, View Details). A value
+''' Shows the details of the process whose id Form1.processId holds (StButton6, View Details). A value
 ''' the system will not give shows as "N/A".
 ''' </summary>
 Public Class Form3
 
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim p As Process = Process.GetProcessById(CInt(Form1.acc))
+        Dim p As Process = Process.GetProcessById(CInt(Form1.processId))
         add("Name", Function() p.ProcessName)
         add("Process id", Function() p.Id)
         add("Started", Function() p.StartTime)

@@ -99,7 +99,7 @@ Partial Public Class Form6
         Dim driveselected As Int16 = DriveListBox1.SelectedIndex
         ' This is the free share in percent; the GB divisions cancel. 50 GB free of 200 GB gives
         ' 25.
-        Dim perused As Int16 = drives(driveselected).AvailableFreeSpace / 1073741824 / (drives(driveselected).TotalSize / 1073741824) * 100
+        Dim freePercent As Int16 = drives(driveselected).AvailableFreeSpace / 1073741824 / (drives(driveselected).TotalSize / 1073741824) * 100
 
         Dim g As Graphics = PictureBox2.CreateGraphics
         g.SmoothingMode = SmoothingMode.AntiAlias
@@ -109,9 +109,9 @@ Partial Public Class Form6
         pieSweep += 1
         ' lastSweep keeps the sweep so Timer5 can redraw the pie after pieSweep is reset to 0.
         lastSweep = pieSweep
-        ' 100 - perused is the used share, and pieSweep * 100 / 360 turns the sweep into percent. With
+        ' 100 - freePercent is the used share, and pieSweep * 100 / 360 turns the sweep into percent. With
         ' 25 free, the last sweep drawn is 270 degrees and pieSweep stops at 271.
-        If 100 - perused < pieSweep * 100 / 360 Then
+        If 100 - freePercent < pieSweep * 100 / 360 Then
             Timer3.Enabled = False
             pieSweep = 0
         End If
@@ -122,12 +122,12 @@ Partial Public Class Form6
 
         Dim drives As DriveInfo() = DriveInfo.GetDrives()
         Dim driveselected As Int16 = DriveListBox1.SelectedIndex
-        Dim totala, freea As Int16
-        totala = drives(driveselected).TotalSize / 1073741824
-        Label9.Text = "Total  :" & totala.ToString & " GB"
+        Dim totalGB, freeGB As Int16
+        totalGB = drives(driveselected).TotalSize / 1073741824
+        Label9.Text = "Total  :" & totalGB.ToString & " GB"
 
-        freea = drives(driveselected).AvailableFreeSpace / 1073741824
-        Label10.Text = "Free  :" & freea.ToString & " GB"
+        freeGB = drives(driveselected).AvailableFreeSpace / 1073741824
+        Label10.Text = "Free  :" & freeGB.ToString & " GB"
 
         Timer3.Enabled = True
     End Sub
@@ -556,13 +556,13 @@ Partial Public Class Form6
             ' the next tick.
             Dim copied As Int16 = bw1.Items.Count
             For i = 0 To copied - 1
-                Dim t2 As String
-                t2 = bw1.Items(i).ToString
-                Dim trt As ListViewItem = ListView3.Items.Add(splits(t2, 0))
-                trt.SubItems.Add(splits(t2, 1))
-                trt.SubItems.Add(splits(t2, 2))
-                trt.SubItems.Add(splits(t2, 3))
-                trt = Nothing
+                Dim record As String
+                record = bw1.Items(i).ToString
+                Dim row As ListViewItem = ListView3.Items.Add(splits(record, 0))
+                row.SubItems.Add(splits(record, 1))
+                row.SubItems.Add(splits(record, 2))
+                row.SubItems.Add(splits(record, 3))
+                row = Nothing
             Next
             For i = copied - 1 To 0 Step -1
                 bw1.Items.RemoveAt(i)
@@ -572,13 +572,13 @@ Partial Public Class Form6
         If t9state = 4 Then
             Dim i As Int16
             For i = 0 To bw1.Items.Count - 1
-                Dim t2 As String
-                t2 = bw1.Items(i).ToString
-                Dim trt As ListViewItem = ListView3.Items.Add(splits(t2, 0))
-                trt.SubItems.Add(splits(t2, 1))
-                trt.SubItems.Add(splits(t2, 2))
-                trt.SubItems.Add(splits(t2, 3))
-                trt = Nothing
+                Dim record As String
+                record = bw1.Items(i).ToString
+                Dim row As ListViewItem = ListView3.Items.Add(splits(record, 0))
+                row.SubItems.Add(splits(record, 1))
+                row.SubItems.Add(splits(record, 2))
+                row.SubItems.Add(splits(record, 3))
+                row = Nothing
             Next
             bw1.Items.Clear()
             t9state = 0
