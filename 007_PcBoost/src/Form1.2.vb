@@ -147,8 +147,8 @@ Partial Public Class Form1
         Drive = IO.DriveInfo.GetDrives()
         dn = DriveListBox1.SelectedIndex
 
-        Label55.Text = ": " + Drive(dn).Name.ToString + "[" + Drive(dn).VolumeLabel.ToString + "]"
-        Label54.Text = ": " + Drive(dn).DriveFormat.ToString
+        Label55.Text = ": " + Drive(dn).Name + "[" + Drive(dn).VolumeLabel + "]"
+        Label54.Text = ": " + Drive(dn).DriveFormat
         ' Str puts a space before positive numbers and Left cuts instead of rounding, so 465.76
         ' shows as " 465.".
         Label53.Text = ":" + Microsoft.VisualBasic.Left(Str(Drive(dn).TotalSize / 1073741824), 5) + " GB"
@@ -251,11 +251,9 @@ Partial Public Class Form1
         Label32.Text = "Avilble virtual memory      :" + Str(amount) + " MB"
     End Sub
     Private Function FormatTimeSpan(interval As TimeSpan) As String
-        Dim formattedInterval As String
         ' Milliseconds are dropped. For example, 1 day 2 h 3 min 4 s gives "01.02:03:04", and 100
         ' days or more shows three day digits.
-        formattedInterval = interval.Days.ToString("00") + "." + interval.Hours.ToString("00") + ":" + interval.Minutes.ToString("00") + ":" + interval.Seconds.ToString("00")
-        Return formattedInterval
+        Return interval.Days.ToString("00") + "." + interval.Hours.ToString("00") + ":" + interval.Minutes.ToString("00") + ":" + interval.Seconds.ToString("00")
 
     End Function
     Private Sub EnumProcesses()

@@ -531,9 +531,9 @@ Last:
     End Sub
 
     Private Sub BackgroundWorker3_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker3.ProgressChanged
-        Dim a As Int16 = e.ProgressPercentage
-        If a > 100 Then a = 100
-        setper2(a)
+        Dim percent As Int16 = e.ProgressPercentage
+        If percent > 100 Then percent = 100
+        setper2(percent)
     End Sub
 
     Private Sub StButton55_Click(sender As System.Object, e As System.EventArgs) Handles StButton55.Click

@@ -170,9 +170,7 @@ Partial Public Class Form6
     ''' three.
     ''' </summary>
     Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
-        Dim col As Color
-        col = Color.FromArgb(255, TrackBar1.Value, TrackBar2.Value, TrackBar3.Value)
-        StButton10.BaseColor = col
+        StButton10.BaseColor = Color.FromArgb(255, TrackBar1.Value, TrackBar2.Value, TrackBar3.Value)
         Dim temp As UInt32
         ' Packs TrackBar4, then R, G and B into one 32-bit value, TrackBar4 as the top byte. For
         ' example 128, 255, 0, 0 gives &H80FF0000. Each value must stay within 0-255 or it spills
@@ -188,9 +186,7 @@ Partial Public Class Form6
     End Sub
 
     Private Sub TrackBar3_Scroll(sender As Object, e As EventArgs) Handles TrackBar3.Scroll
-        Dim col As Color
-        col = Color.FromArgb(255, TrackBar1.Value, TrackBar2.Value, TrackBar3.Value)
-        StButton10.BaseColor = col
+        StButton10.BaseColor = Color.FromArgb(255, TrackBar1.Value, TrackBar2.Value, TrackBar3.Value)
         Dim temp As UInt32
         temp = TrackBar4.Value
         temp = temp * 256 + TrackBar1.Value
@@ -204,9 +200,7 @@ Partial Public Class Form6
 
     Private Sub TrackBar2_Scroll(sender As Object, e As EventArgs) Handles TrackBar2.Scroll
 
-        Dim col As Color
-        col = Color.FromArgb(255, TrackBar1.Value, TrackBar2.Value, TrackBar3.Value)
-        StButton10.BaseColor = col
+        StButton10.BaseColor = Color.FromArgb(255, TrackBar1.Value, TrackBar2.Value, TrackBar3.Value)
         Dim temp As UInt32
         temp = TrackBar4.Value
         temp = temp * 256 + TrackBar1.Value
