@@ -33,8 +33,8 @@ Public Class Form5
     ''' </summary>
     Private Sub EnumProcesses()
         Dim kernelTimeInfo, userTimeInfo, totalProcessorTimeInfo As TimeSpan
-        Dim totalSenseTimeInfo, totalUserTimeInfo, totalKernelTimeInfo As TimeSpan
-        Dim senseTime, userModeTime, kernelModeTime As String
+        Dim totalTimeInfo, totalUserTimeInfo, totalKernelTimeInfo As TimeSpan
+        Dim totalTime, userModeTime, kernelModeTime As String
         Try
 
             Me.processes = New Generic.SortedList(Of String, Process)()
@@ -49,21 +49,21 @@ Public Class Form5
                     kernelTimeInfo = proc.PrivilegedProcessorTime
                     userTimeInfo = proc.UserProcessorTime
                     totalProcessorTimeInfo = proc.TotalProcessorTime
-                    totalSenseTimeInfo = totalSenseTimeInfo.Add(totalProcessorTimeInfo)
+                    totalTimeInfo = totalTimeInfo.Add(totalProcessorTimeInfo)
                     totalKernelTimeInfo = totalKernelTimeInfo.Add(kernelTimeInfo)
                     totalUserTimeInfo = totalUserTimeInfo.Add(userTimeInfo)
-                    Dim TC, TS, ST As String
+                    Dim userPercent, kernelPercent, processorTime As String
                     ' "/" on Long gives a Double, so a zero total gives NaN rather than an
                     ' exception.
-                    TC = (userTimeInfo.Ticks / totalProcessorTimeInfo.Ticks).ToString("#0%")
-                    TS = (kernelTimeInfo.Ticks / totalProcessorTimeInfo.Ticks).ToString("#0%")
-                    ST = FormatTimeSpan(totalProcessorTimeInfo)
+                    userPercent = (userTimeInfo.Ticks / totalProcessorTimeInfo.Ticks).ToString("#0%")
+                    kernelPercent = (kernelTimeInfo.Ticks / totalProcessorTimeInfo.Ticks).ToString("#0%")
+                    processorTime = FormatTimeSpan(totalProcessorTimeInfo)
                     ' The row text shows the PID in lower-case hex, e.g. PID 420 gives "svchost
                     ' (0x1a4)".
                     Dim item As ListViewItem = lvProcesses.Items.Add(proc.ProcessName + " (0x" + Hex(proc.Id).ToLower() + ")")
                     With item
                         .SubItems.Add(proc.Id.ToString())
-                        .SubItems.Add(ST)
+                        .SubItems.Add(processorTime)
                         ' The path column stays empty where the executable cannot be read.
                         .SubItems.Add("")
                         .SubItems(3).Text = proc.MainModule.FileName
@@ -71,9 +71,9 @@ Public Class Form5
                 Catch expProc As System.Exception
                 End Try
             Next
-            userModeTime = (totalUserTimeInfo.Ticks / totalSenseTimeInfo.Ticks).ToString("#0%")
-            kernelModeTime = (totalKernelTimeInfo.Ticks / totalSenseTimeInfo.Ticks).ToString("#0%")
-            senseTime = FormatTimeSpan(totalSenseTimeInfo)
+            userModeTime = (totalUserTimeInfo.Ticks / totalTimeInfo.Ticks).ToString("#0%")
+            kernelModeTime = (totalKernelTimeInfo.Ticks / totalTimeInfo.Ticks).ToString("#0%")
+            totalTime = FormatTimeSpan(totalTimeInfo)
         Catch exc As System.Exception
             MsgBox(exc.Message, MsgBoxStyle.Critical, exc.Source)
         End Try
